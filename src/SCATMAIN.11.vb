@@ -1,0 +1,4 @@
+Partial Public Class SCATMAIN
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class SCATMAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ホットキー登録ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ホットキーの登録ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents Sコンテナ左右 As SplitContainer
+    Friend WithEvents Sコンテナ上下 As SplitContainer
+    Friend WithEvents Pコピペ下 As Panel
+    Friend WithEvents P矢上 As Panel
+    Friend WithEvents L下パネルスイッチ As Label
+    Friend WithEvents P矢右 As Panel
+    Friend WithEvents L左パネルスイッチ As Label
+    Friend WithEvents ToolStripButton9 As ToolStripButton
+    Friend WithEvents ToolStripButton13 As ToolStripDropDownButton
+    Friend WithEvents パネルの分割数たてよこToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 新しいリンクパネルを追加ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ヘルプToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents バージョン情報ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TB作業フォルダ開く1 As ToolStripMenuItem
+    Friend WithEvents TB作業フォルダ開く7 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents 設定ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 設定をバックアップ保存ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ファイルから開くToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As ToolStripSeparator
+    Friend WithEvents 文字列を外部ファイルに保存ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ファイルから文字列を読込ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator28 As ToolStripSeparator
+    Friend WithEvents TS下コピペ As ToolStrip
+    Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
+    Friend WithEvents TB作業フォルダ開く2 As ToolStripMenuItem
+    Friend WithEvents TB作業フォルダ開く3 As ToolStripMenuItem
+    Friend WithEvents TB作業フォルダ開く4 As ToolStripMenuItem
+    Friend WithEvents TB作業フォルダ開く5 As ToolStripMenuItem
+    Friend WithEvents TB作業フォルダ開く6 As ToolStripMenuItem
+    Friend WithEvents CMS窓タイトル右クリック As ContextMenuStrip
+    Friend WithEvents 色のテーマToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents たて２列にするToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TBアイコン1 As ToolStripMenuItem
+    Friend WithEvents TBアイコン2 As ToolStripMenuItem
+    Friend WithEvents TBアイコン3 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator40 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents CMSラベル右クリック As ContextMenuStrip
+    Friend WithEvents ToolStripSeparator41 As ToolStripSeparator
+    Friend WithEvents 親フォルダを開くToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents パスをクリップボードにコピーToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator42 As ToolStripSeparator
+    Friend WithEvents ホットキーに登録ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator44 As ToolStripSeparator
+End Class

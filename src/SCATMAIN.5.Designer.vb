@@ -1,0 +1,52 @@
+Partial Class SCATMAIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents グル０プの一括追加ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents アドレスグループを外部ファイルから読み込みToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents アドレスグループを外部ファイルに保存ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSいつも展開 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents アドレスグループをテキストで表示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents アドレスグループをテキストで表示ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ホットキーリセットToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents サウンドレコーダーToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 拡大鏡ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ワードパッドToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator54 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ディスクの管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents コンピュータの管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuickLaunchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents アラームToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents マップToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents フォトToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PdfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 並べ替えToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PDF結合ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 画像編集ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PDF落書きToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMS呼び出しキー As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TSM呼び出しキー As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents オプションToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ユーザー名を更新するToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents アプリ情報の保存先を変更ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents リンク切れ削除ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents コピーしてから開くToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMコピーを開く As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents パス存在判定テストToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripLabel6 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel5 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents キー判定でバッグモード開始ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
