@@ -408,7 +408,7 @@ Partial Public Class SCATMAIN
                        + "処理を中断します", 5)
         Else
             '宣言、ローカルの設定を一旦共有設定でデフォルト.xmlに上書きコピー
-            Dim 保存先パス As String = モジュ設定保存先パス()
+            Dim 保存先パス As String = モジュ設定保存先パス
             Try
                 My.Computer.FileSystem.CopyFile(共有パス, 保存先パス, True)
             Catch ex As Exception

@@ -7,10 +7,6 @@ Imports System.Text.RegularExpressions
 Partial Public Class SCATMAIN
     Inherits Form
 
-    ''' <summary>
-    ''' Win32 keyboard input. dwFlags is 0 for a key press and &amp;H2 for a key release.
-    ''' </summary>
-    Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As Integer)
 
     ''' <summary>
     ''' One handler serves all date buttons and picks the setting by the sender's Name, through late

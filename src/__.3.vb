@@ -4,13 +4,14 @@ Imports System.IO
 ''' Copies by serialising the object graph, so every type reached must be Serializable.
 ''' NonSerialized fields come back as type defaults, so a copied 要素窓 needs ノンシリ更新.
 ''' </summary>
-Friend Class 拡張
+Friend Module 拡張
     ''' <summary>deep copy創始</summary>
     ''' <typeparam name="T">任意</typeparam>
     ''' <param name="target">なんでも</param>
     ''' <returns>典型的に、コピー</returns>
     ''' <remarks>typeof(Obj).IsSerializable</remarks>
-    Friend Shared Function 深コピ(Of T)(ByVal target As T) As T
+    <System.Runtime.CompilerServices.Extension()>
+    Friend Function 深コピ(Of T)(ByVal target As T) As T
         '格納クローン
         Dim fmt As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter =
             New BinaryFormatter()
@@ -36,4 +37,4 @@ Friend Class 拡張
         End Using
     End Function
 
-End Class
+End Module

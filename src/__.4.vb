@@ -446,6 +446,12 @@ Module 標準
         End If
         Return -1
     End Function
+    ''' <summary>判定存在の戻り値</summary>
+    Friend Enum e存在 As Integer
+        なし = -1
+        あり = 0
+        ファイル = 1
+    End Enum
 #End Region
 #Region "指定されたパスのファイル（ファイル、フォルダ）が存在するか調べる"
 

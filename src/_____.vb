@@ -56,15 +56,6 @@ Partial Public Class 登録ホットキークラス
     Friend グコF11 As String
     Friend グコF12 As String
     ''' <summary>
-    ''' OptionalField with VersionAdded 4 lets serialized data that lacks these four arrow-key
-    ''' fields still be read; the fields are then left as Nothing. The fields above carry no such
-    ''' attribute.
-    ''' </summary>
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グコ矢上 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グコ矢下 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グコ矢左 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グコ矢右 As String
-    ''' <summary>
     ''' ホットキー文字列
     ''' </summary>
     ''' <param name="決定ボタン">キー</param>
@@ -345,14 +336,6 @@ Partial Public Class 登録ホットキークラス
     Friend キシF10 As String
     Friend キシF11 As String
     Friend キシF12 As String
-    ''' <summary>
-    ''' As with the arrow fields of the first group, these may be Nothing when older serialized data
-    ''' without them is read.
-    ''' </summary>
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キシ上 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キシ下 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キシ左 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キシ右 As String
     ''' <summary>
     ''' ホットキー文字列
     ''' </summary>

@@ -228,11 +228,11 @@ Partial Public Class 登録ホットキークラス
             登録キーリスト.Add(I)
         End If
         If キー左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, キー左)
+            Dim I = New ボタンセットクラス(Keys.Left, キー左)
             登録キーリスト.Add(I)
         End If
         If キー右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, キー右)
+            Dim I = New ボタンセットクラス(Keys.Right, キー右)
             登録キーリスト.Add(I)
         End If
 
@@ -440,11 +440,11 @@ Partial Public Class 登録ホットキークラス
             登録キコリスト.Add(I)
         End If
         If キコ左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, キコ左)
+            Dim I = New ボタンセットクラス(Keys.Left, キコ左)
             登録キコリスト.Add(I)
         End If
         If キコ右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, キコ右)
+            Dim I = New ボタンセットクラス(Keys.Right, キコ右)
             登録キコリスト.Add(I)
         End If
 
@@ -651,11 +651,11 @@ Partial Public Class 登録ホットキークラス
             登録キシリスト.Add(I)
         End If
         If キシ左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, キシ左)
+            Dim I = New ボタンセットクラス(Keys.Left, キシ左)
             登録キシリスト.Add(I)
         End If
         If キシ右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, キシ右)
+            Dim I = New ボタンセットクラス(Keys.Right, キシ右)
             登録キシリスト.Add(I)
         End If
 
@@ -864,11 +864,11 @@ Partial Public Class 登録ホットキークラス
             登録グロリスト.Add(I)
         End If
         If グロ矢左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, グロ矢左)
+            Dim I = New ボタンセットクラス(Keys.Left, グロ矢左)
             登録グロリスト.Add(I)
         End If
         If グロ矢右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, グロ矢右)
+            Dim I = New ボタンセットクラス(Keys.Right, グロ矢右)
             登録グロリスト.Add(I)
         End If
 
@@ -1075,11 +1075,11 @@ Partial Public Class 登録ホットキークラス
             登録グコリスト.Add(I)
         End If
         If グコ矢左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, グコ矢左)
+            Dim I = New ボタンセットクラス(Keys.Left, グコ矢左)
             登録グコリスト.Add(I)
         End If
         If グコ矢右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, グコ矢右)
+            Dim I = New ボタンセットクラス(Keys.Right, グコ矢右)
             登録グコリスト.Add(I)
         End If
 
@@ -1287,11 +1287,11 @@ Partial Public Class 登録ホットキークラス
             登録グシリスト.Add(I)
         End If
         If グシ矢左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, グシ矢左)
+            Dim I = New ボタンセットクラス(Keys.Left, グシ矢左)
             登録グシリスト.Add(I)
         End If
         If グシ矢右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, グシ矢右)
+            Dim I = New ボタンセットクラス(Keys.Right, グシ矢右)
             登録グシリスト.Add(I)
         End If
 

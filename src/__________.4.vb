@@ -1,31 +1,5 @@
 Partial Public Class 登録ホットキークラス
 
-    ''' <summary>
-    ''' The arrow fields are marked OptionalField with VersionAdded 4 so that a serialized stream
-    ''' written before they existed still deserializes. The serializer then leaves them at their
-    ''' default instead of throwing, and removing the attribute would make such streams fail to
-    ''' load. In this group and in キコ and キシ the arrow names have no 矢, while グロ, グコ and グシ use 矢,
-    ''' so names must be copied exactly.
-    ''' </summary>
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キー上 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キー下 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キー左 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キー右 As String
-
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グロ矢上 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グロ矢下 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グロ矢左 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グロ矢右 As String
-
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キコ上 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キコ下 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キコ左 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend キコ右 As String
-
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グシ矢上 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グシ矢下 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グシ矢左 As String
-    <System.Runtime.Serialization.OptionalField(VersionAdded:=4)> Friend グシ矢右 As String
 
     ''' <summary>
     ''' Stores 文字列 as the action code of 決定ボタン under the グシ combination and calls ノンシリ更新登録ホットリスト

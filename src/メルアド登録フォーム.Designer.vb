@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class コピペ文字列登録フォーム
+Partial Class メルアド登録フォーム
     Inherits System.Windows.Forms.Form
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
@@ -35,9 +35,15 @@ Partial Class コピペ文字列登録フォーム
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.T名前 = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Tメモ = New System.Windows.Forms.TextBox()
         Me.ToolStrip1.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.Panel2.SuspendLayout()
+        Me.Panel3.SuspendLayout()
         Me.SuspendLayout()
         '
         'Tタイトル
@@ -100,10 +106,10 @@ Partial Class コピペ文字列登録フォーム
         'T本文
         '
         Me.T本文.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.T本文.Location = New System.Drawing.Point(0, 95)
+        Me.T本文.Location = New System.Drawing.Point(0, 128)
         Me.T本文.Multiline = True
         Me.T本文.Name = "T本文"
-        Me.T本文.Size = New System.Drawing.Size(395, 305)
+        Me.T本文.Size = New System.Drawing.Size(395, 193)
         Me.T本文.TabIndex = 2
         '
         'Panel1
@@ -142,7 +148,7 @@ Partial Class コピペ文字列登録フォーム
         Me.Panel2.Controls.Add(Me.Label1)
         Me.Panel2.Controls.Add(Me.Tタイトル)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Panel2.Location = New System.Drawing.Point(0, 38)
+        Me.Panel2.Location = New System.Drawing.Point(0, 71)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(395, 57)
         Me.Panel2.TabIndex = 4
@@ -156,7 +162,7 @@ Partial Class コピペ文字列登録フォーム
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(395, 19)
         Me.Label2.TabIndex = 2
-        Me.Label2.Text = "コピペ文字本文"
+        Me.Label2.Text = "メールアドレス"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label1
@@ -168,24 +174,78 @@ Partial Class コピペ文字列登録フォーム
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "画面表示"
         '
-        'コピペ文字列登録フォーム
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.Label3)
+        Me.Panel3.Controls.Add(Me.T名前)
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel3.Location = New System.Drawing.Point(0, 38)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(395, 33)
+        Me.Panel3.TabIndex = 5
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(12, 10)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(29, 12)
+        Me.Label3.TabIndex = 1
+        Me.Label3.Text = "名前"
+        '
+        'T名前
+        '
+        Me.T名前.Location = New System.Drawing.Point(81, 7)
+        Me.T名前.Name = "T名前"
+        Me.T名前.Size = New System.Drawing.Size(217, 19)
+        Me.T名前.TabIndex = 0
+        '
+        'Label4
+        '
+        Me.Label4.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.Label4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Label4.ForeColor = System.Drawing.Color.White
+        Me.Label4.Location = New System.Drawing.Point(0, 321)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(395, 19)
+        Me.Label4.TabIndex = 6
+        Me.Label4.Text = "メモ"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Tメモ
+        '
+        Me.Tメモ.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Tメモ.Location = New System.Drawing.Point(0, 340)
+        Me.Tメモ.Multiline = True
+        Me.Tメモ.Name = "Tメモ"
+        Me.Tメモ.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.Tメモ.Size = New System.Drawing.Size(395, 60)
+        Me.Tメモ.TabIndex = 7
+        '
+        'メルアド登録フォーム
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(395, 441)
         Me.Controls.Add(Me.T本文)
         Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Tメモ)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.ToolStrip1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "コピペ文字列登録フォーム"
-        Me.Text = "コピペ文字列登録フォーム"
+        Me.Name = "メルアド登録フォーム"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "メルアド登録フォーム"
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -203,4 +263,9 @@ Partial Class コピペ文字列登録フォーム
     Friend WithEvents Panel2 As Panel
     Friend WithEvents Label2 As Label
     Friend WithEvents Label1 As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Label3 As Label
+    Friend WithEvents T名前 As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Tメモ As TextBox
 End Class

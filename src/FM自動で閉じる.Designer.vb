@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class タスクトレイに入りますフォーム２
+Partial Class FM自動で閉じる
     Inherits System.Windows.Forms.Form
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
@@ -22,54 +22,43 @@ Partial Class タスクトレイに入りますフォーム２
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.Lコメント = New System.Windows.Forms.Label()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'Lコメント
         '
         Me.Lコメント.BackColor = System.Drawing.Color.White
+        Me.Lコメント.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Lコメント.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lコメント.Font = New System.Drawing.Font("メイリオ", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Lコメント.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.Lコメント.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.Lコメント.Location = New System.Drawing.Point(0, 126)
+        Me.Lコメント.Location = New System.Drawing.Point(0, 0)
         Me.Lコメント.Name = "Lコメント"
         Me.Lコメント.Size = New System.Drawing.Size(638, 214)
-        Me.Lコメント.TabIndex = 6
-        Me.Lコメント.Text = "＃タスクトレイに常駐します"
+        Me.Lコメント.TabIndex = 0
+        Me.Lコメント.Text = ""
         Me.Lコメント.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Label1
-        '
-        Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Label1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.Label1.Font = New System.Drawing.Font("メイリオ", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label1.ForeColor = System.Drawing.Color.White
-        Me.Label1.Location = New System.Drawing.Point(0, 0)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(638, 126)
-        Me.Label1.TabIndex = 5
-        Me.Label1.Text = "パソコンの画面を" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "そのまま印刷するソフト"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'タスクトレイに入りますフォーム
+        'FM自動で閉じる
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(638, 340)
+        Me.ClientSize = New System.Drawing.Size(638, 214)
         Me.ControlBox = False
         Me.Controls.Add(Me.Lコメント)
-        Me.Controls.Add(Me.Label1)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.SizableToolWindow
-        Me.Name = "タスクトレイに入りますフォーム"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "画面そのまま印刷。。。コピーも保存もできるソフト"
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "FM自動で閉じる"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "FM自動で閉じる"
         Me.TopMost = True
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents Lコメント As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class
