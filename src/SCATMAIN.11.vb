@@ -337,17 +337,17 @@ Partial Public Class SCATMAIN
         Me.ToolStripButton5.Text = "ヘルプバーを閉じる"
         Me.T宣伝.BackColor = System.Drawing.Color.White
         Me.T宣伝.Name = "T宣伝"
-        Me.T宣伝.Text = "よく使うファイルやフォルダを登録して、必要なときに「ぱっ」と呼び出して使うソフトです"
+        Me.T宣伝.Text = "よく使うファイルやフォルダを「ぱっ」と呼び出すソフトです"
         Me.ToolStripLabel2.Name = "ToolStripLabel2"
-        Me.ToolStripLabel2.Text = "｜パネルにファイルやフォルダをドラッグドロップで登録"
+        Me.ToolStripLabel2.Text = "｜ドラッグで登録"
         Me.ToolStripLabel3.Name = "ToolStripLabel3"
         Me.ToolStripLabel3.Text = "｜クリックで開く"
         Me.ToolStripLabel4.Name = "ToolStripLabel4"
         Me.ToolStripLabel4.Text = "｜右クリックでメニュー"
         Me.ToolStripLabel5.Name = "ToolStripLabel5"
-        Me.ToolStripLabel5.Text = "｜Ctrl+Q又はCtrl+Shift+Aで呼出"
+        Me.ToolStripLabel5.Text = "｜Ctrl+Qで呼出"
         Me.ToolStripLabel6.Name = "ToolStripLabel6"
-        Me.ToolStripLabel6.Text = "｜F5で画面を更新"
+        Me.ToolStripLabel6.Text = "｜F5で更新"
         Me.ToolStripButton8.BackColor = System.Drawing.Color.Magenta
         Me.ToolStripButton8.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.ToolStripButton8.Image = Global.RENDAVIA.My.Resources.Resources._2101閉じる24
@@ -364,7 +364,7 @@ Partial Public Class SCATMAIN
         Me.大Pアドレスバー.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton13, Me.ToolStripButton9, Me.ToolStripSeparator4, Me.TB中級7今日の, Me.TB中級2画面コピー, Me.TB中級4短縮キー, Me.TB中級5履歴, Me.TB中級6タスク, Me.ToolStripSeparator7, Me.ToolStripButton6, Me.ToolStripButton10, Me.Button2, Me.Button3})
         Me.大Pアドレスバー.Location = New System.Drawing.Point(0, 25)
         Me.大Pアドレスバー.Name = "大Pアドレスバー"
-        Me.大Pアドレスバー.Size = New System.Drawing.Size(984, 39)
+        Me.大Pアドレスバー.Size = New System.Drawing.Size(984, 55)
         Me.大Pアドレスバー.TabIndex = 1
         Me.大Pアドレスバー.Text = "大Pアドレスバー"
         Me.ToolStripButton13.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.パネルの分割数たてよこToolStripMenuItem, Me.新しいリンクパネルを追加ToolStripMenuItem, Me.ToolStripSeparator28, Me.表示設定ToolStripMenuItem, Me.設定ToolStripMenuItem, Me.オプションToolStripMenuItem, Me.開発ToolStripMenuItem, Me.ヘルプToolStripMenuItem})
@@ -372,6 +372,7 @@ Partial Public Class SCATMAIN
         Me.ToolStripButton13.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton13.Name = "ToolStripButton13"
         Me.ToolStripButton13.Text = "メニュー"
+        Me.ToolStripButton13.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.パネルの分割数たてよこToolStripMenuItem.Image = Global.RENDAVIA.My.Resources.Resources._202109パネル20211
         Me.パネルの分割数たてよこToolStripMenuItem.Name = "パネルの分割数たてよこToolStripMenuItem"
         Me.パネルの分割数たてよこToolStripMenuItem.Text = "パネルの分割数（たて・よこ）"
@@ -451,12 +452,14 @@ Partial Public Class SCATMAIN
         Me.ToolStripButton9.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton9.Name = "ToolStripButton9"
         Me.ToolStripButton9.Text = "更新"
+        Me.ToolStripButton9.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
         Me.TB中級7今日の.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.今日の作業フォルダToolStripMenuItem, Me.ToolStripSeparator8, Me.TB作業フォルダ開く1, Me.TB作業フォルダ開く2, Me.TB作業フォルダ開く3, Me.TB作業フォルダ開く4, Me.TB作業フォルダ開く5, Me.TB作業フォルダ開く6, Me.TB作業フォルダ開く7, Me.ToolStripSeparator3, Me.保存先を変更するToolStripMenuItem, Me.ホットキー登録ToolStripMenuItem})
         Me.TB中級7今日の.Image = Global.RENDAVIA.My.Resources.Resources._202109カレンダーのフリーアイコン21
         Me.TB中級7今日の.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TB中級7今日の.Name = "TB中級7今日の"
         Me.TB中級7今日の.Text = "今日の作業フォルダ"
+        Me.TB中級7今日の.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.今日の作業フォルダToolStripMenuItem.Name = "今日の作業フォルダToolStripMenuItem"
         Me.今日の作業フォルダToolStripMenuItem.Text = "今日の作業フォルダ"
         Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
@@ -494,6 +497,7 @@ Partial Public Class SCATMAIN
         Me.TB中級2画面コピー.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TB中級2画面コピー.Name = "TB中級2画面コピー"
         Me.TB中級2画面コピー.Text = "画面コピー"
+        Me.TB中級2画面コピー.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.いますぐスキャンToolStripMenuItem1.Name = "いますぐスキャンToolStripMenuItem1"
         Me.いますぐスキャンToolStripMenuItem1.Text = "いますぐスキャン"
         Me.いますぐ画面コピースクリーン全体ToolStripMenuItem.Name = "いますぐ画面コピースクリーン全体ToolStripMenuItem"
@@ -518,23 +522,28 @@ Partial Public Class SCATMAIN
         Me.TB中級4短縮キー.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TB中級4短縮キー.Name = "TB中級4短縮キー"
         Me.TB中級4短縮キー.Text = "短縮キー"
+        Me.TB中級4短縮キー.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.TB中級5履歴.Image = Global.RENDAVIA.My.Resources.Resources._アイコン最近
         Me.TB中級5履歴.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TB中級5履歴.Name = "TB中級5履歴"
         Me.TB中級5履歴.Text = "履歴"
+        Me.TB中級5履歴.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.TB中級6タスク.Image = Global.RENDAVIA.My.Resources.Resources._202109CPUのフリーアイコン4
         Me.TB中級6タスク.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TB中級6タスク.Name = "TB中級6タスク"
-        Me.TB中級6タスク.Text = "タスクマネージャー"
+        Me.TB中級6タスク.Text = "タスク"
+        Me.TB中級6タスク.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
         Me.ToolStripButton6.Image = Global.RENDAVIA.My.Resources.Resources.タスクビュー
         Me.ToolStripButton6.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton6.Name = "ToolStripButton6"
-        Me.ToolStripButton6.Text = "ウインドウ並べ"
+        Me.ToolStripButton6.Text = "並べる"
+        Me.ToolStripButton6.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.ToolStripButton10.Image = Global.RENDAVIA.My.Resources.Resources.展開
         Me.ToolStripButton10.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton10.Name = "ToolStripButton10"
-        Me.ToolStripButton10.Text = "パネルを全部表示"
+        Me.ToolStripButton10.Text = "全部表示"
+        Me.ToolStripButton10.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.Button2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.画面スキャンToolStripMenuItem, Me.画面スキャンいますぐスキャンToolStripMenuItem, Me.ToolStripSeparator21, Me.PdfToolStripMenuItem})
         Me.Button2.Name = "Button2"
         Me.Button2.Text = "おすすめソフト"
@@ -562,9 +571,10 @@ Partial Public Class SCATMAIN
         Me.Button3.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.Button3.Name = "Button3"
         Me.Button3.Text = "はじめてガイド"
+        Me.Button3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         Me.TSパソコンバー.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TSパソコンバー.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSBデスク, Me.TSBドキュメント, Me.TSBダウン, Me.TSBスキャナ１, Me.ToolStripSeparator1, Me.ToolStripButton4, Me.ToolStripButton7, Me.ToolStripSeparator2, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripSeparator43, Me.D端部ボタン})
-        Me.TSパソコンバー.Location = New System.Drawing.Point(0, 64)
+        Me.TSパソコンバー.Location = New System.Drawing.Point(0, 80)
         Me.TSパソコンバー.Name = "TSパソコンバー"
         Me.TSパソコンバー.Size = New System.Drawing.Size(984, 25)
         Me.TSパソコンバー.TabIndex = 2
@@ -719,9 +729,9 @@ Partial Public Class SCATMAIN
         Me.D端部ボタン.Text = "デスクトップを表示"
         Me.特大Pメイン.Controls.Add(Me.Sコンテナ左右)
         Me.特大Pメイン.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.特大Pメイン.Location = New System.Drawing.Point(0, 89)
+        Me.特大Pメイン.Location = New System.Drawing.Point(0, 105)
         Me.特大Pメイン.Name = "特大Pメイン"
-        Me.特大Pメイン.Size = New System.Drawing.Size(984, 423)
+        Me.特大Pメイン.Size = New System.Drawing.Size(984, 407)
         Me.特大Pメイン.TabIndex = 3
         Me.Sコンテナ左右.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Sコンテナ左右.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
@@ -730,7 +740,7 @@ Partial Public Class SCATMAIN
         Me.Sコンテナ左右.Panel1.Controls.Add(Me.大P定形文字)
         Me.Sコンテナ左右.Panel2.Controls.Add(Me.Sコンテナ上下)
         Me.Sコンテナ左右.Panel2.Controls.Add(Me.P矢右)
-        Me.Sコンテナ左右.Size = New System.Drawing.Size(984, 423)
+        Me.Sコンテナ左右.Size = New System.Drawing.Size(984, 407)
         Me.Sコンテナ左右.SplitterDistance = 196
         Me.Sコンテナ左右.TabIndex = 4
         Me.大P定形文字.Controls.Add(Me.TVメルアド)
@@ -738,7 +748,7 @@ Partial Public Class SCATMAIN
         Me.大P定形文字.Dock = System.Windows.Forms.DockStyle.Fill
         Me.大P定形文字.Location = New System.Drawing.Point(0, 0)
         Me.大P定形文字.Name = "大P定形文字"
-        Me.大P定形文字.Size = New System.Drawing.Size(196, 423)
+        Me.大P定形文字.Size = New System.Drawing.Size(196, 407)
         Me.大P定形文字.TabIndex = 5
         Me.P定形文字タイトル.Controls.Add(Me.Chメニューメルアド)
         Me.P定形文字タイトル.Dock = System.Windows.Forms.DockStyle.Top
@@ -768,19 +778,19 @@ Partial Public Class SCATMAIN
         Me.TVメルアド.SelectedImageIndex = 0
         Me.TVメルアド.ShowLines = False
         Me.TVメルアド.ShowNodeToolTips = True
-        Me.TVメルアド.Size = New System.Drawing.Size(196, 399)
+        Me.TVメルアド.Size = New System.Drawing.Size(196, 383)
         Me.TVメルアド.TabIndex = 8
         Me.P矢右.Controls.Add(Me.L左パネルスイッチ)
         Me.P矢右.Dock = System.Windows.Forms.DockStyle.Left
         Me.P矢右.Location = New System.Drawing.Point(0, 0)
         Me.P矢右.Name = "P矢右"
-        Me.P矢右.Size = New System.Drawing.Size(12, 423)
+        Me.P矢右.Size = New System.Drawing.Size(12, 407)
         Me.P矢右.TabIndex = 9
         Me.L左パネルスイッチ.Cursor = System.Windows.Forms.Cursors.Hand
         Me.L左パネルスイッチ.Dock = System.Windows.Forms.DockStyle.Fill
         Me.L左パネルスイッチ.Location = New System.Drawing.Point(0, 0)
         Me.L左パネルスイッチ.Name = "L左パネルスイッチ"
-        Me.L左パネルスイッチ.Size = New System.Drawing.Size(12, 423)
+        Me.L左パネルスイッチ.Size = New System.Drawing.Size(12, 407)
         Me.L左パネルスイッチ.TabIndex = 10
         Me.Sコンテナ上下.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Sコンテナ上下.FixedPanel = System.Windows.Forms.FixedPanel.Panel2
@@ -791,7 +801,7 @@ Partial Public Class SCATMAIN
         Me.Sコンテナ上下.Panel1.Controls.Add(Me.P矢上)
         Me.Sコンテナ上下.Panel2.Controls.Add(Me.Pコピペ下)
         Me.Sコンテナ上下.Panel2.Controls.Add(Me.TS下コピペ)
-        Me.Sコンテナ上下.Size = New System.Drawing.Size(772, 423)
+        Me.Sコンテナ上下.Size = New System.Drawing.Size(772, 407)
         Me.Sコンテナ上下.SplitterDistance = 320
         Me.Sコンテナ上下.TabIndex = 11
         Me.大Pメインパネル.AutoScroll = True
@@ -826,7 +836,7 @@ Partial Public Class SCATMAIN
         Me.Pコピペ下.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Pコピペ下.Location = New System.Drawing.Point(0, 25)
         Me.Pコピペ下.Name = "Pコピペ下"
-        Me.Pコピペ下.Size = New System.Drawing.Size(772, 74)
+        Me.Pコピペ下.Size = New System.Drawing.Size(772, 58)
         Me.Pコピペ下.TabIndex = 16
         Me.TS下.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.TS下.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden

@@ -365,6 +365,7 @@ Partial Public Class SCATMAIN
             Dim ok As Boolean = 仮ラベル.呼出コマンドコピペフォーム()
             If ok Then
                 設定保存_デフォルト()
+                メルアドとコピペパネル更新()
                 '全部ノードにリネーム処理
                 Dim フォルダ名 As String
                 フォルダ名 = 仮ラベル.タイトル

@@ -174,6 +174,7 @@ Public Class 要素シリアル
     ''' </summary>
     Friend Sub 読込リンク先差し替え(ByVal 引グループ As 要素グループ)
         シリ窓グループ = New 要素グループ
+        シリ窓グループ.窓要素リスト.Clear()
         For Each 要素窓 In 引グループ.窓要素リスト
             シリ窓グループ.既存窓追加ノンシリ無し(要素窓)
         Next

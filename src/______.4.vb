@@ -336,16 +336,16 @@ Public Class 要素グループ
         Return -1
     End Function
     ''' <summary>
-    ''' Nothing changes unless the user answers Yes. A copy of the link is added to the target pane
-    ''' first, and only then is the original deleted by id.
+    ''' Nothing changes unless the user answers Yes. The original is deleted by id first, then a copy
+    ''' is added to the target pane (adding renumbers that pane's ids).
     ''' </summary>
     Friend Function 窓にリンクドロップ(ByVal 元リンクID As Integer, ByVal 先窓ID As Integer) As Boolean
         If MsgBox("ショートカットを移動しますか？", MsgBoxStyle.YesNo, "確認") <> MsgBoxResult.Yes Then Return False
         Dim r As 要素リンク = 取得要素リンクIDから(元リンクID)
         For Each w As 要素窓 In 窓要素リスト
             If w.id = 先窓ID Then
-                w.追加リンク(r)
                 リンク削除ID指定(元リンクID)
+                w.追加リンク(r)
                 Return True
             End If
         Next
@@ -374,15 +374,15 @@ Public Class 要素グループ
     End Function
     ''' <summary>
     ''' The copy is taken before the original is removed, so it survives the removal. The source is
-    ''' deleted before the insert is tried.
+    ''' deleted after the copy is inserted, so a drop on itself keeps the link.
     ''' </summary>
     Friend Function リンク同士ドラッグドロップ(ByVal 元リンクID As Integer, ByVal 先リンクID As Integer) As Boolean
         If MsgBox("ショートカットを移動しますか？", MsgBoxStyle.YesNo, "確認") <> MsgBoxResult.Yes Then Return False
         Dim r As 要素リンク = 取得要素リンクIDから(元リンクID)
         For Each w As 要素窓 In 窓要素リスト
             If w.判定リンクID存在します(先リンクID) = True Then
-                リンク削除ID指定(元リンクID)
                 If w.要素の前に挿入(r, 先リンクID) Then
+                    リンク削除ID指定(元リンクID)
                     Return True
                 End If
             End If

@@ -6,6 +6,31 @@ Imports System.Reflection
 ''' </summary>
 Friend Module 試験補助
 
+    ''' <summary>開く役の代役（stubs/opener.sh、stubs/opener-names の Windows の名前）を PATH の先頭に入れ、記録先を決める。</summary>
+    Sub New()
+        Dim 代役 = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(試験補助).Assembly.Location), "..", "..", "..", "..", "stubs", "opener-names"))
+        Environment.SetEnvironmentVariable("PATH", 代役 & ":" & Environment.GetEnvironmentVariable("PATH"))
+        If Environment.GetEnvironmentVariable("RENDAVIA_OPENED") Is Nothing Then
+            Environment.SetEnvironmentVariable("RENDAVIA_OPENED", Path.Combine(Environment.GetEnvironmentVariable("HOME"), "開いた記録.txt"))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 開く役の代役が頼まれたこと（1行に「呼ばれた名前 引数」、例 "explorer.exe /e,::{…}"）を、古い順に返す。代役は別プロセスなので、記録が落ち着くまで待つ。
+    ''' ここの Mono 6.8 の Process.Start が代役に届くのは、PATH にある名前（explorer.exe, cmd, control, notepad など）だけ。
+    ''' フォルダ、ファイル、URL は、ランタイムが xdg-open を探しはするが実行せずに Win32Exception（ファイルが見つからない）を出すので、記録には残らない。
+    ''' </summary>
+    Friend Function 開いた記録() As List(Of String)
+        Dim 記録先 = Environment.GetEnvironmentVariable("RENDAVIA_OPENED")
+        Dim 前 As String, 今 As String = ""
+        Do
+            Threading.Thread.Sleep(300)
+            前 = 今
+            今 = If(File.Exists(記録先), File.ReadAllText(記録先), "")
+        Loop While 前 <> 今
+        Return 今.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).ToList()
+    End Function
+
     Friend ReadOnly Property アプリフォルダ As String
         Get
             Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "よく使うフォルダ_RENDAVIA")

@@ -1,0 +1,330 @@
+Imports System.Reflection
+
+''' <summary>下パネルのコピペ文字列（コンリスト窓）と左パネルのアドレス帳（TVメルアド）の操作の補助。</summary>
+Friend Module コピペ補助
+
+    ''' <summary>コピペグループの最上位に、文字列を持つ新しいグループを足して画面を作り直す。</summary>
+    Friend Function 新コピペグループ(名前 As String, ParamArray 文字列() As String) As コピペ要素グループクラス
+        メイン窓()
+        Return 新グループ(モジュ親父.コピペグループ, 名前, 文字列)
+    End Function
+
+    Friend Function 新メルアドグループ(名前 As String, ParamArray 文字列() As String) As コピペ要素グループクラス
+        メイン窓()
+        Return 新グループ(モジュ親父.メルアドグループ, 名前, 文字列)
+    End Function
+
+    Private Function 新グループ(親 As コピペ要素グループクラス, 名前 As String, 文字列() As String) As コピペ要素グループクラス
+        Dim 窓 = メイン窓()
+        親.新規グループ追加(名前)
+        Dim g = 親.グループリスト.Last()
+        For Each s In 文字列
+            g.新規登録(s)
+        Next
+        窓.画面リフレッシュ()
+        Return g
+    End Function
+
+    Friend Function リスト窓(g As コピペ要素グループクラス) As コンリスト窓
+        Return メイン窓().Pコピペ下.Controls.OfType(Of コンリスト窓)().First(Function(c) c.Tag Is g)
+    End Function
+
+    ''' <summary>グループの n 番目の文字列をクリックする。</summary>
+    Friend Sub 文字列クリック(g As コピペ要素グループクラス, n As Integer, ボタン As MouseButtons)
+        Dim c = リスト窓(g)
+        Dim r = c.LVコピペ窓.Items(n).Bounds
+        呼ぶ(c, "LVコピペ窓_MouseClick", c.LVコピペ窓, New MouseEventArgs(ボタン, 1, r.X + 2, r.Y + 2, 0))
+    End Sub
+
+    ''' <summary>グループのタイトル右のボタンを押す（カレントIDがこのグループになり、グループのメニューが開く）。</summary>
+    Friend Sub グループメニュー(g As コピペ要素グループクラス)
+        Dim c = リスト窓(g)
+        呼ぶ(c, "Chタイトル右_MouseDown", c.Chタイトル右, New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+    End Sub
+
+    ''' <summary>アドレス帳の木で、Tag が対象のノード。</summary>
+    Friend Function 木ノード(対象 As Object) As TreeNode
+        Dim 全部 As New List(Of TreeNode)
+        Dim 集める As Action(Of TreeNodeCollection) = Sub(ns)
+                                                          For Each n As TreeNode In ns
+                                                              全部.Add(n)
+                                                              集める(n.Nodes)
+                                                          Next
+                                                      End Sub
+        集める(メイン窓().TVメルアド.Nodes)
+        Return 全部.First(Function(n) n.Tag Is 対象)
+    End Function
+
+    ''' <summary>アドレス帳のノードを押して離す（MouseDown、NodeMouseClick、MouseUp の順）。</summary>
+    Friend Sub ノードクリック(対象 As Object, ボタン As MouseButtons)
+        Dim 窓 = メイン窓()
+        Dim n = 木ノード(対象)
+        n.EnsureVisible()
+        Dim p = New Point(n.Bounds.X + 2, n.Bounds.Y + 2)
+        Dim e As New MouseEventArgs(ボタン, 1, p.X, p.Y, 0)
+        呼ぶ(窓, "TVメルアド_MouseDown", 窓.TVメルアド, e)
+        If ボタン = MouseButtons.Right Then Return
+        呼ぶ(窓, "TVコピペ_NodeMouseClick", 窓.TVメルアド, New TreeNodeMouseClickEventArgs(n, ボタン, 1, p.X, p.Y))
+        呼ぶ(窓, "TVコピペ_MouseUp", 窓.TVメルアド, e)
+    End Sub
+
+    ''' <summary>修飾キー（Ctrl、Shift）を押したままの状態で操作する（X11 のキー状態表に印を付ける）。</summary>
+    Friend Sub 押したまま(キー As Keys, 操作 As Action)
+        Dim 表 = 修飾キー表()
+        Dim 番号 = If(キー = Keys.Control, 17, 16)
+        表(番号) = &H80
+        Try
+            操作()
+        Finally
+            表(番号) = 0
+        End Try
+    End Sub
+
+    Private Function 修飾キー表() As Byte()
+        Dim a = GetType(Form).Assembly
+        Dim kb = a.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(kb.GetType().GetField("key_state_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(kb), Byte())
+    End Function
+
+    ''' <summary>モーダルの窓の、名前で指定したテキストボックスに書いてボタンを押す。</summary>
+    Friend Function 書いて押す(ボタン As String, ParamArray 欄と文字() As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim 部品 = すべての部品(f)
+                   For i = 0 To 欄と文字.Length - 1 Step 2
+                       部品.First(Function(c) c.Name = 欄と文字(i)).Text = 欄と文字(i + 1)
+                   Next
+                   CType(部品.First(Function(c) c.Name = ボタン), Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>プログラムが最後に頼んだ窓の状態（窓マネージャの無い Xvfb では WindowState は読み戻せない）。</summary>
+    Friend Function 頼まれた窓の状態() As FormWindowState
+        Return CType(GetType(Form).GetField("window_state", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(メイン窓()), FormWindowState)
+    End Function
+
+    Friend Function 通知文() As String
+        Return モジュ自動メッセージフォームインスタンス.Lコメント.Text
+    End Function
+
+    ''' <summary>プログラムが最後に書いたデータファイル。</summary>
+    Friend Function 保存済み() As 要素シリアル
+        Return CType(標準.LoadFromBinaryFile(データファイル), 要素シリアル)
+    End Function
+
+    Friend Function 全文字列(g As コピペ要素グループクラス) As List(Of String)
+        Dim 結果 = g.ラベルリスト.Select(Function(l) l.コピペ文字列).ToList()
+        For Each 子 In g.グループリスト
+            結果.AddRange(全文字列(子))
+        Next
+        Return 結果
+    End Function
+End Module
+
+''' <summary>J15 登録した文字列をクリップボードにコピーする。</summary>
+Public Class コピペ文字列コピーテスト
+    <Fact>
+    Public Sub 名前付きの項目をクリックすると名前と宛先をコピーし知らせて最小化する()
+        Dim g = 新コピペグループ("J15", "yamada@example.jp")
+        g.ラベルリスト(0).名前 = "山田"
+        Dim 窓 = メイン窓()
+        文字列クリック(g, 0, MouseButtons.Left)
+        Assert.Equal("山田<yamada@example.jp>;", Clipboard.GetText())
+        Assert.Contains("コピーしました", 通知文())
+        Assert.Equal(FormWindowState.Minimized, 頼まれた窓の状態())
+        窓.WindowState = FormWindowState.Normal
+    End Sub
+
+    <Fact>
+    Public Sub 名前があっても複数行の文字列はそのまま返す()
+        Dim l As New 要素コピペラベル With {.名前 = "山田", .コピペ文字列 = "一行目" & vbCrLf & "二行目"}
+        Assert.Equal(l.コピペ文字列, l.回答文字列())
+    End Sub
+End Class
+
+''' <summary>J16 文字列を登録する（一つ、または一行ずつ一括で）。</summary>
+Public Class コピペ文字列登録テスト
+    <Fact>
+    Public Sub グループのメニューから一つ登録すると保存される()
+        Dim g = 新コピペグループ("J16一つ")
+        Dim 窓 = メイン窓()
+        グループメニュー(g)
+        答えて実行(Sub() 窓.ToolStripMenuItem13.PerformClick(),
+                書いて押す("Button2", "Tタイトル", "挨拶", "T本文", "お世話になります", "Tメモ", "メモ16"))
+        Dim l = g.ラベルリスト.Single()
+        Assert.Equal({"挨拶", "お世話になります", "メモ16"}, {l.タイトル, l.コピペ文字列, l.メモ})
+        Assert.Equal("挨拶", リスト窓(g).LVコピペ窓.Items(0).Text)
+        Assert.Contains("お世話になります", 全文字列(保存済み().コピペグループ))
+    End Sub
+
+    <Fact>
+    Public Sub 一括登録では一行ずつ登録され題名は18文字で切られる()
+        Dim g = 新コピペグループ("J16一括")
+        Dim 窓 = メイン窓()
+        グループメニュー(g)
+        答えて実行(Sub() 窓.ToolStripMenuItem14.PerformClick(),
+                書いて押す("Button1", "TB1", "一行目" & vbCrLf & vbCrLf & "あいうえおかきくけこさしすせそたちつてと"))
+        Assert.Equal({"一行目", "あいうえおかきくけこさしすせそたちつ.."}, g.ラベルリスト.Select(Function(l) l.タイトル))
+        Assert.Equal(2, リスト窓(g).LVコピペ窓.Items.Count)
+    End Sub
+End Class
+
+''' <summary>J17 文字列を編集・削除する。</summary>
+Public Class コピペ文字列編集テスト
+    <Fact>
+    Public Sub Ctrlを押してクリックすると編集になり保存される()
+        Dim g = 新コピペグループ("J17編集", "古い本文")
+        Clipboard.SetText("前から")
+        押したまま(Keys.Control, Sub() 答えて実行(Sub() 文字列クリック(g, 0, MouseButtons.Left),
+                                         書いて押す("Button2", "Tタイトル", "新題", "T本文", "新しい本文", "Tメモ", "新メモ")))
+        Dim l = g.ラベルリスト(0)
+        Assert.Equal({"新題", "新しい本文", "新メモ"}, {l.タイトル, l.コピペ文字列, l.メモ})
+        Assert.Equal("前から", Clipboard.GetText())
+        Assert.Equal("新題", リスト窓(g).LVコピペ窓.Items(0).Text)
+        Assert.Contains("新しい本文", 全文字列(保存済み().コピペグループ))
+    End Sub
+
+    <Fact>
+    Public Sub 項目のメニューから削除する()
+        Dim g = 新コピペグループ("J17削除", "残す", "消す")
+        文字列クリック(g, 1, MouseButtons.Right)
+        メイン窓().ToolStripMenuItem31.PerformClick()
+        Assert.Equal({"残す"}, g.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Assert.Equal(1, リスト窓(g).LVコピペ窓.Items.Count)
+    End Sub
+End Class
+
+''' <summary>J18 コピペのグループを整える。</summary>
+Public Class コピペグループテスト
+    <Fact>
+    Public Sub 上のメニューから名前を聞いてグループを足し保存する()
+        Dim 窓 = メイン窓()
+        窓.Chメニューコピペ.PerformClick()
+        答えて実行(Sub() 窓.コピペパネル追加enuItem19.PerformClick(), 入力("J18追加"))
+        Dim g = モジュ親父.コピペグループ.グループリスト.Single(Function(x) x.グループ名 = "J18追加")
+        Assert.Equal("J18追加", リスト窓(g).Chタイトル中.Text)
+        Assert.Contains(保存済み().コピペグループ.グループリスト, Function(x) x.グループ名 = "J18追加")
+    End Sub
+
+    <Fact>
+    Public Sub タイトルをクリックすると名前を変えられる()
+        Dim g = 新コピペグループ("J18旧名")
+        Dim c = リスト窓(g)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+        呼ぶ(c, "Chタイトル中_MouseDown", c.Chタイトル中, e)
+        答えて実行(Sub() 呼ぶ(c, "Chタイトル中_MouseUp", c.Chタイトル中, e), 書いて押す("Button5", "TB1", "J18新名"))
+        Assert.Equal("J18新名", g.グループ名)
+        Assert.Equal("J18新名", リスト窓(g).Chタイトル中.Text)
+    End Sub
+
+    <Fact>
+    Public Sub 削除は二度目の確認で取り消せ二度とも了承すると消して保存する()
+        Dim g = 新コピペグループ("J18削除")
+        Dim 窓 = メイン窓()
+        グループメニュー(g)
+        Dim 見た = 答えて実行(Sub() 窓.ToolStripMenuItem26.PerformClick(), 答え(DialogResult.Yes), 答え(DialogResult.No))
+        Assert.Equal({"グループを削除しますか？", "復帰できませんがよろしいですか？"}, 見た)
+        Assert.Contains(g, モジュ親父.コピペグループ.グループリスト)
+        グループメニュー(g)
+        答えて実行(Sub() 窓.ToolStripMenuItem26.PerformClick(), 答え(DialogResult.Yes), 答え(DialogResult.Yes))
+        Assert.DoesNotContain(g, モジュ親父.コピペグループ.グループリスト)
+        Assert.DoesNotContain(保存済み().コピペグループ.グループリスト, Function(x) x.グループ名 = "J18削除")
+    End Sub
+
+    <Fact>
+    Public Sub 幅を二倍にすると一倍のグループの二倍の幅で並ぶ()
+        Dim g = 新コピペグループ("J18幅")
+        Dim 窓 = メイン窓()
+        モジュ起動完了 = True
+        Try
+            グループメニュー(g)
+            窓.TB２幅.PerformClick()
+            Assert.Equal(2.0F, g.幅倍)
+            Dim 一倍 = リスト窓(モジュ親父.コピペグループ).Width
+            Assert.Equal(2 * 一倍, リスト窓(g).Width)
+        Finally
+            モジュ起動完了 = False
+            g.幅倍 = 0
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 既定の五十音グループを足し保存する()
+        Dim 窓 = メイン窓()
+        Dim 前 = モジュ親父.コピペグループ.グループリスト.Count
+        窓.Chメニューコピペ.PerformClick()
+        答えて実行(Sub() 窓.既定のグループを追加ToolStripMenuItem.PerformClick(), 書いて押す("Button2"), 答え(DialogResult.No))
+        Dim 足した = モジュ親父.コピペグループ.グループリスト.Skip(前).Select(Function(x) x.グループ名).ToList()
+        Assert.Equal(11, 足した.Count)
+        Assert.Equal({"あいうえお", "英数"}, {足した.First(), 足した.Last()})
+        Assert.Equal(前 + 11, 保存済み().コピペグループ.グループリスト.Count)
+        モジュ親父.コピペグループ.グループリスト.RemoveRange(前, 11)
+        窓.画面リフレッシュ()
+    End Sub
+End Class
+
+''' <summary>J19 並べ替えの窓で、文字列・アドレス・グループを並べ替え、移し、写す。</summary>
+Public Class 並べ替えテスト
+    ''' <summary>並べ替えの窓で、元のノードを先のノードへ落として OK で閉じる答え。</summary>
+    Private Function 落として閉じる(元 As Object, 先 As Object, 移動 As Boolean, Ctrl As Boolean) As Action(Of Form)
+        Return Sub(f)
+                   Dim tv = すべての部品(f).OfType(Of TreeView)().First()
+                   CType(すべての部品(f).First(Function(c) c.Name = If(移動, "R移動", "R並べ替え")), RadioButton).Checked = True
+                   tv.ExpandAll()
+                   Dim 全部 As New List(Of TreeNode)
+                   Dim 集める As Action(Of TreeNodeCollection) = Sub(ns)
+                                                                     For Each n As TreeNode In ns
+                                                                         全部.Add(n)
+                                                                         集める(n.Nodes)
+                                                                     Next
+                                                                 End Sub
+                   集める(tv.Nodes)
+                   Dim 元n = 全部.First(Function(n) n.Tag Is 元)
+                   Dim 先n = 全部.First(Function(n) n.Tag Is 先)
+                   先n.EnsureVisible()
+                   Dim p = tv.PointToScreen(New Point(先n.Bounds.X + 2, 先n.Bounds.Y + 2))
+                   Dim e As New DragEventArgs(New DataObject(元n), If(Ctrl, 8, 0), p.X, p.Y, DragDropEffects.All, DragDropEffects.Move)
+                   呼ぶ(f, "TreeView1_DragDrop", tv, e)
+                   CType(すべての部品(f).First(Function(c) c.Name = "Button1"), Button).PerformClick()
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub 文字列を一覧から引き出して並べ替えると保存される()
+        Dim g = 新コピペグループ("J19並", "一", "二", "三")
+        Dim c = リスト窓(g)
+        Dim r = c.LVコピペ窓.Items(0).Bounds
+        呼ぶ(c, "Chタイトル中_MouseDown", c.LVコピペ窓, New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0))
+        答えて実行(Sub() 呼ぶ(c, "Chタイトル中_MouseMove", c.LVコピペ窓, New MouseEventArgs(MouseButtons.Left, 0, r.X + 200, r.Y + 2, 0)),
+                落として閉じる(g.ラベルリスト(2), g.ラベルリスト(0), False, False))
+        Assert.Equal({"三", "一", "二"}, g.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Dim 保存 = 保存済み().コピペグループ.グループリスト.Last(Function(x) x.グループ名 = "J19並")
+        Assert.Equal({"三", "一", "二"}, 保存.ラベルリスト.Select(Function(l) l.コピペ文字列))
+    End Sub
+
+    <Fact>
+    Public Sub 移動モードでは文字列を別のグループへ移しCtrlなら写す()
+        Dim 元 = 新コピペグループ("J19元", "移す", "写す")
+        Dim 先 = 新コピペグループ("J19先")
+        Dim c = リスト窓(元)
+        For Each 組 In {({"移す", False}), ({"写す", True})}
+            Dim l = 元.ラベルリスト.First(Function(x) x.コピペ文字列 = CStr(組(0)))
+            呼ぶ(c, "Chタイトル中_MouseDown", c.Chタイトル中, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            答えて実行(Sub() 呼ぶ(c, "Chタイトル中_MouseMove", c.Chタイトル中, New MouseEventArgs(MouseButtons.Left, 0, 300, 5, 0)),
+                    落として閉じる(l, 先, True, CBool(組(1))))
+            c = リスト窓(元)
+        Next
+        Assert.Equal({"写す"}, 元.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Assert.Equal({"移す", "写す"}, 先.ラベルリスト.Select(Function(l) l.コピペ文字列))
+    End Sub
+
+    <Fact>
+    Public Sub アドレスのグループを木から引いて入れ子のグループ同士で並べ替える()
+        Dim 親 = 新メルアドグループ("J19親")
+        親.新規グループ追加("甲") : 親.新規グループ追加("乙")
+        Dim 窓 = メイン窓()
+        窓.画面リフレッシュ()
+        答えて実行(Sub() 呼ぶ(窓, "TVメルアド_ItemDrag", 窓.TVメルアド, New ItemDragEventArgs(MouseButtons.Left, 木ノード(親.グループリスト(1)))),
+                落として閉じる(親.グループリスト(1), 親.グループリスト(0), False, False))
+        Assert.Equal({"乙", "甲"}, 親.グループリスト.Select(Function(x) x.グループ名))
+    End Sub
+End Class
