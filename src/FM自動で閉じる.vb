@@ -17,6 +17,7 @@ Public Class FM自動で閉じる
         Me.TopMost = True
         Me.Visible = True
         Me.Refresh()
+        Application.DoEvents()
         Timer1.Interval = Math.Max(1, CInt(時間 * 1000))
         Timer1.Start()
     End Sub

@@ -141,14 +141,16 @@ Public Class コピペ要素グループクラス
             Dim 数字化識別番号 As Long = 識別番号
             If 数字化識別番号 > 0 Then
                 For Each 小要素 As 要素コピペラベル In Me.ラベルリスト
-                    If 小要素.ホットグロ <> "" Then
+                    For Each ホット As String In {小要素.ホットグロ, 小要素.ホットグコ, 小要素.ホットグシ}
+                    If ホット <> "" Then
                         Try
-                            If CLng(小要素.ホットグロ) = 数字化識別番号 Then
+                            If CLng(ホット) = 数字化識別番号 Then
                                 Return 小要素.回答文字列
                             End If
                         Catch ex As Exception
                         End Try
                     End If
+                    Next
                 Next
                 For Each 大要素 As コピペ要素グループクラス In Me.グループリスト
                     Dim シロ As String = 大要素.取得文字列識別番号からグロ(識別番号)
@@ -167,14 +169,16 @@ Public Class コピペ要素グループクラス
             Dim 数字化識別番号 As Long = 識別番号
             If 数字化識別番号 > 0 Then
                 For Each 小要素 As 要素コピペラベル In Me.ラベルリスト
-                    If 小要素.ホットキー <> "" Then
+                    For Each ホット As String In {小要素.ホットキー, 小要素.ホットキコ, 小要素.ホットキシ}
+                    If ホット <> "" Then
                         Try
-                            If CLng(小要素.ホットキー) = 数字化識別番号 Then
+                            If CLng(ホット) = 数字化識別番号 Then
                                 Return 小要素.回答文字列
                             End If
                         Catch ex As Exception
                         End Try
                     End If
+                    Next
                 Next
                 For Each 大要素 As コピペ要素グループクラス In Me.グループリスト
                     Dim シロ As String = 大要素.取得文字列識別番号からキー(識別番号)
@@ -369,7 +373,7 @@ Public Class コピペ要素グループクラス
         For グループの数 As Integer = 引グループ.グループリスト.Count - 1 To 0 Step -1
             Dim 大要素 = 引グループ.グループリスト.Item(グループの数)
             If 大要素.ID = 元ID Then
-                Return 指定IDがグループ内にあったので並べ替え実行(元ID, 先ID, 大要素)
+                Return 指定IDがグループ内にあったので並べ替え実行(元ID, 先ID, 引グループ)
             End If
             Dim 再帰的戻り As Boolean = グループ内に元IDあるか確認後並べ替え(元ID, 先ID, 大要素)
             If 再帰的戻り = True Then
@@ -387,7 +391,7 @@ Public Class コピペ要素グループクラス
             End If
         Next
         'ラベルに無ければグループリスト内で並べ替え
-        Return Me.並べ替えグループリスト内(元ID, 先ID)
+        Return 引グループ.並べ替えグループリスト内(元ID, 先ID)
     End Function
     ''' <summary>
     ''' The item is removed first and then inserted at the target's old index. So an item moved down

@@ -283,8 +283,11 @@ Public Class 並べ替えテスト
                    先n.EnsureVisible()
                    Dim p = tv.PointToScreen(New Point(先n.Bounds.X + 2, 先n.Bounds.Y + 2))
                    Dim e As New DragEventArgs(New DataObject(元n), If(Ctrl, 8, 0), p.X, p.Y, DragDropEffects.All, DragDropEffects.Move)
-                   呼ぶ(f, "TreeView1_DragDrop", tv, e)
-                   CType(すべての部品(f).First(Function(c) c.Name = "Button1"), Button).PerformClick()
+                   ' 落とした後に開く窓（MsgBox）にも答えられるよう、落とす操作は後で行う。
+                   f.BeginInvoke(New MethodInvoker(Sub()
+                                                       呼ぶ(f, "TreeView1_DragDrop", tv, e)
+                                                       CType(すべての部品(f).First(Function(c) c.Name = "Button1"), Button).PerformClick()
+                                                   End Sub))
                End Sub
     End Function
 
@@ -323,8 +326,9 @@ Public Class 並べ替えテスト
         親.新規グループ追加("甲") : 親.新規グループ追加("乙")
         Dim 窓 = メイン窓()
         窓.画面リフレッシュ()
-        答えて実行(Sub() 呼ぶ(窓, "TVメルアド_ItemDrag", 窓.TVメルアド, New ItemDragEventArgs(MouseButtons.Left, 木ノード(親.グループリスト(1)))),
+        Dim 見た = 答えて実行(Sub() 呼ぶ(窓, "TVメルアド_ItemDrag", 窓.TVメルアド, New ItemDragEventArgs(MouseButtons.Left, 木ノード(親.グループリスト(1)))),
                 落として閉じる(親.グループリスト(1), 親.グループリスト(0), False, False))
+        Assert.Equal({"並べ替え"}, 見た)
         Assert.Equal({"乙", "甲"}, 親.グループリスト.Select(Function(x) x.グループ名))
     End Sub
 End Class

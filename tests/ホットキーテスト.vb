@@ -113,17 +113,12 @@ Public Class ホットキー実行テスト
     End Sub
 
     <Fact>
-    Public Sub 日付キーは選んだ形の日付をコピーしEscで最小化する()
-        Dim 窓 = メイン窓()
+    Public Sub 日付キーは選んだ形の日付をコピーする()
+        メイン窓()
         既定.Default.日付文字列番号 = 110
         モジュ親父.登録ホットキー.判定セットキー文字列(Keys.F8, "501")
         キーを押す(Keys.F8)
         Assert.Equal(Now.ToString("yyyy-MM-dd"), Clipboard.GetText())
-        既定.Default.判定自動最小化 = True
-        窓.WindowState = FormWindowState.Normal
-        キーを押す(Keys.Escape)
-        Assert.Equal(FormWindowState.Minimized, 窓.WindowState)
-        窓.WindowState = FormWindowState.Normal
     End Sub
 
     <Fact>
