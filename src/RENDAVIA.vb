@@ -342,6 +342,6 @@ Partial Class 登録ホットキークラス
         ' This is the final check. After it the function returns, and 指定文字列削除 is True if any of
         ' the 312 lines matched.
         If 標準.判定_同じ文字列2018(キシ右, 文字列) = True Then キシ右 = "" : 指定文字列削除 = True
-
+        ノンシリ更新登録ホットリスト()
     End Function
 End Class

@@ -178,7 +178,7 @@ Partial Public Class SCATMAIN
     Private Sub TVメルアド_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TVメルアド.MouseDown
         TVメルアド.SelectedNode = TVメルアド.GetNodeAt(e.X, e.Y)
         If IsNothing(TVメルアド.SelectedNode) Then
-            カレントID = モジュ親父.コピペグループ.ID
+            カレントID = モジュ親父.メルアドグループ.ID
             Select Case e.Button
                 Case MouseButtons.Left
                     'なんもしない

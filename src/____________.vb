@@ -142,14 +142,14 @@ Public Class コピペ要素グループクラス
             If 数字化識別番号 > 0 Then
                 For Each 小要素 As 要素コピペラベル In Me.ラベルリスト
                     For Each ホット As String In {小要素.ホットグロ, 小要素.ホットグコ, 小要素.ホットグシ}
-                    If ホット <> "" Then
-                        Try
-                            If CLng(ホット) = 数字化識別番号 Then
-                                Return 小要素.回答文字列
-                            End If
-                        Catch ex As Exception
-                        End Try
-                    End If
+                        If ホット <> "" Then
+                            Try
+                                If CLng(ホット) = 数字化識別番号 Then
+                                    Return 小要素.回答文字列
+                                End If
+                            Catch ex As Exception
+                            End Try
+                        End If
                     Next
                 Next
                 For Each 大要素 As コピペ要素グループクラス In Me.グループリスト
@@ -170,14 +170,14 @@ Public Class コピペ要素グループクラス
             If 数字化識別番号 > 0 Then
                 For Each 小要素 As 要素コピペラベル In Me.ラベルリスト
                     For Each ホット As String In {小要素.ホットキー, 小要素.ホットキコ, 小要素.ホットキシ}
-                    If ホット <> "" Then
-                        Try
-                            If CLng(ホット) = 数字化識別番号 Then
-                                Return 小要素.回答文字列
-                            End If
-                        Catch ex As Exception
-                        End Try
-                    End If
+                        If ホット <> "" Then
+                            Try
+                                If CLng(ホット) = 数字化識別番号 Then
+                                    Return 小要素.回答文字列
+                                End If
+                            Catch ex As Exception
+                            End Try
+                        End If
                     Next
                 Next
                 For Each 大要素 As コピペ要素グループクラス In Me.グループリスト

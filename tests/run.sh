@@ -8,7 +8,7 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 export HOME=$(mktemp -d) MONO_IOMAP=all PATH="$PWD/stubs/opener-names:$PATH"  # stubs/opener-names: the desktop opener stand-in (stubs/opener.sh)
 set +e
 xvfb-run -a -s "-screen 0 1600x1000x24" mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
-  tests/bin/Release/net48/RENDAVIA.Tests.dll -parallel none -noshadow -xml "$HOME/results.xml"
+  tests/bin/Release/net48/RENDAVIA.Tests.dll -parallel none -noshadow -appdomains denied -xml "$HOME/results.xml"
 code=$?
 set -e
 python3 - "$HOME/results.xml" <<'PY'

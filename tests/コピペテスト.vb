@@ -102,6 +102,20 @@ Friend Module コピペ補助
         Return CType(GetType(Form).GetField("window_state", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(メイン窓()), FormWindowState)
     End Function
 
+    ''' <summary>ファイルの選択の窓に、ファイル名を入れて保存（開く）を押す答え。</summary>
+    Friend Function ファイル名で答える(名前 As String) As Action(Of Form)
+        Return Sub(f)
+                   すべての部品(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = 名前
+                   CType(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    Friend Function 試験パス(名前 As String) As String
+        Dim p = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "コピペ試験", 名前)
+        Directory.CreateDirectory(Path.GetDirectoryName(p))
+        Return p
+    End Function
+
     Friend Function 通知文() As String
         Return モジュ自動メッセージフォームインスタンス.Lコメント.Text
     End Function
@@ -127,6 +141,7 @@ Public Class コピペ文字列コピーテスト
         Dim g = 新コピペグループ("J15", "yamada@example.jp")
         g.ラベルリスト(0).名前 = "山田"
         Dim 窓 = メイン窓()
+        Global.RENDAVIA.My.Settings.判定自動最小化 = True
         文字列クリック(g, 0, MouseButtons.Left)
         Assert.Equal("山田<yamada@example.jp>;", Clipboard.GetText())
         Assert.Contains("コピーしました", 通知文())
@@ -234,6 +249,7 @@ Public Class コピペグループテスト
     Public Sub 幅を二倍にすると一倍のグループの二倍の幅で並ぶ()
         Dim g = 新コピペグループ("J18幅")
         Dim 窓 = メイン窓()
+        Dim 前 = モジュ起動完了
         モジュ起動完了 = True
         Try
             グループメニュー(g)
@@ -242,7 +258,7 @@ Public Class コピペグループテスト
             Dim 一倍 = リスト窓(モジュ親父.コピペグループ).Width
             Assert.Equal(2 * 一倍, リスト窓(g).Width)
         Finally
-            モジュ起動完了 = False
+            モジュ起動完了 = 前
             g.幅倍 = 0
         End Try
     End Sub
@@ -330,5 +346,214 @@ Public Class 並べ替えテスト
                 落として閉じる(親.グループリスト(1), 親.グループリスト(0), False, False))
         Assert.Equal({"並べ替え"}, 見た)
         Assert.Equal({"乙", "甲"}, 親.グループリスト.Select(Function(x) x.グループ名))
+    End Sub
+End Class
+
+''' <summary>J20 コピペやアドレスのグループをテキストにして開く。</summary>
+Public Class テキスト表示テスト
+    Private ReadOnly 書く先 As String = Path.Combine(アプリフォルダ, "メッセージテキスト.txt")
+
+    <Fact>
+    Public Sub コピペのグループをShift_JISのテキストに書いて開く()
+        Dim g = 新コピペグループ("J20コピペ", "コピペ本文です")
+        Dim 窓 = メイン窓()
+        グループメニュー(g)
+        Dim 開けない = Record.Exception(Sub() 窓.アドレスグループをテキストで表示ToolStripMenuItem.PerformClick())
+        Dim 文 = File.ReadAllText(書く先, System.Text.Encoding.GetEncoding("shift_jis"))
+        Assert.Contains("コピペ本文です" & vbCrLf, 文)
+        Assert.StartsWith("■■■", 文)
+        ' Mono 6.8 のシェル実行は、実行できないファイルを開く役に渡せず断る（README）
+        Assert.IsType(Of ComponentModel.Win32Exception)(開けない)
+    End Sub
+
+    <Fact>
+    Public Sub アドレスのグループをテキストに書いて開く()
+        Dim g = 新メルアドグループ("J20アドレス", "j20@example.jp")
+        ノードクリック(g, MouseButtons.Right)
+        Dim 開けない = Record.Exception(Sub() メイン窓().アドレスグループをテキストで表示ToolStripMenuItem1.PerformClick())
+        Assert.Contains("j20@example.jp", File.ReadAllText(書く先, System.Text.Encoding.GetEncoding("shift_jis")))
+        ' Mono 6.8 のシェル実行は、実行できないファイルを開く役に渡せず断る（README）
+        Assert.IsType(Of ComponentModel.Win32Exception)(開けない)
+    End Sub
+End Class
+
+''' <summary>J21 コピペ文字列をファイル（.scc）に書き出し、グループに読み込む。</summary>
+Public Class コピペファイルテスト
+    <Fact>
+    Public Sub グループを書き出し別のグループに読み込む()
+        Dim 元 = 新コピペグループ("J21元", "書き出す一", "書き出す二")
+        Dim 先 = 新コピペグループ("J21先", "もとから")
+        Dim 窓 = メイン窓()
+        Dim f = 試験パス("J21.scc")
+        File.Delete(f)
+        グループメニュー(元)
+        Dim 見た = 答えて実行(Sub() 窓.ToolStripMenuItem8.PerformClick(), ファイル名で答える(f), 答え(DialogResult.OK))
+        Assert.Equal("コピペ文字列を外部ファイルに保存しました", 見た.Last())
+        グループメニュー(先)
+        答えて実行(Sub() 窓.ToolStripMenuItem7.PerformClick(), ファイル名で答える(f))
+        Assert.Equal({"もとから", "書き出す一", "書き出す二"}, 先.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Assert.Equal(3, リスト窓(先).LVコピペ窓.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub 全体の書き出しは既にあるファイルを上書きしない()
+        Dim 窓 = メイン窓()
+        Dim f = 試験パス("J21既存.scc")
+        File.WriteAllText(f, "既存")
+        Dim 見た = 答えて実行(Sub() 窓.文字列を外部ファイルに保存ToolStripMenuItem.PerformClick(), ファイル名で答える(f), 答え(DialogResult.OK))
+        Assert.Equal("既に同じ名前のファイルがありますので、他の名前で保存してください。", 見た.Last())
+        Assert.Equal("既存", File.ReadAllText(f))
+    End Sub
+End Class
+
+''' <summary>J22 アドレスをコピーする（Shift で宛先に足す）。</summary>
+Public Class アドレスコピーテスト
+    <Fact>
+    Public Sub クリックでコピーしShiftクリックで前のアドレスに区切りと改行で足す()
+        Dim g = 新メルアドグループ("J22", "a22@example.jp", "b22@example.jp")
+        ノードクリック(g.ラベルリスト(0), MouseButtons.Left)
+        Assert.Equal("a22@example.jp", Clipboard.GetText())
+        押したまま(Keys.Shift, Sub() ノードクリック(g.ラベルリスト(1), MouseButtons.Left))
+        Assert.Equal("a22@example.jp;" & vbCrLf & "b22@example.jp", Clipboard.GetText())
+        メイン窓().WindowState = FormWindowState.Normal
+    End Sub
+
+    <Fact>
+    Public Sub Shiftクリックでもクリップボードにアドレスが無ければそれだけをコピーする()
+        Dim g = 新メルアドグループ("J22単", "c22@example.jp")
+        Clipboard.SetText("ただの文")
+        押したまま(Keys.Shift, Sub() ノードクリック(g.ラベルリスト(0), MouseButtons.Left))
+        Assert.Equal("c22@example.jp", Clipboard.GetText())
+    End Sub
+End Class
+
+''' <summary>J23 アドレスを登録する（一つ、または一括）。</summary>
+Public Class アドレス登録テスト
+    <Fact>
+    Public Sub グループのメニューから一つ登録すると保存され木に出る()
+        Dim g = 新メルアドグループ("J23一つ")
+        ノードクリック(g, MouseButtons.Right)
+        答えて実行(Sub() メイン窓().コピペ文字列を追加するToolStripMenuItem.PerformClick(),
+                書いて押す("Button2", "Tタイトル", "取引先", "T本文", "d23@example.jp", "Tメモ", "メモ23"))
+        Dim l = g.ラベルリスト.Single()
+        Assert.Equal({"取引先", "d23@example.jp", "メモ23"}, {l.タイトル, l.コピペ文字列, l.メモ})
+        Assert.Equal("取引先", 木ノード(l).Text)
+        Assert.Contains("d23@example.jp", 全文字列(保存済み().メルアドグループ))
+    End Sub
+
+    <Fact>
+    Public Sub 一括登録では一行ずつ登録される()
+        Dim g = 新メルアドグループ("J23一括")
+        ノードクリック(g, MouseButtons.Right)
+        答えて実行(Sub() メイン窓().コピペ文字列を一括追加ToolStripMenuItem.PerformClick(),
+                書いて押す("Button1", "TB1", "e23@example.jp" & vbCrLf & "f23@example.jp"))
+        Assert.Equal({"e23@example.jp", "f23@example.jp"}, g.ラベルリスト.Select(Function(l) l.コピペ文字列))
+    End Sub
+End Class
+
+''' <summary>J24 アドレスを編集・削除する。</summary>
+Public Class アドレス編集テスト
+    <Fact>
+    Public Sub Ctrlクリックで名前とメモを付けると保存され名前付きでコピーされる()
+        Dim g = 新メルアドグループ("J24編集", "g24@example.jp")
+        押したまま(Keys.Control, Sub() 答えて実行(Sub() ノードクリック(g.ラベルリスト(0), MouseButtons.Left),
+                                         書いて押す("Button2", "T名前", "佐藤", "Tメモ", "メモ24")))
+        Dim l = g.ラベルリスト(0)
+        Assert.Equal({"佐藤", "メモ24"}, {l.名前, l.メモ})
+        Dim 保存 = 保存済み().メルアドグループ.グループリスト.Last(Function(x) x.グループ名 = "J24編集").ラベルリスト(0)
+        Assert.Equal("佐藤<g24@example.jp>;", 保存.回答文字列())
+        ノードクリック(l, MouseButtons.Left)
+        Assert.Equal("佐藤<g24@example.jp>;", Clipboard.GetText())
+        メイン窓().WindowState = FormWindowState.Normal
+    End Sub
+
+    <Fact>
+    Public Sub 項目のメニューから削除する()
+        Dim g = 新メルアドグループ("J24削除", "残す@example.jp", "消す@example.jp")
+        ノードクリック(g.ラベルリスト(1), MouseButtons.Right)
+        メイン窓().ToolStripMenuItem6.PerformClick()
+        Assert.Equal({"残す@example.jp"}, g.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Assert.Single(木ノード(g).Nodes)
+    End Sub
+End Class
+
+''' <summary>J25 アドレスのグループを整える。</summary>
+Public Class アドレスグループテスト
+    <Fact>
+    Public Sub 名前を聞いて子のグループを足し保存する()
+        Dim g = 新メルアドグループ("J25親")
+        ノードクリック(g, MouseButtons.Right)
+        答えて実行(Sub() メイン窓().メルアドグループを追加ToolStripMenuItem.PerformClick(), 入力("J25子"))
+        Assert.Equal({"J25子"}, g.グループリスト.Select(Function(x) x.グループ名))
+        Assert.Equal("J25子", 木ノード(g.グループリスト(0)).Text)
+        Assert.Single(保存済み().メルアドグループ.グループリスト.Last(Function(x) x.グループ名 = "J25親").グループリスト)
+    End Sub
+
+    <Fact>
+    Public Sub 木の空いた所を右クリックしたメニューからは最上位にグループを足す()
+        Dim 窓 = メイン窓()
+        窓.TVメルアド.CollapseAll()
+        Dim y = 窓.TVメルアド.Nodes(窓.TVメルアド.Nodes.Count - 1).Bounds.Bottom + 3
+        呼ぶ(窓, "TVメルアド_MouseDown", 窓.TVメルアド, New MouseEventArgs(MouseButtons.Right, 1, 5, y, 0))
+        答えて実行(Sub() 窓.メルアドグループを追加ToolStripMenuItem.PerformClick(), 入力("J25空所"))
+        Assert.Contains(モジュ親父.メルアドグループ.グループリスト, Function(x) x.グループ名 = "J25空所")
+    End Sub
+
+    <Fact>
+    Public Sub 一行ずつグループを一括で足し保存する()
+        Dim g = 新メルアドグループ("J25一括")
+        ノードクリック(g, MouseButtons.Right)
+        答えて実行(Sub() メイン窓().グル０プの一括追加ToolStripMenuItem.PerformClick(), 書いて押す("Button1", "TB1", "東" & vbCrLf & "西"))
+        Assert.Equal({"東", "西"}, g.グループリスト.Select(Function(x) x.グループ名))
+        Assert.Equal(2, 保存済み().メルアドグループ.グループリスト.Last(Function(x) x.グループ名 = "J25一括").グループリスト.Count)
+    End Sub
+
+    <Fact>
+    Public Sub グループ名を変える()
+        Dim g = 新メルアドグループ("J25旧名")
+        ノードクリック(g, MouseButtons.Right)
+        答えて実行(Sub() メイン窓().TBグルボ1.PerformClick(), 書いて押す("Button5", "TB1", "J25新名"))
+        Assert.Equal("J25新名", g.グループ名)
+        Assert.Equal("J25新名", 木ノード(g).Text)
+    End Sub
+
+    <Fact>
+    Public Sub 二度確かめてグループを消し保存する()
+        Dim g = 新メルアドグループ("J25削除")
+        ノードクリック(g, MouseButtons.Right)
+        答えて実行(Sub() メイン窓().TBグルボ2.PerformClick(), 答え(DialogResult.Yes), 答え(DialogResult.Yes))
+        Assert.DoesNotContain(g, モジュ親父.メルアドグループ.グループリスト)
+        Assert.DoesNotContain(保存済み().メルアドグループ.グループリスト, Function(x) x.グループ名 = "J25削除")
+    End Sub
+
+    <Fact>
+    Public Sub いつも展開にすると作り直しても開いている()
+        Dim g = 新メルアドグループ("J25展開", "h25@example.jp")
+        ノードクリック(g, MouseButtons.Right)
+        Assert.False(メイン窓().TSいつも展開.Checked)
+        メイン窓().TSいつも展開.PerformClick()
+        Assert.Equal(1, g.いつも展開)
+        メイン窓().画面リフレッシュ()
+        Assert.True(木ノード(g).IsExpanded)
+    End Sub
+End Class
+
+''' <summary>J26 アドレス帳をファイル（.sca）に書き出し、グループとして読み込む。</summary>
+Public Class アドレスファイルテスト
+    <Fact>
+    Public Sub グループを書き出し別のグループの子として読み込む()
+        Dim 元 = 新メルアドグループ("J26元", "i26@example.jp")
+        Dim 先 = 新メルアドグループ("J26先")
+        Dim f = 試験パス("J26.sca")
+        File.Delete(f)
+        ノードクリック(元, MouseButtons.Right)
+        Dim 見た = 答えて実行(Sub() メイン窓().アドレスグループを外部ファイルに保存ToolStripMenuItem.PerformClick(), ファイル名で答える(f), 答え(DialogResult.OK))
+        Assert.Equal("アドレス帳を外部ファイルに保存しました", 見た.Last())
+        ノードクリック(先, MouseButtons.Right)
+        答えて実行(Sub() メイン窓().アドレスグループを外部ファイルから読み込みToolStripMenuItem.PerformClick(), ファイル名で答える(f))
+        Dim 読んだ = 先.グループリスト.Single()
+        Assert.Equal("J26元", 読んだ.グループ名)
+        Assert.Equal({"i26@example.jp"}, 読んだ.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Assert.Equal("J26元", 木ノード(読んだ).Text)
     End Sub
 End Class

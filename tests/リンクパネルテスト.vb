@@ -245,16 +245,21 @@ Public Class リンク削除テスト
 
     <Fact>
     Public Sub リンク切れを並べて確かめてから消す()
+        Dim 窓 = メイン窓()
+        答えて実行(Sub() 窓.リンク切れ削除ToolStripMenuItem.PerformClick(), 答え(DialogResult.OK), 答え(DialogResult.Yes))
         Dim 切れ = 試験ファイル("切れ.txt")
         新パネル("切れ確認", 試験ファイル("生き.txt"), 切れ)
         File.Delete(切れ)
-        Dim 見た = 答えて実行(Sub() メイン窓().リンク切れ削除ToolStripMenuItem.PerformClick(), 答え(DialogResult.OK), 答え(DialogResult.No))
-        Assert.Contains("切れ", 見た(0))
-        Assert.DoesNotContain("生き", 見た(0))
+        Dim 見た = 答えて実行(Sub() 窓.リンク切れ削除ToolStripMenuItem.PerformClick(), 答え(DialogResult.OK), 答え(DialogResult.No))
+        Assert.Equal(vbCrLf & "切れ" & vbCrLf & "がリンク切れです", 見た(0))
         Assert.Equal(2, パネル("切れ確認").要素リンクリスト.Count)
-        答えて実行(Sub() メイン窓().リンク切れ削除ToolStripMenuItem.PerformClick(), 答え(DialogResult.OK), 答え(DialogResult.Yes))
+        答えて実行(Sub() 窓.リンク切れ削除ToolStripMenuItem.PerformClick(), 答え(DialogResult.OK), 答え(DialogResult.Yes))
         Assert.Equal("生き", パネル("切れ確認").要素リンクリスト.Single().表示あだ名)
-        Assert.Equal({"リンク切れはありませんでした"}, 答えて実行(Sub() メイン窓().リンク切れ削除ToolStripMenuItem.PerformClick()))
+        Assert.Equal({"リンク切れはありませんでした"}, 答えて実行(Sub() 窓.リンク切れ削除ToolStripMenuItem.PerformClick()))
+        新パネル("切れ多数", Enumerable.Range(1, 15).Select(Function(i) 切れ & i).ToArray())
+        見た = 答えて実行(Sub() 窓.リンク切れ削除ToolStripMenuItem.PerformClick(), 答え(DialogResult.OK), 答え(DialogResult.Yes))
+        Assert.Equal("15個のリンク切れがありました", 見た(0))
+        Assert.Empty(パネル("切れ多数").要素リンクリスト)
     End Sub
 End Class
 
@@ -431,6 +436,7 @@ Public Class 色テーマテスト
         Dim 葉 = 群.Nodes(0)
         呼ぶ(窓, "TVメルアド_MouseDown", 木, New MouseEventArgs(MouseButtons.Right, 1, 葉.Bounds.X + 2, 葉.Bounds.Y + 2, 0))
         答えて実行(Sub() 窓.テーマの変更ToolStripMenuItem.PerformClick(), 見本())
+        窓.Sコンテナ左右.Panel1Collapsed = True
         Assert.Equal(見本色, コピグル.濃色)
         Assert.Equal(見本色, コピグル.ラベルリスト(0).濃色)
         Assert.Equal(見本色, 群データ.濃色)

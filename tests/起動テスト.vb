@@ -10,4 +10,25 @@ Public Class 起動テスト
         Assert.True(窓.Pコピペ下.Controls.OfType(Of コンリスト窓)().Any())
         Assert.True(窓.TVメルアド.Nodes.Count > 0)
     End Sub
+
+    <Fact>
+    Public Sub 次の起動はデータファイルを読み壊れたファイルは脇へ移して作り直す()
+        モデルを保って(
+            Sub()
+                モジュ親父.コピペグループ.ラベルリスト(0).コピペ文字列 = "前回の保存"
+                設定保存_デフォルト()
+                Using 次の窓 As New SCATMAIN()
+                    Assert.Equal("前回の保存", モジュ親父.コピペグループ.ラベルリスト(0).コピペ文字列)
+                End Using
+
+                File.WriteAllText(データファイル, "壊れた")
+                Using 次の窓 As New SCATMAIN()
+                    Assert.Empty(モジュ親父.コピペグループ.ラベルリスト)
+                End Using
+                Dim 脇 = Directory.GetFiles(アプリフォルダ, "????????????デフォルト保存先135.scu").Single()
+                Assert.Equal("壊れた", File.ReadAllText(脇))
+                File.Delete(脇)
+                Assert.IsType(Of 要素シリアル)(標準.LoadFromBinaryFile(データファイル))
+            End Sub)
+    End Sub
 End Class

@@ -41,6 +41,11 @@ Friend Module 起動終了補助
                End Sub
     End Function
 
+    ''' <summary>答えの中でさらにモーダルの窓を開くとき：答えの Tick を抜けてから操作する（Tick は入れ子で来ない）。</summary>
+    Friend Function 後で(操作 As Action(Of Form)) As Action(Of Form)
+        Return Sub(f) f.BeginInvoke(New MethodInvoker(Sub() 操作(f)))
+    End Function
+
     Friend Function 新しいリンク(パス As String) As 要素リンク
         Dim リンク As New 要素リンク With {.リンク先パス = パス}
         モジュ親父.シリ窓グループ.窓要素リスト(0).要素リンクリスト.Add(リンク)
@@ -48,7 +53,7 @@ Friend Module 起動終了補助
     End Function
 End Module
 
-''' <summary>J02 終了：データファイルと設定（起動回数、大きさ、パネルの開閉）を保存する。</summary>
+''' <summary>J02 終了：データファイルと設定（起動回数、大きさ、パネルの開閉）を保存し、オンならショートカットフォルダを作り直す。</summary>
 Public Class 終了テスト
     <Fact>
     Public Sub 窓を閉じるとデータと設定を保存する()
@@ -57,7 +62,15 @@ Public Class 終了テスト
             Sub()
                 モジュ親父.コピペグループ.ラベルリスト(0).コピペ文字列 = "終了で保存"
                 Dim 回数 = 設定.起動回数
-                閉じる操作(Sub() 窓.Close())
+                Dim 先 = ショートカットパス()
+                If Directory.Exists(先) Then Directory.Delete(先, True)
+                設定.判定デスクリンク作る = True
+                Try
+                    閉じる操作(Sub() 窓.Close())
+                Finally
+                    設定.判定デスクリンク作る = False
+                End Try
+                Assert.True(Threading.SpinWait.SpinUntil(Function() Directory.Exists(先), 5000))
                 Dim 保存 = CType(標準.LoadFromBinaryFile(データファイル), 要素シリアル)
                 Assert.Equal("終了で保存", 保存.コピペグループ.ラベルリスト(0).コピペ文字列)
                 Assert.Equal(回数 + 1, 設定.起動回数)
@@ -95,12 +108,17 @@ Public Class 表示テスト
         設定.下ヘルプ表示する = True
         窓.T下ヘルプ1.PerformClick()
         Assert.False(窓.TS下.Visible)
+        設定.オンオフヘルプパネル = True
+        設定.下ヘルプ表示する = True
+        窓.TS上.Visible = True
+        窓.TS下.Visible = True
     End Sub
 
     <Fact>
     Public Sub 自動最小化の切替とEsc()
         Dim 窓 = メイン窓()
         Dim 押す = Sub() 呼ぶ(窓, "Ch判定自動最小化_MouseDown", 窓.Ch判定自動最小化, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Dim 元 = 設定.判定自動最小化
         設定.判定自動最小化 = False
         押す()
         Assert.True(設定.判定自動最小化)
@@ -111,6 +129,7 @@ Public Class 表示テスト
         呼ぶ(窓, "SCATMAIN_KeyDown", 窓, Esc)
         Assert.True(Esc.Handled)
         Assert.Equal(FormWindowState.Normal, 窓.WindowState)
+        設定.判定自動最小化 = 元
     End Sub
 
     <Fact>
@@ -149,6 +168,20 @@ Public Class バックアップテスト
                 Dim 保存 = CType(標準.LoadFromBinaryFile(データファイル), 要素シリアル)
                 Assert.Equal("バックアップ時", 保存.コピペグループ.ラベルリスト(0).コピペ文字列)
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 同じ名前のバックアップがあれば上書きしない()
+        Dim 窓 = メイン窓()
+        Dim 先 = Path.Combine(アプリフォルダ, "バックアップ")
+        Directory.CreateDirectory(先)
+        Dim 名前 = Enumerable.Range(0, 3).Select(Function(i) Path.Combine(先, Now.AddSeconds(i).ToString("yyMMddHHmmss") & "_SCUT設定のバックアップ保存.scu")).ToList()
+        名前.ForEach(Sub(p) File.WriteAllText(p, "先客"))
+        Dim 数 = Directory.GetFiles(先).Length
+        答えて実行(Sub() 窓.設定をバックアップ保存ToolStripMenuItem.PerformClick())
+        Assert.All(名前, Sub(p) Assert.Equal("先客", File.ReadAllText(p)))
+        Assert.Equal(数, Directory.GetFiles(先).Length)
+        名前.ForEach(Sub(p) File.Delete(p))
     End Sub
 End Class
 
@@ -194,22 +227,22 @@ Public Class 共有テスト
                 新しいリンク("C:\Users\old\文書\a.txt")
                 設定保存_デフォルト()
                 答えて実行(Sub() 窓.アプリ情報の保存先を変更ToolStripMenuItem.PerformClick(),
-                          Sub(f)
-                              Dim p = CType(f, 共有登録パネル)
-                              p.Button3.PerformClick()
-                              p.Button1.PerformClick()
-                          End Sub, ファイルを選ぶ(共有))
+                          後で(Sub(f)
+                                  Dim p = CType(f, 共有登録パネル)
+                                  p.Button3.PerformClick()
+                                  p.Button1.PerformClick()
+                              End Sub), ファイルを選ぶ(共有))
                 Assert.Equal(File.ReadAllBytes(データファイル), File.ReadAllBytes(共有))
                 Assert.Equal(共有, 設定.共有ファイルパス)
 
                 モジュ親父.シリ窓グループ.窓要素リスト(0).要素リンクリスト.Clear()
                 設定保存_デフォルト()
                 答えて実行(Sub() 窓.アプリ情報の保存先を変更ToolStripMenuItem.PerformClick(),
-                          Sub(f)
-                              Dim p = CType(f, 共有登録パネル)
-                              p.T変換前ユーザーパス.Text = "old"
-                              p.Button4.PerformClick()
-                          End Sub, 答え(DialogResult.Yes))
+                          後で(Sub(f)
+                                  Dim p = CType(f, 共有登録パネル)
+                                  p.T変換前ユーザーパス.Text = "old"
+                                  p.Button4.PerformClick()
+                              End Sub), 答え(DialogResult.Yes))
                 Dim 新 = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\文書\a.txt"
                 Assert.Equal(新, モジュ親父.シリ窓グループ.窓要素リスト(0).要素リンクリスト.Single().リンク先パス)
             End Sub)
