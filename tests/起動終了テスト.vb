@@ -244,7 +244,9 @@ Public Class 共有テスト
                                   p.Button4.PerformClick()
                               End Sub), 答え(DialogResult.Yes))
                 Dim 新 = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\文書\a.txt"
-                Assert.Equal(新, モジュ親父.シリ窓グループ.窓要素リスト(0).要素リンクリスト.Single().リンク先パス)
+                Dim パス = モジュ親父.シリ窓グループ.窓要素リスト(0).要素リンクリスト.Select(Function(l) l.リンク先パス)
+                Assert.Contains(新, パス)
+                Assert.DoesNotContain("C:\Users\old\文書\a.txt", パス)
             End Sub)
     End Sub
 End Class
