@@ -103,21 +103,10 @@ Friend Module コピペ補助
     End Function
 
     ''' <summary>ファイルの選択の窓に、ファイル名を入れて保存（開く）を押す答え。</summary>
-    Friend Function ファイル名で答える(名前 As String) As Action(Of Form)
-        Return Sub(f)
-                   すべての部品(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = 名前
-                   CType(f.AcceptButton, Button).PerformClick()
-               End Sub
-    End Function
-
     Friend Function 試験パス(名前 As String) As String
         Dim p = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "コピペ試験", 名前)
         Directory.CreateDirectory(Path.GetDirectoryName(p))
         Return p
-    End Function
-
-    Friend Function 通知文() As String
-        Return モジュ自動メッセージフォームインスタンス.Lコメント.Text
     End Function
 
     ''' <summary>プログラムが最後に書いたデータファイル。</summary>
@@ -144,7 +133,7 @@ Public Class コピペ文字列コピーテスト
         Global.RENDAVIA.My.Settings.判定自動最小化 = True
         文字列クリック(g, 0, MouseButtons.Left)
         Assert.Equal("山田<yamada@example.jp>;", Clipboard.GetText())
-        Assert.Contains("コピーしました", 通知文())
+        Assert.Contains("コピーしました", 知らせ())
         Assert.Equal(FormWindowState.Minimized, 頼まれた窓の状態())
         窓.WindowState = FormWindowState.Normal
     End Sub
@@ -387,10 +376,10 @@ Public Class コピペファイルテスト
         Dim f = 試験パス("J21.scc")
         File.Delete(f)
         グループメニュー(元)
-        Dim 見た = 答えて実行(Sub() 窓.ToolStripMenuItem8.PerformClick(), ファイル名で答える(f), 答え(DialogResult.OK))
+        Dim 見た = 答えて実行(Sub() 窓.ToolStripMenuItem8.PerformClick(), ファイルを選ぶ(f), 答え(DialogResult.OK))
         Assert.Equal("コピペ文字列を外部ファイルに保存しました", 見た.Last())
         グループメニュー(先)
-        答えて実行(Sub() 窓.ToolStripMenuItem7.PerformClick(), ファイル名で答える(f))
+        答えて実行(Sub() 窓.ToolStripMenuItem7.PerformClick(), ファイルを選ぶ(f))
         Assert.Equal({"もとから", "書き出す一", "書き出す二"}, 先.ラベルリスト.Select(Function(l) l.コピペ文字列))
         Assert.Equal(3, リスト窓(先).LVコピペ窓.Items.Count)
     End Sub
@@ -400,7 +389,7 @@ Public Class コピペファイルテスト
         Dim 窓 = メイン窓()
         Dim f = 試験パス("J21既存.scc")
         File.WriteAllText(f, "既存")
-        Dim 見た = 答えて実行(Sub() 窓.文字列を外部ファイルに保存ToolStripMenuItem.PerformClick(), ファイル名で答える(f), 答え(DialogResult.OK))
+        Dim 見た = 答えて実行(Sub() 窓.文字列を外部ファイルに保存ToolStripMenuItem.PerformClick(), ファイルを選ぶ(f), 答え(DialogResult.OK))
         Assert.Equal("既に同じ名前のファイルがありますので、他の名前で保存してください。", 見た.Last())
         Assert.Equal("既存", File.ReadAllText(f))
     End Sub
@@ -547,10 +536,10 @@ Public Class アドレスファイルテスト
         Dim f = 試験パス("J26.sca")
         File.Delete(f)
         ノードクリック(元, MouseButtons.Right)
-        Dim 見た = 答えて実行(Sub() メイン窓().アドレスグループを外部ファイルに保存ToolStripMenuItem.PerformClick(), ファイル名で答える(f), 答え(DialogResult.OK))
+        Dim 見た = 答えて実行(Sub() メイン窓().アドレスグループを外部ファイルに保存ToolStripMenuItem.PerformClick(), ファイルを選ぶ(f), 答え(DialogResult.OK))
         Assert.Equal("アドレス帳を外部ファイルに保存しました", 見た.Last())
         ノードクリック(先, MouseButtons.Right)
-        答えて実行(Sub() メイン窓().アドレスグループを外部ファイルから読み込みToolStripMenuItem.PerformClick(), ファイル名で答える(f))
+        答えて実行(Sub() メイン窓().アドレスグループを外部ファイルから読み込みToolStripMenuItem.PerformClick(), ファイルを選ぶ(f))
         Dim 読んだ = 先.グループリスト.Single()
         Assert.Equal("J26元", 読んだ.グループ名)
         Assert.Equal({"i26@example.jp"}, 読んだ.ラベルリスト.Select(Function(l) l.コピペ文字列))

@@ -6,10 +6,6 @@ Imports System.Reflection
 ''' フォルダや URL を開く Process.Start は、ここの Mono では代役に届かず失敗するので、プログラムがそのとき見せる知らせまでを見る。
 ''' </summary>
 Friend Module デスクトップ補助
-    Friend Function 知らせ() As String
-        Return モジュ自動メッセージフォームインスタンス.Lコメント.Text
-    End Function
-
     ''' <summary>操作のあいだに開く役の代役が新しく頼まれたこと</summary>
     Friend Function 新しく開いた(操作 As Action) As List(Of String)
         Dim 前 = 開いた記録().Count

@@ -43,10 +43,6 @@ Friend Module リンクパネル補助
         呼ぶ(c, "Chタイトル右_MouseDown", c.Chタイトル右, New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0))
     End Sub
 
-    Friend Function トースト() As String
-        Return モジュ自動メッセージフォームインスタンス.Lコメント.Text
-    End Function
-
     Friend Function 保存データ() As 要素シリアル
         設定保存_デフォルト()
         Return CType(標準.LoadFromBinaryFile(データファイル), 要素シリアル)
@@ -86,8 +82,8 @@ Public Class リンクを開くテスト
         Dim w = 新パネル("開く試験", p)
         File.Delete(p)
         リンククリック(w, 0, MouseButtons.Left)
-        Assert.Contains("パスが見つかりませんでした", トースト())
-        Assert.Contains(p, トースト())
+        Assert.Contains("パスが見つかりませんでした", 知らせ())
+        Assert.Contains(p, 知らせ())
     End Sub
 End Class
 
@@ -113,7 +109,7 @@ Public Class リンク登録テスト
         Dim f = 試験ファイル("指定.txt")
         パネルメニュー(w)
         答えて実行(Sub() メイン窓().フォルダのアドレスを指定して登録ToolStripMenuItem.PerformClick(), 入力(f & ".無い"))
-        Assert.Contains("無効なアドレス", トースト())
+        Assert.Contains("無効なアドレス", 知らせ())
         Assert.Empty(パネル("指定登録").要素リンクリスト)
         パネルメニュー(パネル("指定登録"))
         答えて実行(Sub() メイン窓().フォルダのアドレスを指定して登録ToolStripMenuItem.PerformClick(), 入力(f))
@@ -279,7 +275,7 @@ Public Class パスコピーテスト
         リンククリック(新パネル("親", f), 0, MouseButtons.Right)
         メイン窓().親フォルダを開くToolStripMenuItem.PerformClick()
         ' ここの Mono の Process.Start はフォルダを開けずに例外を出し、プログラムがそれを受けて知らせる（届いたパスが出る）。
-        Assert.Equal("パスを開けませんでした" & vbCrLf & Path.GetDirectoryName(f), トースト())
+        Assert.Equal("パスを開けませんでした" & vbCrLf & Path.GetDirectoryName(f), 知らせ())
     End Sub
 End Class
 
@@ -448,30 +444,23 @@ End Class
 
 ''' <summary>J14 リンクの組を .scs に書き出し、読み込んで足すか差し替える。</summary>
 Public Class リンク書き出し読込テスト
-    Private Function ファイル名を(p As String) As Action(Of Form)
-        Return Sub(f)
-                   すべての部品(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = p
-                   すべての部品(f).OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-               End Sub
-    End Function
-
     <Fact>
     Public Sub 書き出したファイルを読み込んで足すか差し替える()
         Dim 窓 = メイン窓()
         新パネル("書出", 試験ファイル("書出.txt"))
         Dim scs = Path.Combine(アプリフォルダ, "試験" & Now.Ticks & ".scs")
-        Dim 見た = 答えて実行(Sub() 窓.リンク先ショートカットに名前をつけて保存ToolStripMenuItem.PerformClick(), ファイル名を(scs), 答え(DialogResult.OK))
+        Dim 見た = 答えて実行(Sub() 窓.リンク先ショートカットに名前をつけて保存ToolStripMenuItem.PerformClick(), ファイルを選ぶ(scs), 答え(DialogResult.OK))
         Assert.Equal("リンク先を外部ファイルに保存しました", 見た.Last())
         Dim 書いた題名 = モジュ親父.シリ窓グループ.窓要素リスト.Select(Function(w) w.タイトル).ToList()
-        見た = 答えて実行(Sub() 窓.リンク先ショートカットに名前をつけて保存ToolStripMenuItem.PerformClick(), ファイル名を(scs), 答え(DialogResult.OK))
+        見た = 答えて実行(Sub() 窓.リンク先ショートカットに名前をつけて保存ToolStripMenuItem.PerformClick(), ファイルを選ぶ(scs), 答え(DialogResult.OK))
         Assert.Contains("既に同じ名前のファイルがあります", 見た.Last())
 
         Dim 前数 = モジュ親父.シリ窓グループ.窓要素リスト.Count
-        答えて実行(Sub() 窓.ファイルからリンク先ショートカットを読み込みToolStripMenuItem.PerformClick(), ファイル名を(scs), 答え(DialogResult.Yes))
+        答えて実行(Sub() 窓.ファイルからリンク先ショートカットを読み込みToolStripMenuItem.PerformClick(), ファイルを選ぶ(scs), 答え(DialogResult.Yes))
         Assert.Equal(前数 * 2, モジュ親父.シリ窓グループ.窓要素リスト.Count)
         Assert.Equal(2, モジュ親父.シリ窓グループ.窓要素リスト.Where(Function(w) w.タイトル = "書出").Count())
 
-        答えて実行(Sub() 窓.ファイルからリンク先ショートカットを読み込みToolStripMenuItem.PerformClick(), ファイル名を(scs), 答え(DialogResult.No), 答え(DialogResult.Yes))
+        答えて実行(Sub() 窓.ファイルからリンク先ショートカットを読み込みToolStripMenuItem.PerformClick(), ファイルを選ぶ(scs), 答え(DialogResult.No), 答え(DialogResult.Yes))
         Assert.Equal(書いた題名, モジュ親父.シリ窓グループ.窓要素リスト.Select(Function(w) w.タイトル))
         Assert.Equal("書出", パネル("書出").要素リンクリスト.Single().表示あだ名)
         Assert.Equal(書いた題名.Count, 窓.大Pメインパネル.Controls.OfType(Of コントラベル窓)().Count())

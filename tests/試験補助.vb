@@ -107,6 +107,20 @@ Friend Module 試験補助
                End Sub
     End Function
 
+    ''' <summary>ファイルのダイアログに名前を入れて決める。</summary>
+    Friend Function ファイルを選ぶ(パス As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim 欄 = すべての部品(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                   欄.Text = パス
+                   CType(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>自動で閉じるメッセージの文</summary>
+    Friend Function 知らせ() As String
+        Return モジュ自動メッセージフォームインスタンス.Lコメント.Text
+    End Function
+
     Friend Function すべての部品(親 As Control) As IEnumerable(Of Control)
         Dim 結果 As New List(Of Control)
         For Each c As Control In 親.Controls

@@ -33,14 +33,6 @@ Friend Module 起動終了補助
     End Sub
 
     ''' <summary>ファイルを開く・保存のダイアログで、パスを入れて決定する。</summary>
-    Friend Function ファイルを選ぶ(パス As String) As Action(Of Form)
-        Return Sub(f)
-                   Dim 欄 = すべての部品(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                   欄.Text = パス
-                   CType(f.AcceptButton, Button).PerformClick()
-               End Sub
-    End Function
-
     ''' <summary>答えの中でさらにモーダルの窓を開くとき：答えの Tick を抜けてから操作する（Tick は入れ子で来ない）。</summary>
     Friend Function 後で(操作 As Action(Of Form)) As Action(Of Form)
         Return Sub(f) f.BeginInvoke(New MethodInvoker(Sub() 操作(f)))
