@@ -3,12 +3,6 @@
 ''' </summary>
 Public Class FM自動で閉じる
 
-    Protected Overrides ReadOnly Property ShowWithoutActivation As Boolean
-        Get
-            Return True
-        End Get
-    End Property
-
     Public Sub 呼び出し(ByVal 文字列 As String, ByVal 時間 As Single, ByVal 矩形 As Rectangle)
         Timer1.Stop()
         Lコメント.Text = 文字列
