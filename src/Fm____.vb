@@ -340,9 +340,11 @@ Public Class Fm並べ替え
                             ' 共有.モジュ積上ID is raised once per drop, so each call gets a new value.
                             If メルアドです Then
                                 宣言.モジュ親父.メルアドグループ.グループリストドラッグドロップ(orgid, destID, info, 共有.モジュ積上ID)
+                                If TypeOf (n.Tag) Is 要素コピペラベル Then n.Tag = 宣言.モジュ親父.メルアドグループ.取得ラベル番号指定(共有.モジュ積上ID)
 
                             Else
                                 宣言.モジュ親父.コピペグループ.グループリストドラッグドロップ(orgid, destID, info, 共有.モジュ積上ID)
+                                If TypeOf (n.Tag) Is 要素コピペラベル Then n.Tag = 宣言.モジュ親父.コピペグループ.取得ラベル番号指定(共有.モジュ積上ID)
 
                             End If
 

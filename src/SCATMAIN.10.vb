@@ -338,7 +338,7 @@ Partial Public Class SCATMAIN
     End Sub
 
     Private Sub ディスクの管理ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ディスクの管理ToolStripMenuItem.Click
-        コマンドライン実行("")
+        コマンドライン実行("diskmgmt.msc")
     End Sub
 
     Private Sub QuickLaunchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuickLaunchToolStripMenuItem.Click
@@ -346,7 +346,7 @@ Partial Public Class SCATMAIN
     End Sub
 
     Private Sub コンピュータの管理ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles コンピュータの管理ToolStripMenuItem.Click
-        コマンドライン実行("")
+        コマンドライン実行("compmgmt.msc")
     End Sub
 #End Region
 #Region "アップデートメニュー"
@@ -444,6 +444,7 @@ Partial Public Class SCATMAIN
             自動的に閉じるメッセージ("共有する設定ファイルを更新しました" + vbCrLf _
                        + "アプリを一旦終了します", 3)
             System.Threading.Thread.Sleep(3000)
+            Me.Close()
         End If
     End Sub
 

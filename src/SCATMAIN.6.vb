@@ -154,8 +154,7 @@ Partial Public Class SCATMAIN
 
     End Sub
     ''' <summary>
-    ''' Same dispatch as キー実行, but for global hotkeys. It uses the グロ lookups and checks only シリ窓
-    ''' and コピペ, so メルアド entries are never reached from here.
+    ''' Same dispatch as キー実行, but for global hotkeys. It uses the グロ lookups.
     ''' </summary>
     Friend Sub グロ実行(ByVal 識別文字列 As String)
 
@@ -204,6 +203,11 @@ Partial Public Class SCATMAIN
                         ext1 = モジュ親父.コピペグループ.取得文字列識別番号からグロ(CStr(ext0))
                         If ext1 <> "" Then
                             コマンドクリップにコピー(ext1)
+                        Else
+                            ext1 = モジュ親父.メルアドグループ.取得文字列識別番号からグロ(CStr(ext0))
+                            If ext1 <> "" Then
+                                コマンドクリップにコピー(ext1)
+                            End If
                         End If
 
 
@@ -621,6 +625,7 @@ Partial Public Class SCATMAIN
                 Else
                     モジュ親父.シリ窓グループ.行数 = frmAddPanel.行数
                     モジュ親父.シリ窓グループ.列数 = frmAddPanel.列数
+                    モジュ親父.シリ窓グループ.行列更新()
                     画面リフレッシュ()
 
                 End If
@@ -811,6 +816,7 @@ Partial Public Class SCATMAIN
             new文字要素.セット文字列(buf.決定本文)
             new文字要素.タイトル = buf.決定タイトル
             new文字要素.メモ = buf.決定メモ
+            new文字要素.名前 = buf.決定名前
             モジュ親父.メルアドグループ.指定グループにラベル追加(new文字要素, 引id)
 
             設定保存_デフォルト()

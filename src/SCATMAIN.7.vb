@@ -620,7 +620,7 @@ Partial Public Class SCATMAIN
     End Sub
 
     Private Sub タスクマネージャーToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles タスクマネージャーToolStripMenuItem.Click
-        コマンドライン実行("")
+        コマンドライン実行("taskmgr")
     End Sub
 
     Private Sub デバイスマネージャーToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles デバイスマネージャーToolStripMenuItem.Click
@@ -746,6 +746,10 @@ Partial Public Class SCATMAIN
         For Each ラベル As 要素コピペラベル In 引グループ.ラベルリスト
             Dim 葉 As New TreeNode(ラベル.タイトル, 1, 1)
             葉.Tag = ラベル
+            If ラベル.濃色 <> Color.Transparent Then
+                葉.BackColor = ラベル.こい
+                葉.ForeColor = ラベル.うす
+            End If
             If ラベル.ホットキー文字列 <> "" Then
                 葉.ToolTipText = ラベル.ホットキー文字列 & vbCrLf & "■" & ラベル.タイトル & vbCrLf & "■" & ラベル.回答文字列 & vbCrLf & ラベル.メモ
             Else

@@ -611,7 +611,7 @@ Partial Public Class SCATMAIN
 
 
     Private Sub ToolStripButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB中級6タスク.Click
-        コマンドライン実行("")
+        コマンドライン実行("taskmgr")
     End Sub
 
 #Region "テーマ"

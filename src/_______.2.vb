@@ -57,6 +57,7 @@ Public Class 共有登録パネル
         Try
             ' This overwrites the registered shared file and runs only after the target passed the
             ' existence check.
+            設定保存_デフォルト()
             My.Computer.FileSystem.CopyFile(コピー元ファイル, 保存先, True)
             自動的に閉じるメッセージ("設定ファイルを更新しました", 2)
 

@@ -336,6 +336,32 @@ Public Class 並べ替えテスト
         Assert.Equal({"並べ替え"}, 見た)
         Assert.Equal({"乙", "甲"}, 親.グループリスト.Select(Function(x) x.グループ名))
     End Sub
+
+    <Fact>
+    Public Sub 移した項目を同じ窓でもう一度移せる()
+        Dim 元 = 新コピペグループ("J19二度元", "二度")
+        Dim 中 = 新コピペグループ("J19二度中"), 先 = 新コピペグループ("J19二度先")
+        Dim c = リスト窓(元)
+        呼ぶ(c, "Chタイトル中_MouseDown", c.Chタイトル中, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Dim 見た = 答えて実行(Sub() 呼ぶ(c, "Chタイトル中_MouseMove", c.Chタイトル中, New MouseEventArgs(MouseButtons.Left, 0, 300, 5, 0)),
+                Sub(f)
+                    Dim tv = すべての部品(f).OfType(Of TreeView)().First()
+                    CType(すべての部品(f).First(Function(x) x.Name = "R移動"), RadioButton).Checked = True
+                    tv.ExpandAll()
+                    Dim 落とす = Sub(元n As TreeNode, 先n As TreeNode)
+                                  先n.EnsureVisible()
+                                  Dim p = tv.PointToScreen(New Point(先n.Bounds.X + 2, 先n.Bounds.Y + 2))
+                                  呼ぶ(f, "TreeView1_DragDrop", tv, New DragEventArgs(New DataObject(元n), 0, p.X, p.Y, DragDropEffects.All, DragDropEffects.Move))
+                                  元n.Remove()
+                              End Sub
+                    Dim 群 = Function(g As コピペ要素グループクラス) tv.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Tag Is g)
+                    落とす(群(元).Nodes(0), 群(中))
+                    落とす(群(中).Nodes(0), 群(先))
+                    f.BeginInvoke(New MethodInvoker(Sub() CType(すべての部品(f).First(Function(x) x.Name = "Button1"), Button).PerformClick()))
+                End Sub)
+        Assert.Empty(中.ラベルリスト)
+        Assert.Equal({"二度"}, 先.ラベルリスト.Select(Function(l) l.コピペ文字列))
+    End Sub
 End Class
 
 ''' <summary>J20 コピペやアドレスのグループをテキストにして開く。</summary>
@@ -423,9 +449,9 @@ Public Class アドレス登録テスト
         Dim g = 新メルアドグループ("J23一つ")
         ノードクリック(g, MouseButtons.Right)
         答えて実行(Sub() メイン窓().コピペ文字列を追加するToolStripMenuItem.PerformClick(),
-                書いて押す("Button2", "Tタイトル", "取引先", "T本文", "d23@example.jp", "Tメモ", "メモ23"))
+                書いて押す("Button2", "Tタイトル", "取引先", "T本文", "d23@example.jp", "Tメモ", "メモ23", "T名前", "高橋 健"))
         Dim l = g.ラベルリスト.Single()
-        Assert.Equal({"取引先", "d23@example.jp", "メモ23"}, {l.タイトル, l.コピペ文字列, l.メモ})
+        Assert.Equal({"取引先", "d23@example.jp", "メモ23", "高橋 健<d23@example.jp>;"}, {l.タイトル, l.コピペ文字列, l.メモ, l.回答文字列()})
         Assert.Equal("取引先", 木ノード(l).Text)
         Assert.Contains("d23@example.jp", 全文字列(保存済み().メルアドグループ))
     End Sub
@@ -453,6 +479,16 @@ Public Class アドレス編集テスト
         Assert.Equal("佐藤<g24@example.jp>;", 保存.回答文字列())
         ノードクリック(l, MouseButtons.Left)
         Assert.Equal("佐藤<g24@example.jp>;", Clipboard.GetText())
+        メイン窓().WindowState = FormWindowState.Normal
+    End Sub
+
+    <Fact>
+    Public Sub 編集の窓の削除で消えて保存される()
+        Dim g = 新メルアドグループ("J24窓削除", "残す@example.jp", "消す@example.jp")
+        押したまま(Keys.Control, Sub() 答えて実行(Sub() ノードクリック(g.ラベルリスト(1), MouseButtons.Left),
+                                         Sub(f) CType(f, メルアド登録フォーム).ToolStripButton2.PerformClick()))
+        Assert.Equal({"残す@example.jp"}, g.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Assert.Equal({"残す@example.jp"}, 保存済み().メルアドグループ.グループリスト.Last(Function(x) x.グループ名 = "J24窓削除").ラベルリスト.Select(Function(l) l.コピペ文字列))
         メイン窓().WindowState = FormWindowState.Normal
     End Sub
 

@@ -139,6 +139,19 @@ Public Class Windows道具テスト
         窓.Text = 題名
         窓.WindowState = FormWindowState.Normal
     End Sub
+
+    <Fact>
+    Public Sub タスクマネージャーとディスクとコンピュータの管理を開く役に渡す()
+        Dim 窓 = メイン窓()
+        Dim 記録 = 新しく開いた(Sub()
+                               窓.タスクマネージャーToolStripMenuItem.PerformClick()
+                               窓.TB中級6タスク.PerformClick()
+                               窓.ディスクの管理ToolStripMenuItem.PerformClick()
+                               窓.コンピュータの管理ToolStripMenuItem.PerformClick()
+                           End Sub)
+        Assert.Equal({"compmgmt.msc", "diskmgmt.msc", "taskmgr", "taskmgr"}, 記録.OrderBy(Function(s) s))
+        窓.WindowState = FormWindowState.Normal
+    End Sub
 End Class
 
 ''' <summary>J35 画面のコピー</summary>

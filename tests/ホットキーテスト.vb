@@ -139,6 +139,15 @@ Public Class ホットキー実行テスト
         m = Message.Create(窓.Handle, &H312, New IntPtr(2578), hk.LParam)
         呼ぶ(窓, "WndProc", m)
         Assert.Equal("どこからでも", Clipboard.GetText())
+        ' アドレス帳の宛先も、窓内のキーと同じくコピーする
+        Dim 宛先 = 新メルアドグループ("J29宛先", "glo@example.jp").ラベルリスト(0)
+        宛先.ホットグロ = "991231000004"
+        モジュ親父.登録ホットキー.判定セットグロ文字列(Keys.D8, 宛先.ホットグロ)
+        Dim hk8 As New HotKey(窓.Handle, 1579, Keys.D8 Or Keys.Control Or Keys.Alt)
+        GetType(SCATMAIN).GetField("HKN_8", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(窓, hk8)
+        窓.ノンシリ更新グロリスト()
+        呼ぶ(窓, "WndProc", Message.Create(窓.Handle, &H312, New IntPtr(1579), hk8.LParam))
+        Assert.Equal("glo@example.jp", Clipboard.GetText())
     End Sub
 End Class
 

@@ -305,6 +305,9 @@ Public Class パネル並びテスト
         Assert.True(窓たち(列 - 1).Left > 窓たち(0).Left)
         Assert.Equal(窓たち(0).Left, 窓たち(列).Left)
         Assert.True(窓たち(列).Top > 窓たち(0).Top)
+        ' 足されたパネルも初めて出たときから自分の id を持ち、升目の最後の行に並ぶ。
+        Assert.Equal(g.窓要素リスト.Count, g.窓要素リスト.Select(Function(w) w.id).Where(Function(i) i > 0).Distinct().Count())
+        Assert.True(窓たち.Last().Top > 窓たち(0).Top)
     End Sub
 
     <Fact>
@@ -437,6 +440,7 @@ Public Class 色テーマテスト
         Assert.Equal(見本色, コピグル.ラベルリスト(0).濃色)
         Assert.Equal(見本色, 群データ.濃色)
         Assert.Equal(見本色, 群データ.ラベルリスト(0).濃色)
+        Assert.Equal(見本色, 木ノード(群データ.ラベルリスト(0)).BackColor)
         Dim 保存 = CType(標準.LoadFromBinaryFile(データファイル), 要素シリアル)
         Assert.Equal(見本色.ToArgb(), 保存.メルアドグループ.グループリスト.First(Function(g) g.グループ名 = 群データ.グループ名).ラベルリスト(0).濃色.ToArgb())
     End Sub

@@ -217,7 +217,6 @@ Public Class 共有テスト
         モデルを保って(
             Sub()
                 新しいリンク("C:\Users\old\文書\a.txt")
-                設定保存_デフォルト()
                 答えて実行(Sub() 窓.アプリ情報の保存先を変更ToolStripMenuItem.PerformClick(),
                           後で(Sub(f)
                                   Dim p = CType(f, 共有登録パネル)
@@ -225,20 +224,25 @@ Public Class 共有テスト
                                   p.Button1.PerformClick()
                               End Sub), ファイルを選ぶ(共有))
                 Assert.Equal(File.ReadAllBytes(データファイル), File.ReadAllBytes(共有))
+                Assert.Contains(CType(標準.LoadFromBinaryFile(共有), 要素シリアル).シリ窓グループ.窓要素リスト(0).要素リンクリスト, Function(l) l.リンク先パス = "C:\Users\old\文書\a.txt")
                 Assert.Equal(共有, 設定.共有ファイルパス)
 
                 モジュ親父.シリ窓グループ.窓要素リスト(0).要素リンクリスト.Clear()
                 設定保存_デフォルト()
-                答えて実行(Sub() 窓.アプリ情報の保存先を変更ToolStripMenuItem.PerformClick(),
+                Dim 回数 = 設定.起動回数
+                閉じる操作(Sub() 答えて実行(Sub() 窓.アプリ情報の保存先を変更ToolStripMenuItem.PerformClick(),
                           後で(Sub(f)
                                   Dim p = CType(f, 共有登録パネル)
                                   p.T変換前ユーザーパス.Text = "old"
                                   p.Button4.PerformClick()
-                              End Sub), 答え(DialogResult.Yes))
+                              End Sub), 答え(DialogResult.Yes)))
                 Dim 新 = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile) & "\文書\a.txt"
                 Dim パス = モジュ親父.シリ窓グループ.窓要素リスト(0).要素リンクリスト.Select(Function(l) l.リンク先パス)
                 Assert.Contains(新, パス)
                 Assert.DoesNotContain("C:\Users\old\文書\a.txt", パス)
+                ' 下ろした後は終了と同じく閉じる：書き換えたデータと設定を保存する
+                Assert.Equal(回数 + 1, 設定.起動回数)
+                Assert.Contains(新, CType(標準.LoadFromBinaryFile(データファイル), 要素シリアル).シリ窓グループ.窓要素リスト(0).要素リンクリスト.Select(Function(l) l.リンク先パス))
             End Sub)
     End Sub
 End Class
