@@ -285,16 +285,20 @@ Public Class 並べ替えテスト
                    集める(tv.Nodes)
                    Dim 元n = 全部.First(Function(n) n.Tag Is 元)
                    Dim 先n = 全部.First(Function(n) n.Tag Is 先)
-                   先n.EnsureVisible()
-                   Dim p = tv.PointToScreen(New Point(先n.Bounds.X + 2, 先n.Bounds.Y + 2))
-                   Dim e As New DragEventArgs(New DataObject(元n), If(Ctrl, 8, 0), p.X, p.Y, DragDropEffects.All, DragDropEffects.Move)
                    ' 落とした後に開く窓（MsgBox）にも答えられるよう、落とす操作は後で行う。
                    f.BeginInvoke(New MethodInvoker(Sub()
-                                                       呼ぶ(f, "TreeView1_DragDrop", tv, e)
+                                                       ノードを落とす(f, 元n, 先n, Ctrl)
                                                        CType(すべての部品(f).First(Function(c) c.Name = "Button1"), Button).PerformClick()
                                                    End Sub))
                End Sub
     End Function
+
+    ''' <summary>並べ替えの窓の木で、元のノードを先のノードへ落とす。</summary>
+    Private Sub ノードを落とす(f As Form, 元n As TreeNode, 先n As TreeNode, Ctrl As Boolean)
+        先n.EnsureVisible()
+        Dim p = 先n.TreeView.PointToScreen(New Point(先n.Bounds.X + 2, 先n.Bounds.Y + 2))
+        呼ぶ(f, "TreeView1_DragDrop", 先n.TreeView, New DragEventArgs(New DataObject(元n), If(Ctrl, 8, 0), p.X, p.Y, DragDropEffects.All, DragDropEffects.Move))
+    End Sub
 
     <Fact>
     Public Sub 文字列を一覧から引き出して並べ替えると保存される()
@@ -343,20 +347,17 @@ Public Class 並べ替えテスト
         Dim 中 = 新コピペグループ("J19二度中"), 先 = 新コピペグループ("J19二度先")
         Dim c = リスト窓(元)
         呼ぶ(c, "Chタイトル中_MouseDown", c.Chタイトル中, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
-        Dim 見た = 答えて実行(Sub() 呼ぶ(c, "Chタイトル中_MouseMove", c.Chタイトル中, New MouseEventArgs(MouseButtons.Left, 0, 300, 5, 0)),
+        答えて実行(Sub() 呼ぶ(c, "Chタイトル中_MouseMove", c.Chタイトル中, New MouseEventArgs(MouseButtons.Left, 0, 300, 5, 0)),
                 Sub(f)
                     Dim tv = すべての部品(f).OfType(Of TreeView)().First()
                     CType(すべての部品(f).First(Function(x) x.Name = "R移動"), RadioButton).Checked = True
                     tv.ExpandAll()
-                    Dim 落とす = Sub(元n As TreeNode, 先n As TreeNode)
-                                  先n.EnsureVisible()
-                                  Dim p = tv.PointToScreen(New Point(先n.Bounds.X + 2, 先n.Bounds.Y + 2))
-                                  呼ぶ(f, "TreeView1_DragDrop", tv, New DragEventArgs(New DataObject(元n), 0, p.X, p.Y, DragDropEffects.All, DragDropEffects.Move))
-                                  元n.Remove()
-                              End Sub
                     Dim 群 = Function(g As コピペ要素グループクラス) tv.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Tag Is g)
-                    落とす(群(元).Nodes(0), 群(中))
-                    落とす(群(中).Nodes(0), 群(先))
+                    For Each 組 In {({元, 中}), ({中, 先})}
+                        Dim 元n = 群(組(0)).Nodes(0)
+                        ノードを落とす(f, 元n, 群(組(1)), False)
+                        元n.Remove() ' 移したときドラッグの元が消すように
+                    Next
                     f.BeginInvoke(New MethodInvoker(Sub() CType(すべての部品(f).First(Function(x) x.Name = "Button1"), Button).PerformClick()))
                 End Sub)
         Assert.Empty(中.ラベルリスト)
