@@ -360,23 +360,22 @@ Partial Public Class SCATMAIN
                     booHKN_F12 = True
                 End If
 
-                ' The arrow slots register Alt alone, not Ctrl+Alt like the letters and function
-                ' keys above.
+                ' The arrow slots register Ctrl+Alt too, like the letters and function keys above.
                 If モジュ親父.登録ホットキー.グロ矢上 <> "" Then
-                    HKN_上 = New HotKey(Me.Handle, 1529, Keys.Up Or Keys.Alt)
+                    HKN_上 = New HotKey(Me.Handle, 1529, Keys.Up Or Keys.Control Or Keys.Alt)
                     booHKN_上 = True
                 End If
                 If モジュ親父.登録ホットキー.グロ矢下 <> "" Then
-                    HKN_下 = New HotKey(Me.Handle, 1530, Keys.Down Or Keys.Alt)
+                    HKN_下 = New HotKey(Me.Handle, 1530, Keys.Down Or Keys.Control Or Keys.Alt)
                     booHKN_下 = True
                 End If
                 If モジュ親父.登録ホットキー.グロ矢左 <> "" Then
-                    HKN_左 = New HotKey(Me.Handle, 1531, Keys.Left Or Keys.Alt)
+                    HKN_左 = New HotKey(Me.Handle, 1531, Keys.Left Or Keys.Control Or Keys.Alt)
                     booHKN_左 = True
                 End If
 
                 If モジュ親父.登録ホットキー.グロ矢右 <> "" Then
-                    HKN_右 = New HotKey(Me.Handle, 1532, Keys.Right Or Keys.Alt)
+                    HKN_右 = New HotKey(Me.Handle, 1532, Keys.Right Or Keys.Control Or Keys.Alt)
                     booHKN_右 = True
                 End If
 
@@ -621,22 +620,21 @@ Partial Public Class SCATMAIN
                     booHKC_F12 = True
                 End If
 
-                ' These arrow slots also register with Alt, like the arrow slots of the other two
-                ' groups.
+                ' These arrow slots also register Ctrl alone, like the rest of this group.
                 If モジュ親父.登録ホットキー.グコ矢上 <> "" Then
-                    HKC_上 = New HotKey(Me.Handle, 2529, Keys.Up Or Keys.Alt)
+                    HKC_上 = New HotKey(Me.Handle, 2529, Keys.Up Or Keys.Control)
                     booHKC_上 = True
                 End If
                 If モジュ親父.登録ホットキー.グコ矢下 <> "" Then
-                    HKC_下 = New HotKey(Me.Handle, 2530, Keys.Down Or Keys.Alt)
+                    HKC_下 = New HotKey(Me.Handle, 2530, Keys.Down Or Keys.Control)
                     booHKC_下 = True
                 End If
                 If モジュ親父.登録ホットキー.グコ矢左 <> "" Then
-                    HKC_左 = New HotKey(Me.Handle, 2531, Keys.Left Or Keys.Alt)
+                    HKC_左 = New HotKey(Me.Handle, 2531, Keys.Left Or Keys.Control)
                     booHKC_左 = True
                 End If
                 If モジュ親父.登録ホットキー.グコ矢右 <> "" Then
-                    HKC_右 = New HotKey(Me.Handle, 2532, Keys.Right Or Keys.Alt)
+                    HKC_右 = New HotKey(Me.Handle, 2532, Keys.Right Or Keys.Control)
                     booHKC_右 = True
                 End If
 
@@ -918,8 +916,10 @@ Partial Public Class SCATMAIN
 
         Catch ex As Exception
             ' If any step above fails, shortcuts are switched off and saved straight away, so the
-            ' next launch skips registration entirely.
+            ' next launch skips registration entirely. The waiting panel is closed here too, as the
+            ' step that closes it may have been skipped.
             Console.WriteLine("ホットキーエラー終了しています")
+            毎日窓.Close()
             My.Settings.判定ショートカット使う = False
             My.Settings.Save()
         End Try

@@ -234,7 +234,7 @@ Partial Public Class SCATMAIN
 
 
         ' The HKC_ entries are added to the グコ lists and follow the same pairing and skip rules.
-        ' They use the same order: digits, letters, then F1 to F12.
+        ' They use the same order: digits, letters, F1 to F12, then the arrows.
         If IsNothing(HKC_0) = False Then
             チェックグコボタンリスト.Add(HKC_0)
             チェックグコ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ0)
@@ -432,25 +432,25 @@ Partial Public Class SCATMAIN
 
 
         If IsNothing(HKC_上) = False Then
-            チェックグロボタンリスト.Add(HKC_上)
-            チェックグロ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ矢上)
+            チェックグコボタンリスト.Add(HKC_上)
+            チェックグコ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ矢上)
         End If
         If IsNothing(HKC_下) = False Then
-            チェックグロボタンリスト.Add(HKC_下)
-            チェックグロ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ矢下)
+            チェックグコボタンリスト.Add(HKC_下)
+            チェックグコ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ矢下)
         End If
         If IsNothing(HKC_左) = False Then
-            チェックグロボタンリスト.Add(HKC_左)
-            チェックグロ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ矢左)
+            チェックグコボタンリスト.Add(HKC_左)
+            チェックグコ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ矢左)
         End If
         If IsNothing(HKC_右) = False Then
-            チェックグロボタンリスト.Add(HKC_右)
-            チェックグロ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ矢右)
+            チェックグコボタンリスト.Add(HKC_右)
+            チェックグコ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グコ矢右)
         End If
 
 
         ' The HKS_ entries are added to the グシ lists and follow the same pairing and skip rules.
-        ' They use the same order: digits, letters, then F1 to F12.
+        ' They use the same order: digits, letters, F1 to F12, then the arrows.
         If IsNothing(HKS_0) = False Then
             チェックグシボタンリスト.Add(HKS_0)
             チェックグシ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ0)
@@ -648,20 +648,20 @@ Partial Public Class SCATMAIN
 
 
         If IsNothing(HKS_上) = False Then
-            チェックグロボタンリスト.Add(HKS_上)
-            チェックグロ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ矢上)
+            チェックグシボタンリスト.Add(HKS_上)
+            チェックグシ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ矢上)
         End If
         If IsNothing(HKS_下) = False Then
-            チェックグロボタンリスト.Add(HKS_下)
-            チェックグロ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ矢下)
+            チェックグシボタンリスト.Add(HKS_下)
+            チェックグシ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ矢下)
         End If
         If IsNothing(HKS_左) = False Then
-            チェックグロボタンリスト.Add(HKS_左)
-            チェックグロ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ矢左)
+            チェックグシボタンリスト.Add(HKS_左)
+            チェックグシ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ矢左)
         End If
         If IsNothing(HKS_右) = False Then
-            チェックグロボタンリスト.Add(HKS_右)
-            チェックグロ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ矢右)
+            チェックグシボタンリスト.Add(HKS_右)
+            チェックグシ文字列リスト.Add(宣言.モジュ親父.登録ホットキー.グシ矢右)
         End If
 
     End Sub

@@ -162,7 +162,7 @@ Module 宣言
         'すべてクリア
         モジュ親父.リセットホットキー()
         モジュ親父.登録ホットキー.登録内容をテキストで表示新()
-        My.Settings.判定ショートカット使う = Not My.Settings.判定ショートカット使う
+        My.Settings.判定ショートカット使う = True
         My.Settings.Save()
         MsgBox("ホットキーをすべてクリアしました。" + vbCrLf + "いったん終了しますので、アプリを再起動してください。")
     End Sub

@@ -386,7 +386,7 @@ Public Class ホットキーパネル
 
     ''' <summary>
     ''' Adds one row when 文字列 is non-empty. If the lookup finds no text, the row still appears, with
-    ''' a placeholder and no Tag.
+    ''' a placeholder, and its Tag still holds 文字列 so that the delete buttons can remove it.
     ''' </summary>
     Public Sub リストセット(LV As ListView, キー As String, 文字列 As String)
         ' Any exception is swallowed and the row is skipped, so one bad entry cannot stop the rest
@@ -400,8 +400,7 @@ Public Class ホットキーパネル
                 Dim lvi As ListViewItem = New ListViewItem()
                 If 文字列2 <> "" Then
                     lvi.Text = キー
-                    ' Only rows whose text was found carry a Tag; the delete buttons read this Tag
-                    ' to know which entry to remove.
+                    ' The delete buttons read this Tag to know which entry to remove.
                     lvi.Tag = 文字列
                     lvi.SubItems.Add(文字列2)
                     ' The full text goes in the tooltip because the 300-pixel column may cut it
@@ -409,6 +408,7 @@ Public Class ホットキーパネル
                     lvi.ToolTipText = 文字列2
                 Else
                     lvi.Text = キー
+                    lvi.Tag = 文字列
                     lvi.SubItems.Add("文字列が見つかりませんでした")
                 End If
 

@@ -9,6 +9,7 @@ Partial Class キーボードフォーム
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then toolTip1.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

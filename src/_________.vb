@@ -12,6 +12,8 @@ Public Class キーボードフォーム
     ''' <summary>セット種別で渡された処理番号を格納する</summary>
     ''' <remarks>登録フォームへ入った時の番号を受け取り、キーボードフォームでは変化しないのでただ回す方式にしている</remarks>
     Friend 作業番号 As Integer
+    ''' <summary>登録済みのキーの説明。キーごと、更新ごとに作らず、この1つを使い回す</summary>
+    Private ReadOnly toolTip1 As New ToolTip()
     ''' <summary>
     ''' 処理番号 carries scope and modifier together. The last digit is 1 for the plain mode, 2 for Ctrl
     ''' and 3 for Shift. 11–13 and 111–113 are local, 21–23 and 121–123 are global. The plain mode
@@ -173,7 +175,6 @@ Public Class キーボードフォーム
             b.BackColor = Color.Turquoise
             ' The Tag holds the same text the tooltip shows.
             b.Tag = 取得文字列
-            Dim toolTip1 As New ToolTip()
             ' The tooltip appears after 300 ms, reappears after 300 ms when moving between keys,
             ' and hides after 2000 ms. ShowAlways lets it appear even when the form is not active.
             toolTip1.InitialDelay = 300

@@ -149,6 +149,22 @@ Public Class ホットキー実行テスト
         呼ぶ(窓, "WndProc", Message.Create(窓.Handle, &H312, New IntPtr(1579), hk8.LParam))
         Assert.Equal("glo@example.jp", Clipboard.GetText())
     End Sub
+
+    <Fact>
+    Public Sub CtrlとAltの組の矢印キーはそれぞれの組の一覧に入る()
+        Dim 窓 = メイン窓()
+        モジュ親父.登録ホットキー.判定セットグコ文字列(Keys.Left, "501")
+        モジュ親父.登録ホットキー.判定セットグシ文字列(Keys.Right, "503")
+        Dim コ As New HotKey(窓.Handle, 2531, Keys.Left Or Keys.Control)
+        Dim シ As New HotKey(窓.Handle, 3532, Keys.Right Or Keys.Alt)
+        GetType(SCATMAIN).GetField("HKC_左", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(窓, コ)
+        GetType(SCATMAIN).GetField("HKS_右", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(窓, シ)
+        窓.ノンシリ更新グロリスト()
+        Assert.DoesNotContain(コ, 窓.チェックグロボタンリスト)
+        Assert.DoesNotContain(シ, 窓.チェックグロボタンリスト)
+        Assert.Equal("501", 窓.チェックグコ文字列リスト(窓.チェックグコボタンリスト.IndexOf(コ)))
+        Assert.Equal("503", 窓.チェックグシ文字列リスト(窓.チェックグシボタンリスト.IndexOf(シ)))
+    End Sub
 End Class
 
 ''' <summary>J30 J31 ホットキーパネルで見る・消す・書き出す、有効無効、全部クリア。</summary>
@@ -185,6 +201,24 @@ Public Class ホットキーパネルテスト
         Assert.DoesNotContain("一覧に出る", 中身)
         ' 書いた一覧をデスクトップに開かせる（Mono 6.8 の Process.Start はファイルを開けず例外になる）
         If 開く例外 IsNot Nothing Then Assert.IsType(Of ComponentModel.Win32Exception)(開く例外)
+    End Sub
+
+    <Fact>
+    Public Sub 文字列が見つからない行も消すと登録が消える()
+        Dim 窓 = メイン窓()
+        モジュ親父.登録ホットキー.判定セットキー文字列(Keys.H, "991231000098")
+        モジュ親父.登録ホットキー.判定セットグシ文字列(Keys.H, "991231000099")
+        答えて実行(Sub() 窓.TB中級4短縮キー.PerformClick(),
+               Sub(f)
+                   Dim k = CType(f, ホットキーパネル)
+                   k.LVキー.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "ボタン H").Selected = True
+                   k.Button1.PerformClick()
+                   k.LVグロ.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Shift + H").Selected = True
+                   k.Button2.PerformClick()
+                   k.Button3.PerformClick()
+               End Sub)
+        Assert.Equal("", モジュ親父.登録ホットキー.キーH)
+        Assert.Equal("", モジュ親父.登録ホットキー.グシH)
     End Sub
 
     <Fact>
