@@ -28,6 +28,9 @@ Public Class FSOクラス
     Friend Function ファイル保存ダイアログからファイル名取得_親父() As String
         Return ダイアログ(New SaveFileDialog, "SCUTパネルファイル", 拡張子_パネル)
     End Function
+    Friend Function ファイル開くダイアログからファイル名取得_リンク用() As String
+        Return ダイアログ(New OpenFileDialog, "SCUTリンクファイル", 拡張子_リンク)
+    End Function
     Friend Function ファイル開くダイアログからファイル名取得_コピペ用() As String
         Return ダイアログ(New OpenFileDialog, "SCUTコピペ文字列ファイル", 拡張子_コピペ文字列)
     End Function

@@ -306,7 +306,7 @@ Partial Public Class SCATMAIN
 
         Dim FSO読込 = New FSOクラス
 
-        Dim 返り値文字 As String = FSO読込.ファイル保存ダイアログからファイル名取得_リンク用()
+        Dim 返り値文字 As String = FSO読込.ファイル開くダイアログからファイル名取得_リンク用()
 
         If 返り値文字 = "" Then Return False
 

@@ -263,8 +263,9 @@ Module 宣言
         specialFolder = Environment.SpecialFolder.Personal
         モジュ_パスドキュメント = System.Environment.GetFolderPath(specialFolder)
 
-        Dim デスクトップのフォルダ情報 As New System.IO.DirectoryInfo(モジュ_パスデスクトップ)
-        Dim 返答文字列 As String = 標準.文字列パス大文字円付(デスクトップのフォルダ情報.Parent.FullName)
+        'ユーザールート
+        specialFolder = Environment.SpecialFolder.UserProfile
+        Dim 返答文字列 As String = 標準.文字列パス大文字円付(System.Environment.GetFolderPath(specialFolder))
         モジュ_パスユーザールート = 返答文字列
 
         'ダウンロード

@@ -38,6 +38,7 @@ Module 共有
                 MsgBox("更新するパスがありませんでした。")
             End If
         End If
+        フォーマ.Dispose()
     End Sub
     ''' <summary>
     ''' Show creates the window once. It then stays hidden until 呼び出し is called.

@@ -23,15 +23,18 @@ Public Class 通知パネル
         '-------パネル表示----------------------
         If 自動停止する = True Then
 
-            ' Paint now: Sleep blocks this thread, so the panel would otherwise stay blank until
-            ' it closes.
-            Me.Refresh()
-            Application.DoEvents()
-            System.Threading.Thread.Sleep(プラ表示時間)
-            Me.Close()
+            ' The timer closes the panel later, so the UI thread stays free and a click can close
+            ' it sooner.
+            Timer1.Interval = プラ表示時間
+            Timer1.Start()
 
         End If
 
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
+        Me.Close()
     End Sub
 
     Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Lコメント.Click

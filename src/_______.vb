@@ -398,8 +398,13 @@ Public Class コントラベル窓
     End Sub
 
     Private Sub LVラベル窓_DragOver(sender As Object, e As DragEventArgs) Handles LVラベル窓.DragOver
-        ' The list accepts every drag, file drops included. DragDrop then decides by data type.
-        e.Effect = DragDropEffects.Move
+        ' The list accepts every drag: files are copied (only their paths are kept), the rest is
+        ' moved. DragDrop then decides by data type.
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then
+            e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.Move
+        End If
     End Sub
 
     Friend Sub 窓内のラベルで窓がドラッグドロップされた(id As Integer)

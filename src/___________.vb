@@ -43,10 +43,11 @@ Public Class ファイル検索ダイアログ
         Next
 
 
-        ' When no given path exists, the form closes and the list view is never set up.
+        ' When no given path exists, the form closes as soon as it is shown and the list view is
+        ' never set up. Closing here, before the form has a handle, would dispose it.
         If 対象フォルダパスリスト.Count = 0 Then
             '終了
-            Me.Close()
+            AddHandler Me.Load, Sub() Me.Close()
             Exit Sub
         End If
         D1.Value = Date.Today
@@ -87,8 +88,8 @@ Public Class ファイル検索ダイアログ
         Me.Text = "ファイルを取得しています"
         Dim husokuArray() As String
         For Each road As String In 対象フォルダパスリスト
-            ' AllDirectories includes every subfolder below each root.
-            Dim Sodatu() As String = System.IO.Directory.GetFiles(road, "*", System.IO.SearchOption.AllDirectories)
+            ' Every subfolder below each root is included, except those the user cannot read.
+            Dim Sodatu() As String = 読めるファイル(road).ToArray()
 
             ' The first folder's array is copied as it is. Later folders are appended: with 5
             ' files then 3, the array is resized to 8 and the new names are written from index 5.
@@ -114,9 +115,9 @@ Public Class ファイル検索ダイアログ
             If renda = 0 Then
 
                 Me.Text = "【処理状況】" + i.ToString + "/" + suu.ToString + "個目のファイルを読み込み中"
-                renda = renda + 1
-                If renda = 10 Then renda = 0
             End If
+            renda = renda + 1
+            If renda = 10 Then renda = 0
 
             Dim ファイル情報 As New System.IO.FileInfo(husokuArray(i))
             プラリスト.Add(ファイル情報)
@@ -128,15 +129,31 @@ Public Class ファイル検索ダイアログ
 
     End Sub
 
+    ''' <summary>
+    ''' The files in フォルダ and all its subfolders, like SearchOption.AllDirectories, but a folder the user
+    ''' cannot read is skipped instead of ending the whole listing.
+    ''' </summary>
+    Function 読めるファイル(フォルダ As String) As List(Of String)
+        Dim 結果 As New List(Of String)
+        Try
+            結果.AddRange(System.IO.Directory.GetFiles(フォルダ))
+            For Each 子 As String In System.IO.Directory.GetDirectories(フォルダ)
+                結果.AddRange(読めるファイル(子))
+            Next
+        Catch ex As UnauthorizedAccessException
+        End Try
+        Return 結果
+    End Function
+
     Sub 画面更新()
 
-        ' Returns before clearing, so the list view keeps its current rows.
+        ' Clears first, so a search that found nothing does not leave the previous rows shown.
+        ListView1.Items.Clear()
         If プラリスト.Count = 0 Then
             MsgBox("ファイルが読み込みされていません")
             Exit Sub
         End If
 
-        ListView1.Items.Clear()
         Dim bOn As Boolean = False
 
         ' The date range applies only when the start date differs from today. Leaving D1 at today
@@ -160,9 +177,9 @@ Public Class ファイル検索ダイアログ
             If renda = 0 Then
 
                 Me.Text = "【処理状況】" + i.ToString + "/" + nSaisyo.ToString + "個目のファイルを表示中"
-                renda = renda + 1
-                If renda = 10 Then renda = 0
             End If
+            renda = renda + 1
+            If renda = 10 Then renda = 0
 
             Dim FI As System.IO.FileInfo = プラリスト(i)
             Dim 更新日時 As Date = FI.LastWriteTime
@@ -170,7 +187,8 @@ Public Class ファイル検索ダイアログ
             If bOn Then
                 '範囲見る
 
-                If D1.Value > 更新日時 Or 更新日時 > D2.Value Then
+                ' The end bound is the end of D2's day, so files changed later on that day are kept.
+                If D1.Value > 更新日時 Or 更新日時 >= D2.Value.Date.AddDays(1) Then
                     Continue For
                 End If
 

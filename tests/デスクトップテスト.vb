@@ -98,6 +98,17 @@ Public Class 標準フォルダテスト
         Directory.CreateDirectory(ホーム("Pictures"))
         窓.TSBピクチャ.PerformClick()
         Assert.Equal("パスを開けませんでした" & vbCrLf & ホーム("Pictures"), 知らせ())
+        窓.TSBダウン.PerformButtonClick()
+        Dim ダウンロード = 知らせ()
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", ホーム("同期/Desktop"))
+        Try
+            パスノンシリ更新()
+            窓.TSBダウン.PerformButtonClick()
+            Assert.Equal(ダウンロード, 知らせ())
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
+            パスノンシリ更新()
+        End Try
         窓.WindowState = FormWindowState.Normal
     End Sub
 
@@ -185,5 +196,30 @@ Public Class 案内テスト
         Assert.Equal({"よく使うフォルダ。一発リンクパネル。RENDAVIA。。。VER" & GetType(SCATMAIN).Assembly.GetName().Version.ToString()},
                      答えて実行(Sub() 窓.バージョン情報ToolStripMenuItem.PerformClick()))
         Assert.Equal({"PDFを開くのを失敗しました"}, 答えて実行(Sub() 窓.Button3.PerformClick()))
+    End Sub
+End Class
+
+''' <summary>ファイル検索ダイアログ（フォルダの下のファイルを日付と語で探す）</summary>
+Public Class ファイル検索テスト
+    <Fact>
+    Public Sub 有るフォルダが一つも無ければ開いてもすぐ閉じる()
+        Using 検索 As New ファイル検索ダイアログ(ホーム("無いフォルダ"))
+            答えて実行(Sub() Assert.Equal(DialogResult.Cancel, 検索.ShowDialog()))
+        End Using
+    End Sub
+
+    ''' <summary>ここの試験は root で走るので、root にも読めない /proc/1/map_files を、根の下の読めないフォルダにする。</summary>
+    <Fact>
+    Public Sub 今日変えたファイルは終わりの日に入り読めないフォルダは飛ばす()
+        Dim 根 = ホーム("検索根")
+        Directory.CreateDirectory(根)
+        File.WriteAllText(Path.Combine(根, "今日.txt"), "")
+        Process.Start("ln", "-s /proc/1/map_files " & Path.Combine(根, "読めない")).WaitForExit()
+        Using 検索 As New ファイル検索ダイアログ(根)
+            検索.Show()
+            検索.Button3.PerformClick()
+            検索.Button1.PerformClick()
+            Assert.Contains("今日.txt", 検索.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        End Using
     End Sub
 End Class

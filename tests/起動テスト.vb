@@ -31,4 +31,13 @@ Public Class 起動テスト
                 Assert.IsType(Of 要素シリアル)(標準.LoadFromBinaryFile(データファイル))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub 秒数付きの通知パネルも待たずにクリックで閉じる()
+        Using 通知 As New 通知パネル("初回の案内", 3)
+            Dim 時計 = Stopwatch.StartNew()
+            答えて実行(Sub() 通知.ShowDialog(), Sub(f) 呼ぶ(f, "Label2_Click", f, EventArgs.Empty))
+            Assert.InRange(時計.ElapsedMilliseconds, 0, 2000)
+        End Using
+    End Sub
 End Class
