@@ -203,8 +203,8 @@ Public Class Fm並べ替え
                         End If
                     End If
                 Else
-                    ' Reorder mode rejects targets that are an ancestor or descendant of the
-                    ' source. It also rejects a target of a different kind, group versus label.
+                    ' Reorder mode rejects targets that are not siblings of the source. It also
+                    ' rejects a target of a different kind, group versus label.
                     If Not (target_node Is Nothing) AndAlso target_node IsNot source_node AndAlso 判定兄弟ノードです(source_node, target_node) Then
                         If 判定ふたつは同じクラス種ですノード比較(target_node, source_node) Then
                             If Not target_node.IsSelected Then
@@ -447,7 +447,8 @@ Public Class Fm並べ替え
 
     ''' <summary>
     ''' Returns False when either node lies above the other. The first two checks are the direct
-    ''' parent cases of the two IsChildNode checks.
+    ''' parent cases of the two IsChildNode checks. Otherwise True only when both share one parent,
+    ''' as リスト並べ替え reorders only within one list.
     ''' </summary>
     Private Shared Function 判定兄弟ノードです(親 As TreeNode, 子 As TreeNode) As Boolean
         If 子.Parent Is 親 Then
@@ -463,7 +464,7 @@ Public Class Fm並べ替え
             Return False
 
         Else
-            Return True
+            Return 親.Parent Is 子.Parent
         End If
 
     End Function

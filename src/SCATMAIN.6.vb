@@ -812,7 +812,7 @@ Partial Public Class SCATMAIN
         If buf.決定しました Then
             Dim new文字要素 As New 要素コピペラベル
 
-            new文字要素.ノンシリ更新(モジュ親父.コピペグループ)
+            new文字要素.ノンシリ更新(モジュ親父.メルアドグループ)
             new文字要素.セット文字列(buf.決定本文)
             new文字要素.タイトル = buf.決定タイトル
             new文字要素.メモ = buf.決定メモ

@@ -59,8 +59,8 @@ Partial Public Class SCATMAIN
         ElseIf e.Data.GetDataPresent("UniformResourceLocator") Then
             Console.WriteLine("アドレスドロップ")
             Dim st As String =
-        e.Data.GetData(
-        DataFormats.Text).ToString()
+        New IO.StreamReader(CType(e.Data.GetData(
+        "UniformResourceLocator"), IO.Stream), System.Text.Encoding.Default).ReadToEnd().TrimEnd(ChrW(0))
             文字列 = st
         Else
             Exit Sub

@@ -196,18 +196,19 @@ Public Class 要素コピペラベル
         Dim 上 = Cursor.Position
         座標横 = 上.X
         座標縦 = 上.Y
-        Dim コピペフォーム As New コピペ文字列登録パネル(タイトル, コピペ文字列, メモ)
-        コピペフォーム.Top = 座標縦
-        コピペフォーム.Left = 座標横
-        コピペフォーム.ShowDialog()
-        If コピペフォーム.決定しました = True Then
-            タイトル = コピペフォーム.決定タイトル
-            コピペ文字列 = コピペフォーム.決定本文
-            メモ = コピペフォーム.決定メモ
-            Return True
-        Else
-            Return False
-        End If
+        Using コピペフォーム As New コピペ文字列登録パネル(タイトル, コピペ文字列, メモ)
+            コピペフォーム.Top = 座標縦
+            コピペフォーム.Left = 座標横
+            コピペフォーム.ShowDialog()
+            If コピペフォーム.決定しました = True Then
+                タイトル = コピペフォーム.決定タイトル
+                コピペ文字列 = コピペフォーム.決定本文
+                メモ = コピペフォーム.決定メモ
+                Return True
+            Else
+                Return False
+            End If
+        End Using
     End Function
 
     Friend Function 呼出コマンドメルアドフォーム() As Boolean
@@ -215,23 +216,24 @@ Public Class 要素コピペラベル
         Dim 上 = Cursor.Position
         座標横 = 上.X
         座標縦 = 上.Y
-        Dim メルアドフォーム As New メルアド登録フォーム(タイトル, コピペ文字列, メモ, 名前)
-        メルアドフォーム.Top = 座標縦
-        メルアドフォーム.Left = 座標横
-        メルアドフォーム.ShowDialog()
-        If メルアドフォーム.削除します Then
-            モジュ親父.メルアドグループ.指定IDラベル削除(id)
-            Return True
-        End If
-        If メルアドフォーム.決定しました = True Then
-            タイトル = メルアドフォーム.決定タイトル
-            コピペ文字列 = メルアドフォーム.決定本文
-            メモ = メルアドフォーム.決定メモ
-            名前 = メルアドフォーム.決定名前
-            Return True
-        Else
-            Return False
-        End If
+        Using メルアドフォーム As New メルアド登録フォーム(タイトル, コピペ文字列, メモ, 名前)
+            メルアドフォーム.Top = 座標縦
+            メルアドフォーム.Left = 座標横
+            メルアドフォーム.ShowDialog()
+            If メルアドフォーム.削除します Then
+                モジュ親父.メルアドグループ.指定IDラベル削除(id)
+                Return True
+            End If
+            If メルアドフォーム.決定しました = True Then
+                タイトル = メルアドフォーム.決定タイトル
+                コピペ文字列 = メルアドフォーム.決定本文
+                メモ = メルアドフォーム.決定メモ
+                名前 = メルアドフォーム.決定名前
+                Return True
+            Else
+                Return False
+            End If
+        End Using
     End Function
     Friend Sub テーマ初期化()
         濃色 = Color.Transparent

@@ -74,26 +74,27 @@ Public Class コピペ文字列登録パネル
 
     Public Sub 呼出コマンドテーマ設定()
         'テーマ設定
-        Dim パ As New テーマ選択パネル
-        パ.ShowDialog()
-        If パ.決定しました Then
-            If パ.クリアしました Then
-                決定濃色 = Color.Transparent
-                決定薄色 = Color.Transparent
-                テーマ設定します = True
-            Else
-                ' Transparent means no colour was picked, so only a picked colour is taken.
-                If パ.決定濃色 <> Color.Transparent Then
-                    決定濃色 = パ.決定濃色
+        Using パ As New テーマ選択パネル
+            パ.ShowDialog()
+            If パ.決定しました Then
+                If パ.クリアしました Then
+                    決定濃色 = Color.Transparent
+                    決定薄色 = Color.Transparent
                     テーマ設定します = True
+                Else
+                    ' Transparent means no colour was picked, so only a picked colour is taken.
+                    If パ.決定濃色 <> Color.Transparent Then
+                        決定濃色 = パ.決定濃色
+                        テーマ設定します = True
+                    End If
+                    If パ.決定薄色 <> Color.Transparent Then
+                        決定薄色 = パ.決定薄色
+                        テーマ設定します = True
+                    End If
                 End If
-                If パ.決定薄色 <> Color.Transparent Then
-                    決定薄色 = パ.決定薄色
-                    テーマ設定します = True
-                End If
+                Me.Close()
             End If
-            Me.Close()
-        End If
+        End Using
     End Sub
 
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs)

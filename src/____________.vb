@@ -522,8 +522,8 @@ Public Class コピペ要素グループクラス
     ''' <summary>
     ''' All three IDs must be positive or nothing happens. A label is cloned under 新ID and added to
     ''' group 先ID. On "ムーブ" the original is then removed by 元ID, and the clone survives because its
-    ''' ID differs. The clone is added only if 先ID matches a group reachable from here. The removal
-    ''' does not depend on that.
+    ''' ID differs. Nothing changes when no group reachable from here has 先ID (when it is a label,
+    ''' say), or, for a moved group, when 先ID is that group itself or a group inside it.
     ''' </summary>
     Friend Sub グループリストドラッグドロップ(ByVal 元ID As Integer, ByVal 先ID As Integer, ByVal コピームーブ As String, ByVal 新ID As Integer)
         If 元ID > 0 Then
@@ -532,6 +532,8 @@ Public Class コピペ要素グループクラス
                     '狙いが小か大かを知る必要がある。
                     Dim 元小or大 As Integer = Me.判定存在(元ID)
                     Dim 先小or大 As Integer = Me.判定存在(先ID)
+                    '先のグループが無ければ（ラベルなど）追加できないので、何もしない
+                    If IsNothing(Me.取得グループ番号指定(先ID)) Then Return
                     Select Case 元小or大
                         Case 1
                             '元の項目を取得し、新たなidを付け直したものをコピーとして複製
@@ -549,10 +551,11 @@ Public Class コピペ要素グループクラス
                                     Call Me.番号指定でラベル除外(元ID)
                             End Select
                         ' Groups are always moved, never copied. The group is detached before it
-                        ' is re-added under 新ID. If 先ID lies inside the moved group, it can no
-                        ' longer be reached once detached, so the group is added nowhere.
+                        ' is re-added under 新ID. If 先ID lies inside the moved group, it could no
+                        ' longer be reached once detached, so nothing is done.
                         Case 2
                             Dim 大 As コピペ要素グループクラス = Me.取得グループ番号指定(元ID)
+                            If Not IsNothing(大.取得グループ番号指定(先ID)) Then Return
 
                             'グループはムーブを前提にする。コピーはしない
                             '移動元グループの番号指定を削除後、ふたたび指定して追加する

@@ -170,6 +170,14 @@ Public Class コピペ文字列登録テスト
         Assert.Equal({"一行目", "あいうえおかきくけこさしすせそたちつ.."}, g.ラベルリスト.Select(Function(l) l.タイトル))
         Assert.Equal(2, リスト窓(g).LVコピペ窓.Items.Count)
     End Sub
+
+    <Fact>
+    Public Sub テキストの無いURLだけを落とすとそのURLを登録する()
+        Dim 窓 = メイン窓()
+        Dim d As New DataObject("UniformResourceLocator", New MemoryStream(System.Text.Encoding.Default.GetBytes("https://example.jp/j16" & vbNullChar)))
+        呼ぶ(窓, "Lコピペドロップ_DragDrop", 窓, New DragEventArgs(d, 0, 0, 0, DragDropEffects.Link, DragDropEffects.Link))
+        Assert.Equal("https://example.jp/j16", モジュ親父.コピペグループ.ラベルリスト.Last().コピペ文字列)
+    End Sub
 End Class
 
 ''' <summary>J17 文字列を編集・削除する。</summary>
@@ -363,6 +371,34 @@ Public Class 並べ替えテスト
         Assert.Empty(中.ラベルリスト)
         Assert.Equal({"二度"}, 先.ラベルリスト.Select(Function(l) l.コピペ文字列))
     End Sub
+
+    <Fact>
+    Public Sub 並べ替えでは別のグループの文字列へ落としても木は変わらない()
+        Dim 甲 = 新コピペグループ("J19甲", "甲一", "甲二"), 乙 = 新コピペグループ("J19乙", "乙一", "乙二")
+        Dim tv As TreeView = Nothing
+        Dim 見た = 答えて実行(Sub() メイン窓().コマンドコピペ文字の並べ替え(),
+                Sub(f)
+                    tv = すべての部品(f).OfType(Of TreeView)().First()
+                    落として閉じる(甲.ラベルリスト(1), 乙.ラベルリスト(0), False, False)(f)
+                End Sub)
+        Assert.DoesNotContain("移動失敗", 見た)
+        Dim 子 = Function(g As コピペ要素グループクラス) tv.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Tag Is g).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text)
+        Assert.Equal({"甲一", "甲二"}, 子(甲))
+        Assert.Equal({"乙一", "乙二"}, 子(乙))
+    End Sub
+
+    <Fact>
+    Public Sub 移す先がラベルや自分の子のグループなら何も失わない()
+        Dim g = 新コピペグループ("J19失わない", "元", "先")
+        g.新規グループ追加("子")
+        Dim 根 = モジュ親父.コピペグループ
+        For Each 組 In {({g.ラベルリスト(0).id, g.ラベルリスト(1).id}), ({g.ID, g.ラベルリスト(1).id}), ({g.ID, g.グループリスト(0).ID})}
+            モジュ積上ID += 1
+            根.グループリストドラッグドロップ(組(0), 組(1), "ムーブ", モジュ積上ID)
+        Next
+        Assert.Equal({"元", "先"}, g.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Assert.Contains(g, 根.グループリスト)
+    End Sub
 End Class
 
 ''' <summary>J20 コピペやアドレスのグループをテキストにして開く。</summary>
@@ -419,6 +455,19 @@ Public Class コピペファイルテスト
         Dim 見た = 答えて実行(Sub() 窓.文字列を外部ファイルに保存ToolStripMenuItem.PerformClick(), ファイルを選ぶ(f), 答え(DialogResult.OK))
         Assert.Equal("既に同じ名前のファイルがありますので、他の名前で保存してください。", 見た.Last())
         Assert.Equal("既存", File.ReadAllText(f))
+    End Sub
+
+    <Fact>
+    Public Sub 差し替えで読み込むと文字列は読んだものになる()
+        メイン窓()
+        Dim 前 = モジュ親父.コピペグループ, 読んだ As New コピペ要素グループクラス
+        読んだ.新規登録("読んだ21")
+        Try
+            モジュ親父.読込コピペ差し替え(読んだ, 前)
+            Assert.Equal({"読んだ21"}, モジュ親父.コピペグループ.ラベルリスト.Select(Function(l) l.コピペ文字列))
+        Finally
+            モジュ親父.コピペグループ = 前
+        End Try
     End Sub
 End Class
 
@@ -581,5 +630,20 @@ Public Class アドレスファイルテスト
         Assert.Equal("J26元", 読んだ.グループ名)
         Assert.Equal({"i26@example.jp"}, 読んだ.ラベルリスト.Select(Function(l) l.コピペ文字列))
         Assert.Equal("J26元", 木ノード(読んだ).Text)
+    End Sub
+
+    <Fact>
+    Public Sub 差し替えで読み込むとアドレスは読んだものになりコピペは残る()
+        メイン窓()
+        Dim 前 = モジュ親父.メルアドグループ, 前コピペ = モジュ親父.コピペグループ, 読んだ As New コピペ要素グループクラス
+        読んだ.新規登録("j26@example.jp")
+        Try
+            モジュ親父.読込アドレス差し替え(読んだ, 前)
+            Assert.Equal({"j26@example.jp"}, モジュ親父.メルアドグループ.ラベルリスト.Select(Function(l) l.コピペ文字列))
+            Assert.Same(前コピペ, モジュ親父.コピペグループ)
+        Finally
+            モジュ親父.メルアドグループ = 前
+            モジュ親父.コピペグループ = 前コピペ
+        End Try
     End Sub
 End Class
