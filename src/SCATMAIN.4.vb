@@ -226,6 +226,10 @@ Partial Public Class SCATMAIN
 
         大Pメインパネル.Visible = False
 
+        ' The old panels are disposed, not only removed, so their window handles are freed.
+        For Each 古い窓 As コントラベル窓 In 小窓コンリスト
+            古い窓.Dispose()
+        Next
         小窓コンリスト = New List(Of コントラベル窓)
         大Pメインパネル.Controls.Clear()
 

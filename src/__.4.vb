@@ -471,10 +471,13 @@ Module 標準
 
         ' Open and Deserialize exceptions go to the caller. The stored object's types must be
         ' loadable by this program.
-        Dim obj As Object = bf.Deserialize(fs)
-
-        fs.Close()
-        fs.Dispose()
+        Dim obj As Object = Nothing
+        Try
+            obj = bf.Deserialize(fs)
+        Finally
+            fs.Close()
+            fs.Dispose()
+        End Try
 
         Return obj
     End Function
@@ -498,9 +501,12 @@ Module 標準
         Dim bf As New System.Runtime.Serialization.Formatters.
             Binary.BinaryFormatter()
 
-        bf.Serialize(fs, obj)
-        fs.Close()
-        fs.Dispose()
+        Try
+            bf.Serialize(fs, obj)
+        Finally
+            fs.Close()
+            fs.Dispose()
+        End Try
 
         Return True
     End Function

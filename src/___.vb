@@ -153,7 +153,8 @@ Imports System.Runtime.Serialization
         Return False
     End Function
     ''' <summary>
-    ''' On a match it inserts and returns at once. ノンシリ更新 runs only when no link has that id.
+    ''' On a match it inserts the link, gives it this panel as parent and a fresh id, and returns at
+    ''' once; the other links keep their ids. ノンシリ更新 runs only when no link has that id.
     ''' </summary>
     Friend Function 要素の前に挿入(ByRef 参照リンククローン As 要素リンク, ByVal 引リンクID As Integer) As Boolean
         With Me
@@ -161,6 +162,8 @@ Imports System.Runtime.Serialization
                 Dim linkF As 要素リンク = .要素リンクリスト(i)
                 If linkF.id = 引リンクID Then
                     .要素リンクリスト.Insert(i, 参照リンククローン)
+                    参照リンククローン.セット親(Me)
+                    モジュ積上ID += 1 : 参照リンククローン.id = モジュ積上ID
                     Return True
                 End If
             Next

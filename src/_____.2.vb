@@ -158,6 +158,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
                 Try
                     sb = System.Drawing.Icon.ExtractAssociatedIcon(Me.リンク先パス)
                     Me.アイコン = 標準.アイコン縮小画像取得(sb.ToBitmap)
+                    sb.Dispose()
                 Catch ex As Exception
                     Me.アイコン = My.Resources.ファイルアイコン
                 End Try

@@ -218,6 +218,8 @@ Public Class 最近フォーム
             Select Case 返エクステンション
                 ' Only shortcut files contribute targets; other entries are ignored.
                 Case ".lnk"
+                    ' The previous shortcut object is released before the variable takes the next one.
+                    If Not IsNothing(ショートカットオブジェクト) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(ショートカットオブジェクト)
                     ショートカットオブジェクト = ワシルシェル.CreateShortcut(返パス)
 
                     転パス = ショートカットオブジェクト.TargetPath
@@ -321,7 +323,7 @@ Public Class 最近フォーム
                             アイテム.SubItems.Add("ワードファイル")
                             窓05ワードツリー.Items.Add(アイテム)
                         Case ".ppt", ".pptx", ".pptm"
-                            アイテム.SubItems.Add("ワードファイル")
+                            アイテム.SubItems.Add("パワーポイントファイル")
                             窓06パワポツリー.Items.Add(アイテム)
                         Case ".mdb", ".accdb"
                             アイテム.SubItems.Add("アクセスファイル")
@@ -345,8 +347,8 @@ Public Class 最近フォーム
                         Case ".htm", ".html", ".asp", ".xml", ".css"
                             アイテム.SubItems.Add("ウェブ")
                             窓11ウェブツリー.Items.Add(アイテム)
-                        Case ".lzh", ".LHA", ".zip", ".rar", ".exe", ".bat", ".com", ".dll", ".ini"
-                            アイテム.SubItems.Add("ウェブ")
+                        Case ".lzh", ".lha", ".LHA", ".zip", ".rar", ".exe", ".bat", ".com", ".dll", ".ini"
+                            アイテム.SubItems.Add("圧縮・実行ファイル")
                             窓12やばいツリー.Items.Add(アイテム)
 
                         Case Else
@@ -370,11 +372,11 @@ Public Class 最近フォーム
             Fパネル.Controls.Add(窓04エクセルツリー)
             追加コントロールリスト.Add(窓04エクセルツリー)
         End If
-        If 窓05ワードツリー.Items.Count > 2 Then
+        If 窓05ワードツリー.Items.Count > 0 Then
             Fパネル.Controls.Add(窓05ワードツリー)
             追加コントロールリスト.Add(窓05ワードツリー)
         End If
-        If 窓06パワポツリー.Items.Count > 2 Then
+        If 窓06パワポツリー.Items.Count > 0 Then
             Fパネル.Controls.Add(窓06パワポツリー)
             追加コントロールリスト.Add(窓06パワポツリー)
         End If

@@ -269,14 +269,17 @@ Public Class 要素シリアル
                                        ' in .lnk or .url.
                                        Dim 作成先フルパス = System.IO.Path.Combine(窓パス, リンク名) & ".lnk"
                                        ' A new Shell object is made for each link and released
-                                       ' after its Save.
+                                       ' after its Save, also when the Save throws.
                                        Dim WshShell = CreateObject("WScript.Shell")
                                        Dim MyShortcut = WshShell.CreateShortcut(作成先フルパス)
-                                       MyShortcut.Description = "説明(省略可能)"
-                                       MyShortcut.TargetPath = 置き先PATH
-                                       MyShortcut.Save()
-                                       System.Runtime.InteropServices.Marshal.ReleaseComObject(MyShortcut)
-                                       System.Runtime.InteropServices.Marshal.ReleaseComObject(WshShell)
+                                       Try
+                                           MyShortcut.Description = "説明(省略可能)"
+                                           MyShortcut.TargetPath = 置き先PATH
+                                           MyShortcut.Save()
+                                       Finally
+                                           System.Runtime.InteropServices.Marshal.ReleaseComObject(MyShortcut)
+                                           System.Runtime.InteropServices.Marshal.ReleaseComObject(WshShell)
+                                       End Try
                                    Next
                                Next
                            Catch ex As Exception

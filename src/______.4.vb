@@ -454,7 +454,7 @@ Public Class 要素グループ
     End Function
     Friend Sub リンク切れ削除()
         For i As Integer = 0 To 窓要素リスト.Count - 1
-            Dim w As 要素窓 = 宣言.モジュ親父.シリ窓グループ.窓要素リスト(i)
+            Dim w As 要素窓 = 窓要素リスト(i)
             w.リンク切れ削除()
         Next
     End Sub

@@ -89,6 +89,10 @@ Public Class コンリスト窓
         ' fit the width less 20 px.
         If あLVイメージH <= 1 Then
             LVコピペ窓.View = View.List
+            ' Titles cut at a wider factor are given back whole.
+            For Each LI As ListViewItem In LVコピペ窓.Items
+                LI.Text = DirectCast(LI.Tag, 要素コピペラベル).タイトル
+            Next
         Else
             LVコピペ窓.View = View.SmallIcon
             Dim 横文字数 As Integer = 取得文字数幅指定(基準幅 - 20, LVコピペ窓.Font)

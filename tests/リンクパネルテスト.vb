@@ -190,6 +190,16 @@ Public Class リンク並べ替えテスト
         Assert.Empty(パネル("挿元").要素リンクリスト)
         Assert.Equal({"挿2", "挿1", "挿3"}, パネル("挿先").要素リンクリスト.Select(Function(l) l.表示あだ名))
     End Sub
+
+    <Fact>
+    Public Sub 前に挿入した写しはパネルを親にし新しいidを持つ()
+        Dim w = 新パネル("挿親", 試験ファイル("挿親.txt"))
+        Dim 元 = w.要素リンクリスト(0)
+        Dim 写し = 拡張.深コピ(元)
+        Assert.True(w.要素の前に挿入(写し, 元.id))
+        Assert.Equal(w.うす(), 写し.うす())
+        Assert.True(写し.id > 元.id)
+    End Sub
 End Class
 
 ''' <summary>J07 パネルの題名とリンクの表示名を変える（自作CMSパネル）。</summary>
@@ -236,8 +246,10 @@ Public Class リンク削除テスト
     <Fact>
     Public Sub パネルメニューでパネルごと消える()
         Dim w = 新パネル("消パネル", 試験ファイル("中身.txt"))
+        Dim 古い窓 = コン窓(w)
         パネルメニュー(w)
         メイン窓().ToolStripMenuItem4.PerformClick()
+        Assert.True(古い窓.IsDisposed)
         Assert.DoesNotContain(モジュ親父.シリ窓グループ.窓要素リスト, Function(x) x.タイトル = "消パネル")
         Assert.DoesNotContain(メイン窓().大Pメインパネル.Controls.OfType(Of コントラベル窓), Function(c) c.Chタイトル中.Text = "消パネル")
     End Sub
@@ -259,6 +271,19 @@ Public Class リンク削除テスト
         見た = 答えて実行(Sub() 窓.リンク切れ削除ToolStripMenuItem.PerformClick(), 答え(DialogResult.OK), 答え(DialogResult.Yes))
         Assert.Equal("15個のリンク切れがありました", 見た(0))
         Assert.Empty(パネル("切れ多数").要素リンクリスト)
+    End Sub
+
+    <Fact>
+    Public Sub 別の組のリンク切れはその組から消える()
+        Dim 切れ = 試験ファイル("組の切れ.txt")
+        Dim w As New 要素窓
+        w.追加パス(試験ファイル("組の生き.txt"))
+        w.追加パス(切れ)
+        File.Delete(切れ)
+        Dim 組 As New 要素グループ
+        組.窓要素リスト.Add(w)
+        組.リンク切れ削除()
+        Assert.Equal("組の生き", w.要素リンクリスト.Single().表示あだ名)
     End Sub
 End Class
 
