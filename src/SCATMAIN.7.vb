@@ -710,6 +710,10 @@ Partial Public Class SCATMAIN
         ルート.Tag = モジュ親父.メルアドグループ
         TVメルアド表示更新(モジュ親父.メルアドグループ, TVメルアド.Nodes)
 
+        ' The old views are disposed, not only removed, so their window handles are freed.
+        For Each 古いビュー As コンリスト窓 In コピペビューリスト
+            古いビュー.Dispose()
+        Next
         コピペビューリスト = New List(Of コンリスト窓)
         Pコピペ下.Controls.Clear()
         下コピペパネル表示更新(モジュ親父.コピペグループ, Pコピペ下)

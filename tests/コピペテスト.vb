@@ -231,6 +231,7 @@ Public Class コピペグループテスト
     <Fact>
     Public Sub 削除は二度目の確認で取り消せ二度とも了承すると消して保存する()
         Dim g = 新コピペグループ("J18削除")
+        Dim 古い窓 = リスト窓(g)
         Dim 窓 = メイン窓()
         グループメニュー(g)
         Dim 見た = 答えて実行(Sub() 窓.ToolStripMenuItem26.PerformClick(), 答え(DialogResult.Yes), 答え(DialogResult.No))
@@ -239,6 +240,7 @@ Public Class コピペグループテスト
         グループメニュー(g)
         答えて実行(Sub() 窓.ToolStripMenuItem26.PerformClick(), 答え(DialogResult.Yes), 答え(DialogResult.Yes))
         Assert.DoesNotContain(g, モジュ親父.コピペグループ.グループリスト)
+        Assert.True(古い窓.IsDisposed)
         Assert.DoesNotContain(保存済み().コピペグループ.グループリスト, Function(x) x.グループ名 = "J18削除")
     End Sub
 
