@@ -449,6 +449,7 @@ Public Class 色テーマテスト
         Dim コピ = 窓.Pコピペ下.Controls.OfType(Of コンリスト窓)().First(Function(c) c.Tag Is コピグル)
         呼ぶ(コピ, "Chタイトル右_MouseDown", コピ.Chタイトル右, New MouseEventArgs(MouseButtons.Right, 1, 1, 1, 0))
         答えて実行(Sub() 窓.ToolStripMenuItem20.PerformClick(), 見本())
+        コピ = リスト窓(コピグル)
         コピ.LVコピペ窓.Items(0).Selected = True
         Dim r = コピ.LVコピペ窓.Items(0).Bounds
         呼ぶ(コピ, "LVコピペ窓_MouseClick", コピ.LVコピペ窓, New MouseEventArgs(MouseButtons.Right, 1, r.X + 2, r.Y + 2, 0))
