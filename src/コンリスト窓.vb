@@ -84,10 +84,10 @@ Public Class コンリスト窓
     End Sub
 
     Friend Sub 画面リサイズ(基準幅 As Integer)
-        Dim あLVイメージH As Integer = CInt(参照コピペグループ.幅倍)
+        Dim 幅倍率 As Integer = CInt(参照コピペグループ.幅倍)
         ' A factor of 1 or less keeps List view. Above 1, titles are cut to the characters that
         ' fit the width less 20 px.
-        If あLVイメージH <= 1 Then
+        If 幅倍率 <= 1 Then
             LVコピペ窓.View = View.List
             ' Titles cut at a wider factor are given back whole.
             For Each LI As ListViewItem In LVコピペ窓.Items
