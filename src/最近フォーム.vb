@@ -206,7 +206,7 @@ Public Class 最近フォーム
         Dim ショートカットオブジェクト
         Dim 転パス As String
 
-        Dim ワシルシェル = CreateObject("WScript.Shell", "")
+        Dim WshShell = CreateObject("WScript.Shell", "")
         自動的に閉じるメッセージ("ショートカットパスリスト", 2)
         For Each パス In ショートカットパスリスト
 
@@ -220,7 +220,7 @@ Public Class 最近フォーム
                 Case ".lnk"
                     ' The previous shortcut object is released before the variable takes the next one.
                     If Not IsNothing(ショートカットオブジェクト) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(ショートカットオブジェクト)
-                    ショートカットオブジェクト = ワシルシェル.CreateShortcut(返パス)
+                    ショートカットオブジェクト = WshShell.CreateShortcut(返パス)
 
                     転パス = ショートカットオブジェクト.TargetPath
                     ' Shortcuts with an empty target are skipped.
@@ -238,7 +238,7 @@ Public Class 最近フォーム
             System.Runtime.InteropServices.Marshal.ReleaseComObject(ショートカットオブジェクト)
         End If
 
-        System.Runtime.InteropServices.Marshal.ReleaseComObject(ワシルシェル)
+        System.Runtime.InteropServices.Marshal.ReleaseComObject(WshShell)
 
         自動的に閉じるメッセージ("アイテムごとに整理", 2)
 
