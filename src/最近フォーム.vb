@@ -266,9 +266,9 @@ Public Class 最近フォーム
                     Dim 拡張子 As String = System.IO.Path.GetExtension(返パス)
 
                     Select Case 返
-                        Case 0
+                        Case 標準.e存在.あり
                             アイテム.ImageIndex = 0
-                        Case 1
+                        Case 標準.e存在.ファイル
 
                             Select Case 拡張子
                                 Case ""
