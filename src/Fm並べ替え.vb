@@ -142,19 +142,19 @@ Public Class Fm並べ替え
                     If TypeOf (target_node.Tag) Is 要素コピペラベル Then
                         e.Effect = DragDropEffects.None
                     ElseIf TypeOf (target_node.Tag) Is コピペ要素グループクラス Then
-                        ' 人切替時間 is a Static local, so it keeps its value across DragOver calls for
+                        ' 切替時間 is a Static local, so it keeps its value across DragOver calls for
                         ' the life of this form. It is the start of the current hover timing.
-                        Static 人切替時間 As Date = Date.Now
-                        With 人切替時間
+                        Static 切替時間 As Date = Date.Now
+                        With 切替時間
                             Dim res As Integer
-                            res = Date.Now.Subtract(人切替時間).TotalMilliseconds
+                            res = Date.Now.Subtract(切替時間).TotalMilliseconds
                             ' If more than 1800 ms have passed since the last reset, timing
                             ' restarts. Example: a new drag 5 s after the last toggle gives res =
                             ' 5000, which resets it, so nothing expands at once.
-                            If res > 1800 Then 人切替時間 = Date.Now
+                            If res > 1800 Then 切替時間 = Date.Now
 
-                            res = Date.Now.Subtract(人切替時間).TotalMilliseconds
-                            If res > 1800 Then 人切替時間 = Date.Now
+                            res = Date.Now.Subtract(切替時間).TotalMilliseconds
+                            If res > 1800 Then 切替時間 = Date.Now
 
                             ' While the pointer stays on a group, DragOver keeps firing. From 1000
                             ' ms after the reset the group is toggled open or closed, and timing
@@ -172,20 +172,20 @@ Public Class Fm並べ替え
                                         target_node.Collapse()
                                 End Select
 
-                                人切替時間 = Date.Now
+                                切替時間 = Date.Now
                             ElseIf res >= 350 Then
 
                                 'ローダウン時 表示更新
                                 If Not target_node.PrevVisibleNode Is Nothing AndAlso target_node.PrevVisibleNode.IsVisible = False Then
                                     target_node.PrevVisibleNode.EnsureVisible()
-                                    人切替時間 = Date.Now
+                                    切替時間 = Date.Now
                                 End If
 
 
                                 'ハイアップ時 表示更新
                                 If Not target_node.NextVisibleNode Is Nothing AndAlso target_node.NextVisibleNode.IsVisible = False Then
                                     target_node.NextVisibleNode.EnsureVisible()
-                                    人切替時間 = Date.Now
+                                    切替時間 = Date.Now
                                 End If
 
                             End If
