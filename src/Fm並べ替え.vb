@@ -161,8 +161,7 @@ Public Class Fm並べ替え
                             ' restarts. Between 350 and 999 ms, a hidden neighbour is scrolled
                             ' into view instead.
                             If res >= 1000 Then
-                                Dim bfDoesNodeExpand = target_node.IsExpanded
-                                Select Case bfDoesNodeExpand
+                                Select Case target_node.IsExpanded
                                     Case False
                                         target_node.Expand()
 
