@@ -29,40 +29,40 @@ Public Class キーボードフォーム
         Chコントロール.Visible = False
 
         Select Case 処理番号
-            Case 11
+            Case イベント種別.ホットキー起動
                 L押しながら.Text = "修飾キーなしで登録"
-            Case 12
+            Case イベント種別.ホットキーコピー
                 Chコントロール.Visible = True
                 L押しながら.Text = "Ctrl を押しながら"
-            Case 13
+            Case イベント種別.ホットキーシフト
                 Chシフト.Visible = True
                 L押しながら.Text = "Shift を押しながら"
-            Case 111
+            Case イベント種別.ボタン起動
                 L押しながら.Text = "修飾キーなしで登録"
-            Case 112
+            Case イベント種別.ボタンコピー
                 Chコントロール.Visible = True
                 L押しながら.Text = "Ctrl を押しながら"
-            Case 113
+            Case イベント種別.ボタンシフト
                 Chシフト.Visible = True
                 L押しながら.Text = "Shift を押しながら"
-            Case 21
+            Case イベント種別.ホットグロー起動
                 Chシフト.Visible = True
                 Chコントロール.Visible = True
                 L押しながら.Text = "Ctrl + Shift を押しながら"
-            Case 22
+            Case イベント種別.ホットグローコピー
                 Chコントロール.Visible = True
                 L押しながら.Text = "Ctrl を押しながら" & vbCrLf & "※他アプリとの競合注意！"
-            Case 23
+            Case イベント種別.ホットグローシフト
                 Chシフト.Visible = True
                 L押しながら.Text = "Shift を押しながら" & vbCrLf & "※他アプリとの競合注意！"
-            Case 121
+            Case イベント種別.ボタングロー起動
                 Chシフト.Visible = True
                 Chコントロール.Visible = True
                 L押しながら.Text = "Ctrl + Shift を押しながら"
-            Case 122
+            Case イベント種別.ボタングローコピー
                 Chコントロール.Visible = True
                 L押しながら.Text = "Ctrl を押しながら" & vbCrLf & "※他アプリとの競合注意！"
-            Case 123
+            Case イベント種別.ボタングローシフト
                 Chシフト.Visible = True
                 L押しながら.Text = "Shift を押しながら" & vbCrLf & "※他アプリとの競合注意！"
         End Select
@@ -79,34 +79,34 @@ Public Class キーボードフォーム
         ' modes with the side buttons would leave highlights or disabled keys from the previous
         ' mode. The Ctrl modes then disable the risky keys again after their display update.
         Select Case 処理番号
-            Case 11, 111
+            Case イベント種別.ホットキー起動, イベント種別.ボタン起動
                 ホットキー表示更新()
                 Bノーマル.ForeColor = Color.Magenta
-            Case 12, 112
+            Case イベント種別.ホットキーコピー, イベント種別.ボタンコピー
                 ホットキコ表示更新()
                 Bコントロール同時.ForeColor = Color.Magenta
                 やばいボタン無効化()
-            Case 13, 113
+            Case イベント種別.ホットキーシフト, イベント種別.ボタンシフト
                 ホットキシ表示更新()
                 Bシフト同時.ForeColor = Color.Magenta
-            Case 21, 121
+            Case イベント種別.ホットグロー起動, イベント種別.ボタングロー起動
                 ホットグロ表示更新()
                 Bノーマル.ForeColor = Color.Magenta
-            Case 22, 122
+            Case イベント種別.ホットグローコピー, イベント種別.ボタングローコピー
                 ホットグコ表示更新()
                 Bコントロール同時.ForeColor = Color.Magenta
                 やばいボタン無効化()
-            Case 23, 123
+            Case イベント種別.ホットグローシフト, イベント種別.ボタングローシフト
                 ホットグシ表示更新()
                 Bシフト同時.ForeColor = Color.Magenta
         End Select
         ' Bノーマル's text follows the scope. It reads as a single key for local and as Ctrl+Shift for
         ' global, matching what the last digit 1 means in each scope.
         Select Case 処理番号
-            Case 11, 12, 13, 111, 112, 113
+            Case イベント種別.ホットキー起動, イベント種別.ホットキーコピー, イベント種別.ホットキーシフト, イベント種別.ボタン起動, イベント種別.ボタンコピー, イベント種別.ボタンシフト
                 Bノーマル.Text = "単独ボタンで登録します"
                 Lラベル.Text = "ローカルホットキーに登録するボタンを選んでください"
-            Case 21, 22, 23, 121, 122, 123
+            Case イベント種別.ホットグロー起動, イベント種別.ホットグローコピー, イベント種別.ホットグローシフト, イベント種別.ボタングロー起動, イベント種別.ボタングローコピー, イベント種別.ボタングローシフト
                 Bノーマル.Text = "Ctrl + Shft キーを同時に押しながら"
                 Lラベル.Text = "グローバルホットキーに登録するボタンを選んでください"
         End Select
@@ -775,40 +775,40 @@ Public Class キーボードフォーム
     ''' </summary>
     Private Sub Bノーマル_Click(sender As Object, e As EventArgs) Handles Bノーマル.Click
         Select Case 作業番号
-            Case 11, 12, 13
-                セット種別(11)
-            Case 21, 22, 23
-                セット種別(21)
-            Case 111, 112, 113
-                セット種別(111)
-            Case 121, 122, 123
-                セット種別(121)
+            Case イベント種別.ホットキー起動, イベント種別.ホットキーコピー, イベント種別.ホットキーシフト
+                セット種別(イベント種別.ホットキー起動)
+            Case イベント種別.ホットグロー起動, イベント種別.ホットグローコピー, イベント種別.ホットグローシフト
+                セット種別(イベント種別.ホットグロー起動)
+            Case イベント種別.ボタン起動, イベント種別.ボタンコピー, イベント種別.ボタンシフト
+                セット種別(イベント種別.ボタン起動)
+            Case イベント種別.ボタングロー起動, イベント種別.ボタングローコピー, イベント種別.ボタングローシフト
+                セット種別(イベント種別.ボタングロー起動)
         End Select
     End Sub
 
     Private Sub Bコントロール同時_Click(sender As Object, e As EventArgs) Handles Bコントロール同時.Click
         Select Case 作業番号
-            Case 11, 12, 13
-                セット種別(12)
-            Case 21, 22, 23
-                セット種別(22)
-            Case 111, 112, 113
-                セット種別(112)
-            Case 121, 122, 123
-                セット種別(122)
+            Case イベント種別.ホットキー起動, イベント種別.ホットキーコピー, イベント種別.ホットキーシフト
+                セット種別(イベント種別.ホットキーコピー)
+            Case イベント種別.ホットグロー起動, イベント種別.ホットグローコピー, イベント種別.ホットグローシフト
+                セット種別(イベント種別.ホットグローコピー)
+            Case イベント種別.ボタン起動, イベント種別.ボタンコピー, イベント種別.ボタンシフト
+                セット種別(イベント種別.ボタンコピー)
+            Case イベント種別.ボタングロー起動, イベント種別.ボタングローコピー, イベント種別.ボタングローシフト
+                セット種別(イベント種別.ボタングローコピー)
         End Select
     End Sub
 
     Private Sub Bシフト同時_Click(sender As Object, e As EventArgs) Handles Bシフト同時.Click
         Select Case 作業番号
-            Case 11, 12, 13
-                セット種別(13)
-            Case 21, 22, 23
-                セット種別(23)
-            Case 111, 112, 113
-                セット種別(113)
-            Case 121, 122, 123
-                セット種別(123)
+            Case イベント種別.ホットキー起動, イベント種別.ホットキーコピー, イベント種別.ホットキーシフト
+                セット種別(イベント種別.ホットキーシフト)
+            Case イベント種別.ホットグロー起動, イベント種別.ホットグローコピー, イベント種別.ホットグローシフト
+                セット種別(イベント種別.ホットグローシフト)
+            Case イベント種別.ボタン起動, イベント種別.ボタンコピー, イベント種別.ボタンシフト
+                セット種別(イベント種別.ボタンシフト)
+            Case イベント種別.ボタングロー起動, イベント種別.ボタングローコピー, イベント種別.ボタングローシフト
+                セット種別(イベント種別.ボタングローシフト)
         End Select
     End Sub
 
@@ -818,30 +818,30 @@ Public Class キーボードフォーム
     ''' </summary>
     Private Sub L押しながら_Click(sender As Object, e As EventArgs) Handles L押しながら.Click
         Select Case 作業番号
-            Case 11
-                セット種別(12)
-            Case 12
-                セット種別(13)
-            Case 13
-                セット種別(11)
-            Case 21
-                セット種別(22)
-            Case 22
-                セット種別(23)
-            Case 23
-                セット種別(21)
-            Case 111
-                セット種別(112)
-            Case 112
-                セット種別(113)
-            Case 113
-                セット種別(111)
-            Case 121
-                セット種別(122)
-            Case 122
-                セット種別(123)
-            Case 123
-                セット種別(121)
+            Case イベント種別.ホットキー起動
+                セット種別(イベント種別.ホットキーコピー)
+            Case イベント種別.ホットキーコピー
+                セット種別(イベント種別.ホットキーシフト)
+            Case イベント種別.ホットキーシフト
+                セット種別(イベント種別.ホットキー起動)
+            Case イベント種別.ホットグロー起動
+                セット種別(イベント種別.ホットグローコピー)
+            Case イベント種別.ホットグローコピー
+                セット種別(イベント種別.ホットグローシフト)
+            Case イベント種別.ホットグローシフト
+                セット種別(イベント種別.ホットグロー起動)
+            Case イベント種別.ボタン起動
+                セット種別(イベント種別.ボタンコピー)
+            Case イベント種別.ボタンコピー
+                セット種別(イベント種別.ボタンシフト)
+            Case イベント種別.ボタンシフト
+                セット種別(イベント種別.ボタン起動)
+            Case イベント種別.ボタングロー起動
+                セット種別(イベント種別.ボタングローコピー)
+            Case イベント種別.ボタングローコピー
+                セット種別(イベント種別.ボタングローシフト)
+            Case イベント種別.ボタングローシフト
+                セット種別(イベント種別.ボタングロー起動)
         End Select
     End Sub
 End Class
