@@ -15,27 +15,27 @@ Public Class ホットボタン種類選択フォーム
     End Sub
 
     Private Sub Bローカル単独_Click(sender As Object, e As EventArgs) Handles Bローカル単独.Click
-        決定(11)
+        決定(イベント種別.ホットキー起動)
     End Sub
 
     Private Sub Bローカルコントロール_Click(sender As Object, e As EventArgs) Handles Bローカルコントロール.Click
-        決定(12)
+        決定(イベント種別.ホットキーコピー)
     End Sub
 
     Private Sub Bローカルシフト_Click(sender As Object, e As EventArgs) Handles Bローカルシフト.Click
-        決定(13)
+        決定(イベント種別.ホットキーシフト)
     End Sub
 
     Private Sub Bグローバルコントロールシフト_Click(sender As Object, e As EventArgs) Handles Bグローバルコントロールシフト.Click
-        決定(21)
+        決定(イベント種別.ホットグロー起動)
     End Sub
 
     Private Sub Bグローバルコントロール_Click(sender As Object, e As EventArgs) Handles Bグローバルコントロール.Click
-        決定(22)
+        決定(イベント種別.ホットグローコピー)
     End Sub
 
     Private Sub Bグローバルシフト_Click(sender As Object, e As EventArgs) Handles Bグローバルシフト.Click
-        決定(23)
+        決定(イベント種別.ホットグローシフト)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
