@@ -16,7 +16,7 @@ Partial Public Class 登録ホットキークラス
         ' match, so results from all six searches can be concatenated.
         For Each Me個別 In 登録グロリスト
             If Me個別.文字列 = 引文字列 Then
-                Return "■［Windowsホットキー］Ctrl+Shift+" & 取得文字列キーを文字で表現(CType(Me個別.キーボタン, Keys)) & vbCrLf
+                Return "■［Windowsホットキー］Ctrl+Shift+" & 取得文字列キーを文字で表現(Me個別.キーボタン) & vbCrLf
             End If
         Next
         Return ""
@@ -29,7 +29,7 @@ Partial Public Class 登録ホットキークラス
         ' Same search over the global Ctrl list.
         For Each Me個別 In 登録グコリスト
             If Me個別.文字列 = 引文字列 Then
-                Return "■［Windowsホットキー］Ctrl+" & 取得文字列キーを文字で表現(CType(Me個別.キーボタン, Keys)) & vbCrLf
+                Return "■［Windowsホットキー］Ctrl+" & 取得文字列キーを文字で表現(Me個別.キーボタン) & vbCrLf
             End If
         Next
         Return ""
@@ -42,7 +42,7 @@ Partial Public Class 登録ホットキークラス
         ' Same search over the global Shift list.
         For Each Me個別 In 登録グシリスト
             If Me個別.文字列 = 引文字列 Then
-                Return "■［Windowsホットキー］Shift+" & 取得文字列キーを文字で表現(CType(Me個別.キーボタン, Keys)) & vbCrLf
+                Return "■［Windowsホットキー］Shift+" & 取得文字列キーを文字で表現(Me個別.キーボタン) & vbCrLf
             End If
         Next
         Return ""
@@ -57,7 +57,7 @@ Partial Public Class 登録ホットキークラス
         ' Same search over the local list of keys pressed without a modifier.
         For Each Me個別 In 登録キーリスト
             If Me個別.文字列 = 引文字列 Then
-                Return "■［Appホットキー］" & 取得文字列キーを文字で表現(CType(Me個別.キーボタン, Keys)) & vbCrLf
+                Return "■［Appホットキー］" & 取得文字列キーを文字で表現(Me個別.キーボタン) & vbCrLf
             End If
         Next
         Return ""
@@ -70,7 +70,7 @@ Partial Public Class 登録ホットキークラス
         ' Same search over the local Ctrl list.
         For Each Me個別 In 登録キコリスト
             If Me個別.文字列 = 引文字列 Then
-                Return "■［Appホットキー］Ctrl+" & 取得文字列キーを文字で表現(CType(Me個別.キーボタン, Keys)) & vbCrLf
+                Return "■［Appホットキー］Ctrl+" & 取得文字列キーを文字で表現(Me個別.キーボタン) & vbCrLf
             End If
         Next
         Return ""
@@ -83,7 +83,7 @@ Partial Public Class 登録ホットキークラス
         ' Same search over the local Shift list.
         For Each Me個別 In 登録キシリスト
             If Me個別.文字列 = 引文字列 Then
-                Return "■［Appホットキー］Shift+" & 取得文字列キーを文字で表現(CType(Me個別.キーボタン, Keys)) & vbCrLf
+                Return "■［Appホットキー］Shift+" & 取得文字列キーを文字で表現(Me個別.キーボタン) & vbCrLf
             End If
         Next
         Return ""
