@@ -164,9 +164,9 @@ Partial Public Class 登録ホットキークラス
         ' Only KeyCode is compared, not the modifier state. The caller must pick the plain, Ctrl
         ' or Shift variant, and the first matching entry wins.
         If 登録キーリスト.Count > 0 Then
-            For Each Me登録僧 In 登録キーリスト
-                If e.KeyCode = Me登録僧.キーボタン Then
-                    Return Me登録僧.文字列
+            For Each btn In 登録キーリスト
+                If e.KeyCode = btn.キーボタン Then
+                    Return btn.文字列
                 End If
             Next
         End If
@@ -176,9 +176,9 @@ Partial Public Class 登録ホットキークラス
     Friend Function 判定キコ文字列(e As System.Windows.Forms.KeyEventArgs) As String
         ' Same lookup as above, against the Ctrl list.
         If 登録キコリスト.Count > 0 Then
-            For Each Me登録僧 In 登録キコリスト
-                If e.KeyCode = Me登録僧.キーボタン Then
-                    Return Me登録僧.文字列
+            For Each btn In 登録キコリスト
+                If e.KeyCode = btn.キーボタン Then
+                    Return btn.文字列
                 End If
             Next
         End If
@@ -188,9 +188,9 @@ Partial Public Class 登録ホットキークラス
     Friend Function 判定キシ文字列(e As System.Windows.Forms.KeyEventArgs) As String
         ' Same lookup as above, against the Shift list.
         If 登録キシリスト.Count > 0 Then
-            For Each Me登録僧 In 登録キシリスト
-                If e.KeyCode = Me登録僧.キーボタン Then
-                    Return Me登録僧.文字列
+            For Each btn In 登録キシリスト
+                If e.KeyCode = btn.キーボタン Then
+                    Return btn.文字列
                 End If
             Next
         End If
@@ -248,12 +248,12 @@ Partial Public Class 登録ホットキークラス
     Friend Sub 登録内容をテキストで表示新()
         Dim s As String = ホットキー登録内容文字列新()
 
-        Dim t1 As String = "ホットキー登録内容新.txt"
+        Dim ファイル名 As String = "ホットキー登録内容新.txt"
         Dim openDir As String = パス_フォルダ_マイドキュ内アプリ()
 
 
         '拡張セーブ
-        Dim filePath As String = System.IO.Path.Combine(openDir, t1)
+        Dim filePath As String = System.IO.Path.Combine(openDir, ファイル名)
         Dim writer As System.IO.StreamWriter
         ' Overwrites any earlier report (append is False) and writes it as Shift-JIS, so it should
         ' be opened with that encoding.
