@@ -22,641 +22,485 @@ Partial Public Class 登録ホットキークラス
             ' Keys.D0 through Keys.D9 are the digit keys on the main row of the keyboard. The
             ' numeric keypad has separate Keys values such as NumPad0, which none of these lists
             ' uses.
-            Dim I = New ボタンセットクラス(Keys.D0, キー0)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D0, キー0))
         End If
         If キー1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D1, キー1)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D1, キー1))
         End If
         If キー2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D2, キー2)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D2, キー2))
         End If
         If キー3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D3, キー3)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D3, キー3))
         End If
         If キー4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D4, キー4)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D4, キー4))
         End If
         If キー5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D5, キー5)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D5, キー5))
         End If
         If キー6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D6, キー6)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D6, キー6))
         End If
         If キー7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D7, キー7)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D7, キー7))
         End If
         If キー8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D8, キー8)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D8, キー8))
         End If
         If キー9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D9, キー9)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D9, キー9))
         End If
         ' Letter keys follow the digits. The Keys value passed here has no modifier flags combined
         ' into it.
         If キーA <> "" Then
-            Dim I = New ボタンセットクラス(Keys.A, キーA)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.A, キーA))
         End If
         If キーB <> "" Then
-            Dim I = New ボタンセットクラス(Keys.B, キーB)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.B, キーB))
         End If
         If キーC <> "" Then
-            Dim I = New ボタンセットクラス(Keys.C, キーC)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.C, キーC))
         End If
         If キーD <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D, キーD)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.D, キーD))
         End If
         If キーE <> "" Then
-            Dim I = New ボタンセットクラス(Keys.E, キーE)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.E, キーE))
         End If
         If キーF <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F, キーF)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F, キーF))
         End If
         If キーG <> "" Then
-            Dim I = New ボタンセットクラス(Keys.G, キーG)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.G, キーG))
         End If
         If キーH <> "" Then
-            Dim I = New ボタンセットクラス(Keys.H, キーH)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.H, キーH))
         End If
         If キーI <> "" Then
-            Dim I = New ボタンセットクラス(Keys.I, キーI)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.I, キーI))
         End If
         If キーJ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.J, キーJ)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.J, キーJ))
         End If
         If キーK <> "" Then
-            Dim I = New ボタンセットクラス(Keys.K, キーK)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.K, キーK))
         End If
         If キーL <> "" Then
-            Dim I = New ボタンセットクラス(Keys.L, キーL)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.L, キーL))
         End If
         If キーM <> "" Then
-            Dim I = New ボタンセットクラス(Keys.M, キーM)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.M, キーM))
         End If
         If キーN <> "" Then
-            Dim I = New ボタンセットクラス(Keys.N, キーN)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.N, キーN))
         End If
         If キーO <> "" Then
-            Dim I = New ボタンセットクラス(Keys.O, キーO)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.O, キーO))
         End If
         If キーP <> "" Then
-            Dim I = New ボタンセットクラス(Keys.P, キーP)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.P, キーP))
         End If
         If キーQ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Q, キーQ)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.Q, キーQ))
         End If
         If キーR <> "" Then
-            Dim I = New ボタンセットクラス(Keys.R, キーR)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.R, キーR))
         End If
         If キーS <> "" Then
-            Dim I = New ボタンセットクラス(Keys.S, キーS)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.S, キーS))
         End If
         If キーT <> "" Then
-            Dim I = New ボタンセットクラス(Keys.T, キーT)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.T, キーT))
         End If
         If キーU <> "" Then
-            Dim I = New ボタンセットクラス(Keys.U, キーU)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.U, キーU))
         End If
         If キーV <> "" Then
-            Dim I = New ボタンセットクラス(Keys.V, キーV)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.V, キーV))
         End If
         If キーW <> "" Then
-            Dim I = New ボタンセットクラス(Keys.W, キーW)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.W, キーW))
         End If
         If キーX <> "" Then
-            Dim I = New ボタンセットクラス(Keys.X, キーX)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.X, キーX))
         End If
         If キーY <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Y, キーY)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.Y, キーY))
         End If
         If キーZ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Z, キーZ)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.Z, キーZ))
         End If
         ' Function keys F1 to F12 follow the letters. They are the only function keys read, so F13
         ' and above can never be bound through this method.
         If キーF1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F1, キーF1)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F1, キーF1))
         End If
         If キーF2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F2, キーF2)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F2, キーF2))
         End If
         If キーF3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F3, キーF3)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F3, キーF3))
         End If
         If キーF4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F4, キーF4)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F4, キーF4))
         End If
         If キーF5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F5, キーF5)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F5, キーF5))
         End If
         If キーF6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F6, キーF6)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F6, キーF6))
         End If
         If キーF7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F7, キーF7)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F7, キーF7))
         End If
         If キーF8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F8, キーF8)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F8, キーF8))
         End If
         If キーF9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F9, キーF9)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F9, キーF9))
         End If
         If キーF10 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F10, キーF10)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F10, キーF10))
         End If
         If キーF11 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F11, キーF11)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F11, キーF11))
         End If
         If キーF12 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F12, キーF12)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.F12, キーF12))
         End If
         ' The arrow keys come last. The order of the blocks sets the order of each list, and so
         ' the order in which 実行内容登録 runs and, for the first list, the order of the console output.
         If キー上 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Up, キー上)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.Up, キー上))
         End If
         If キー下 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Down, キー下)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.Down, キー下))
         End If
         If キー左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, キー左)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.Left, キー左))
         End If
         If キー右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, キー右)
-            登録キーリスト.Add(I)
+            登録キーリスト.Add(New ボタンセットクラス(Keys.Right, キー右))
         End If
 
         登録キコリスト = New List(Of ボタンセットクラス)
         ' The second list repeats the same 52 checks against the キコ settings. It is a separate
         ' list object, so a key set in both 登録キーリスト and 登録キコリスト produces two independent bindings.
         If キコ0 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D0, キコ0)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D0, キコ0))
         End If
         If キコ1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D1, キコ1)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D1, キコ1))
         End If
         If キコ2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D2, キコ2)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D2, キコ2))
         End If
         If キコ3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D3, キコ3)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D3, キコ3))
         End If
         If キコ4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D4, キコ4)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D4, キコ4))
         End If
         If キコ5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D5, キコ5)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D5, キコ5))
         End If
         If キコ6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D6, キコ6)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D6, キコ6))
         End If
         If キコ7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D7, キコ7)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D7, キコ7))
         End If
         If キコ8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D8, キコ8)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D8, キコ8))
         End If
         If キコ9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D9, キコ9)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D9, キコ9))
         End If
         If キコA <> "" Then
-            Dim I = New ボタンセットクラス(Keys.A, キコA)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.A, キコA))
         End If
         If キコB <> "" Then
-            Dim I = New ボタンセットクラス(Keys.B, キコB)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.B, キコB))
         End If
         If キコC <> "" Then
-            Dim I = New ボタンセットクラス(Keys.C, キコC)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.C, キコC))
         End If
         If キコD <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D, キコD)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.D, キコD))
         End If
         If キコE <> "" Then
-            Dim I = New ボタンセットクラス(Keys.E, キコE)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.E, キコE))
         End If
         If キコF <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F, キコF)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F, キコF))
         End If
         If キコG <> "" Then
-            Dim I = New ボタンセットクラス(Keys.G, キコG)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.G, キコG))
         End If
         If キコH <> "" Then
-            Dim I = New ボタンセットクラス(Keys.H, キコH)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.H, キコH))
         End If
         If キコI <> "" Then
-            Dim I = New ボタンセットクラス(Keys.I, キコI)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.I, キコI))
         End If
         If キコJ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.J, キコJ)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.J, キコJ))
         End If
         If キコK <> "" Then
-            Dim I = New ボタンセットクラス(Keys.K, キコK)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.K, キコK))
         End If
         If キコL <> "" Then
-            Dim I = New ボタンセットクラス(Keys.L, キコL)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.L, キコL))
         End If
         If キコM <> "" Then
-            Dim I = New ボタンセットクラス(Keys.M, キコM)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.M, キコM))
         End If
         If キコN <> "" Then
-            Dim I = New ボタンセットクラス(Keys.N, キコN)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.N, キコN))
         End If
         If キコO <> "" Then
-            Dim I = New ボタンセットクラス(Keys.O, キコO)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.O, キコO))
         End If
         If キコP <> "" Then
-            Dim I = New ボタンセットクラス(Keys.P, キコP)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.P, キコP))
         End If
         If キコQ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Q, キコQ)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.Q, キコQ))
         End If
         If キコR <> "" Then
-            Dim I = New ボタンセットクラス(Keys.R, キコR)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.R, キコR))
         End If
         If キコS <> "" Then
-            Dim I = New ボタンセットクラス(Keys.S, キコS)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.S, キコS))
         End If
         If キコT <> "" Then
-            Dim I = New ボタンセットクラス(Keys.T, キコT)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.T, キコT))
         End If
         If キコU <> "" Then
-            Dim I = New ボタンセットクラス(Keys.U, キコU)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.U, キコU))
         End If
         If キコV <> "" Then
-            Dim I = New ボタンセットクラス(Keys.V, キコV)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.V, キコV))
         End If
         If キコW <> "" Then
-            Dim I = New ボタンセットクラス(Keys.W, キコW)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.W, キコW))
         End If
         If キコX <> "" Then
-            Dim I = New ボタンセットクラス(Keys.X, キコX)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.X, キコX))
         End If
         If キコY <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Y, キコY)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.Y, キコY))
         End If
         If キコZ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Z, キコZ)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.Z, キコZ))
         End If
         If キコF1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F1, キコF1)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F1, キコF1))
         End If
         If キコF2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F2, キコF2)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F2, キコF2))
         End If
         If キコF3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F3, キコF3)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F3, キコF3))
         End If
         If キコF4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F4, キコF4)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F4, キコF4))
         End If
         If キコF5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F5, キコF5)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F5, キコF5))
         End If
         If キコF6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F6, キコF6)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F6, キコF6))
         End If
         If キコF7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F7, キコF7)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F7, キコF7))
         End If
         If キコF8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F8, キコF8)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F8, キコF8))
         End If
         If キコF9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F9, キコF9)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F9, キコF9))
         End If
         If キコF10 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F10, キコF10)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F10, キコF10))
         End If
         If キコF11 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F11, キコF11)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F11, キコF11))
         End If
         If キコF12 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F12, キコF12)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.F12, キコF12))
         End If
         If キコ上 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Up, キコ上)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.Up, キコ上))
         End If
         If キコ下 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Down, キコ下)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.Down, キコ下))
         End If
         If キコ左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, キコ左)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.Left, キコ左))
         End If
         If キコ右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, キコ右)
-            登録キコリスト.Add(I)
+            登録キコリスト.Add(New ボタンセットクラス(Keys.Right, キコ右))
         End If
 
         登録キシリスト = New List(Of ボタンセットクラス)
         ' Third list, built from the キシ settings with the same key set and order.
         If キシ0 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D0, キシ0)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D0, キシ0))
         End If
         If キシ1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D1, キシ1)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D1, キシ1))
         End If
         If キシ2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D2, キシ2)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D2, キシ2))
         End If
         If キシ3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D3, キシ3)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D3, キシ3))
         End If
         If キシ4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D4, キシ4)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D4, キシ4))
         End If
         If キシ5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D5, キシ5)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D5, キシ5))
         End If
         If キシ6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D6, キシ6)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D6, キシ6))
         End If
         If キシ7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D7, キシ7)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D7, キシ7))
         End If
         If キシ8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D8, キシ8)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D8, キシ8))
         End If
         If キシ9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D9, キシ9)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D9, キシ9))
         End If
         If キシA <> "" Then
-            Dim I = New ボタンセットクラス(Keys.A, キシA)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.A, キシA))
         End If
         If キシB <> "" Then
-            Dim I = New ボタンセットクラス(Keys.B, キシB)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.B, キシB))
         End If
         If キシC <> "" Then
-            Dim I = New ボタンセットクラス(Keys.C, キシC)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.C, キシC))
         End If
         If キシD <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D, キシD)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.D, キシD))
         End If
         If キシE <> "" Then
-            Dim I = New ボタンセットクラス(Keys.E, キシE)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.E, キシE))
         End If
         If キシF <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F, キシF)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F, キシF))
         End If
         If キシG <> "" Then
-            Dim I = New ボタンセットクラス(Keys.G, キシG)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.G, キシG))
         End If
         If キシH <> "" Then
-            Dim I = New ボタンセットクラス(Keys.H, キシH)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.H, キシH))
         End If
         If キシI <> "" Then
-            Dim I = New ボタンセットクラス(Keys.I, キシI)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.I, キシI))
         End If
         If キシJ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.J, キシJ)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.J, キシJ))
         End If
         If キシK <> "" Then
-            Dim I = New ボタンセットクラス(Keys.K, キシK)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.K, キシK))
         End If
         If キシL <> "" Then
-            Dim I = New ボタンセットクラス(Keys.L, キシL)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.L, キシL))
         End If
         If キシM <> "" Then
-            Dim I = New ボタンセットクラス(Keys.M, キシM)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.M, キシM))
         End If
         If キシN <> "" Then
-            Dim I = New ボタンセットクラス(Keys.N, キシN)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.N, キシN))
         End If
         If キシO <> "" Then
-            Dim I = New ボタンセットクラス(Keys.O, キシO)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.O, キシO))
         End If
         If キシP <> "" Then
-            Dim I = New ボタンセットクラス(Keys.P, キシP)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.P, キシP))
         End If
         If キシQ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Q, キシQ)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.Q, キシQ))
         End If
         If キシR <> "" Then
-            Dim I = New ボタンセットクラス(Keys.R, キシR)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.R, キシR))
         End If
         If キシS <> "" Then
-            Dim I = New ボタンセットクラス(Keys.S, キシS)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.S, キシS))
         End If
         If キシT <> "" Then
-            Dim I = New ボタンセットクラス(Keys.T, キシT)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.T, キシT))
         End If
         If キシU <> "" Then
-            Dim I = New ボタンセットクラス(Keys.U, キシU)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.U, キシU))
         End If
         If キシV <> "" Then
-            Dim I = New ボタンセットクラス(Keys.V, キシV)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.V, キシV))
         End If
         If キシW <> "" Then
-            Dim I = New ボタンセットクラス(Keys.W, キシW)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.W, キシW))
         End If
         If キシX <> "" Then
-            Dim I = New ボタンセットクラス(Keys.X, キシX)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.X, キシX))
         End If
         If キシY <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Y, キシY)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.Y, キシY))
         End If
         If キシZ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Z, キシZ)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.Z, キシZ))
         End If
         If キシF1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F1, キシF1)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F1, キシF1))
         End If
         If キシF2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F2, キシF2)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F2, キシF2))
         End If
         If キシF3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F3, キシF3)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F3, キシF3))
         End If
         If キシF4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F4, キシF4)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F4, キシF4))
         End If
         If キシF5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F5, キシF5)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F5, キシF5))
         End If
         If キシF6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F6, キシF6)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F6, キシF6))
         End If
         If キシF7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F7, キシF7)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F7, キシF7))
         End If
         If キシF8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F8, キシF8)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F8, キシF8))
         End If
         If キシF9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F9, キシF9)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F9, キシF9))
         End If
         If キシF10 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F10, キシF10)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F10, キシF10))
         End If
         If キシF11 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F11, キシF11)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F11, キシF11))
         End If
         If キシF12 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F12, キシF12)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.F12, キシF12))
         End If
         If キシ上 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Up, キシ上)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.Up, キシ上))
         End If
         If キシ下 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Down, キシ下)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.Down, キシ下))
         End If
         If キシ左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, キシ左)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.Left, キシ左))
         End If
         If キシ右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, キシ右)
-            登録キシリスト.Add(I)
+            登録キシリスト.Add(New ボタンセットクラス(Keys.Right, キシ右))
         End If
 
         登録グロリスト = New List(Of ボタンセットクラス)
@@ -664,635 +508,479 @@ Partial Public Class 登録ホットキークラス
         ' the pattern of the first three lists, so any change to the setting names has to follow
         ' each group's own names.
         If グロ0 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D0, グロ0)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D0, グロ0))
         End If
         If グロ1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D1, グロ1)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D1, グロ1))
         End If
         If グロ2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D2, グロ2)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D2, グロ2))
         End If
         If グロ3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D3, グロ3)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D3, グロ3))
         End If
         If グロ4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D4, グロ4)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D4, グロ4))
         End If
         If グロ5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D5, グロ5)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D5, グロ5))
         End If
         If グロ6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D6, グロ6)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D6, グロ6))
         End If
         If グロ7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D7, グロ7)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D7, グロ7))
         End If
         If グロ8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D8, グロ8)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D8, グロ8))
         End If
         If グロ9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D9, グロ9)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D9, グロ9))
         End If
         If グロA <> "" Then
-            Dim I = New ボタンセットクラス(Keys.A, グロA)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.A, グロA))
         End If
         If グロB <> "" Then
-            Dim I = New ボタンセットクラス(Keys.B, グロB)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.B, グロB))
         End If
         If グロC <> "" Then
-            Dim I = New ボタンセットクラス(Keys.C, グロC)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.C, グロC))
         End If
         If グロD <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D, グロD)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.D, グロD))
         End If
         If グロE <> "" Then
-            Dim I = New ボタンセットクラス(Keys.E, グロE)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.E, グロE))
         End If
         If グロF <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F, グロF)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F, グロF))
         End If
         If グロG <> "" Then
-            Dim I = New ボタンセットクラス(Keys.G, グロG)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.G, グロG))
         End If
         If グロH <> "" Then
-            Dim I = New ボタンセットクラス(Keys.H, グロH)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.H, グロH))
         End If
         If グロI <> "" Then
-            Dim I = New ボタンセットクラス(Keys.I, グロI)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.I, グロI))
         End If
         If グロJ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.J, グロJ)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.J, グロJ))
         End If
         If グロK <> "" Then
-            Dim I = New ボタンセットクラス(Keys.K, グロK)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.K, グロK))
         End If
         If グロL <> "" Then
-            Dim I = New ボタンセットクラス(Keys.L, グロL)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.L, グロL))
         End If
         If グロM <> "" Then
-            Dim I = New ボタンセットクラス(Keys.M, グロM)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.M, グロM))
         End If
         If グロN <> "" Then
-            Dim I = New ボタンセットクラス(Keys.N, グロN)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.N, グロN))
         End If
         If グロO <> "" Then
-            Dim I = New ボタンセットクラス(Keys.O, グロO)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.O, グロO))
         End If
         If グロP <> "" Then
-            Dim I = New ボタンセットクラス(Keys.P, グロP)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.P, グロP))
         End If
         If グロQ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Q, グロQ)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.Q, グロQ))
         End If
         If グロR <> "" Then
-            Dim I = New ボタンセットクラス(Keys.R, グロR)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.R, グロR))
         End If
         If グロS <> "" Then
-            Dim I = New ボタンセットクラス(Keys.S, グロS)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.S, グロS))
         End If
         If グロT <> "" Then
-            Dim I = New ボタンセットクラス(Keys.T, グロT)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.T, グロT))
         End If
         If グロU <> "" Then
-            Dim I = New ボタンセットクラス(Keys.U, グロU)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.U, グロU))
         End If
         If グロV <> "" Then
-            Dim I = New ボタンセットクラス(Keys.V, グロV)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.V, グロV))
         End If
         If グロW <> "" Then
-            Dim I = New ボタンセットクラス(Keys.W, グロW)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.W, グロW))
         End If
         If グロX <> "" Then
-            Dim I = New ボタンセットクラス(Keys.X, グロX)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.X, グロX))
         End If
         If グロY <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Y, グロY)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.Y, グロY))
         End If
         If グロZ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Z, グロZ)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.Z, グロZ))
         End If
         If グロF1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F1, グロF1)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F1, グロF1))
         End If
         If グロF2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F2, グロF2)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F2, グロF2))
         End If
         If グロF3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F3, グロF3)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F3, グロF3))
         End If
         If グロF4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F4, グロF4)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F4, グロF4))
         End If
         If グロF5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F5, グロF5)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F5, グロF5))
         End If
         If グロF6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F6, グロF6)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F6, グロF6))
         End If
         If グロF7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F7, グロF7)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F7, グロF7))
         End If
         If グロF8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F8, グロF8)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F8, グロF8))
         End If
         If グロF9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F9, グロF9)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F9, グロF9))
         End If
         If グロF10 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F10, グロF10)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F10, グロF10))
         End If
         If グロF11 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F11, グロF11)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F11, グロF11))
         End If
         If グロF12 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F12, グロF12)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.F12, グロF12))
         End If
         If グロ矢上 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Up, グロ矢上)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.Up, グロ矢上))
         End If
         If グロ矢下 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Down, グロ矢下)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.Down, グロ矢下))
         End If
         If グロ矢左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, グロ矢左)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.Left, グロ矢左))
         End If
         If グロ矢右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, グロ矢右)
-            登録グロリスト.Add(I)
+            登録グロリスト.Add(New ボタンセットクラス(Keys.Right, グロ矢右))
         End If
 
         登録グコリスト = New List(Of ボタンセットクラス)
         ' Fifth list, from the グコ settings, with the same 52 keys in the same order.
         If グコ0 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D0, グコ0)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D0, グコ0))
         End If
         If グコ1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D1, グコ1)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D1, グコ1))
         End If
         If グコ2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D2, グコ2)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D2, グコ2))
         End If
         If グコ3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D3, グコ3)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D3, グコ3))
         End If
         If グコ4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D4, グコ4)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D4, グコ4))
         End If
         If グコ5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D5, グコ5)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D5, グコ5))
         End If
         If グコ6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D6, グコ6)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D6, グコ6))
         End If
         If グコ7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D7, グコ7)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D7, グコ7))
         End If
         If グコ8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D8, グコ8)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D8, グコ8))
         End If
         If グコ9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D9, グコ9)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D9, グコ9))
         End If
         If グコA <> "" Then
-            Dim I = New ボタンセットクラス(Keys.A, グコA)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.A, グコA))
         End If
         If グコB <> "" Then
-            Dim I = New ボタンセットクラス(Keys.B, グコB)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.B, グコB))
         End If
         If グコC <> "" Then
-            Dim I = New ボタンセットクラス(Keys.C, グコC)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.C, グコC))
         End If
         If グコD <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D, グコD)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.D, グコD))
         End If
         If グコE <> "" Then
-            Dim I = New ボタンセットクラス(Keys.E, グコE)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.E, グコE))
         End If
         If グコF <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F, グコF)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F, グコF))
         End If
         If グコG <> "" Then
-            Dim I = New ボタンセットクラス(Keys.G, グコG)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.G, グコG))
         End If
         If グコH <> "" Then
-            Dim I = New ボタンセットクラス(Keys.H, グコH)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.H, グコH))
         End If
         If グコI <> "" Then
-            Dim I = New ボタンセットクラス(Keys.I, グコI)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.I, グコI))
         End If
         If グコJ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.J, グコJ)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.J, グコJ))
         End If
         If グコK <> "" Then
-            Dim I = New ボタンセットクラス(Keys.K, グコK)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.K, グコK))
         End If
         If グコL <> "" Then
-            Dim I = New ボタンセットクラス(Keys.L, グコL)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.L, グコL))
         End If
         If グコM <> "" Then
-            Dim I = New ボタンセットクラス(Keys.M, グコM)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.M, グコM))
         End If
         If グコN <> "" Then
-            Dim I = New ボタンセットクラス(Keys.N, グコN)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.N, グコN))
         End If
         If グコO <> "" Then
-            Dim I = New ボタンセットクラス(Keys.O, グコO)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.O, グコO))
         End If
         If グコP <> "" Then
-            Dim I = New ボタンセットクラス(Keys.P, グコP)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.P, グコP))
         End If
         If グコQ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Q, グコQ)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.Q, グコQ))
         End If
         If グコR <> "" Then
-            Dim I = New ボタンセットクラス(Keys.R, グコR)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.R, グコR))
         End If
         If グコS <> "" Then
-            Dim I = New ボタンセットクラス(Keys.S, グコS)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.S, グコS))
         End If
         If グコT <> "" Then
-            Dim I = New ボタンセットクラス(Keys.T, グコT)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.T, グコT))
         End If
         If グコU <> "" Then
-            Dim I = New ボタンセットクラス(Keys.U, グコU)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.U, グコU))
         End If
         If グコV <> "" Then
-            Dim I = New ボタンセットクラス(Keys.V, グコV)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.V, グコV))
         End If
         If グコW <> "" Then
-            Dim I = New ボタンセットクラス(Keys.W, グコW)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.W, グコW))
         End If
         If グコX <> "" Then
-            Dim I = New ボタンセットクラス(Keys.X, グコX)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.X, グコX))
         End If
         If グコY <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Y, グコY)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.Y, グコY))
         End If
         If グコZ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Z, グコZ)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.Z, グコZ))
         End If
         If グコF1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F1, グコF1)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F1, グコF1))
         End If
         If グコF2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F2, グコF2)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F2, グコF2))
         End If
         If グコF3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F3, グコF3)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F3, グコF3))
         End If
         If グコF4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F4, グコF4)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F4, グコF4))
         End If
         If グコF5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F5, グコF5)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F5, グコF5))
         End If
         If グコF6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F6, グコF6)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F6, グコF6))
         End If
         If グコF7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F7, グコF7)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F7, グコF7))
         End If
         If グコF8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F8, グコF8)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F8, グコF8))
         End If
         If グコF9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F9, グコF9)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F9, グコF9))
         End If
         If グコF10 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F10, グコF10)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F10, グコF10))
         End If
         If グコF11 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F11, グコF11)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F11, グコF11))
         End If
         If グコF12 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F12, グコF12)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.F12, グコF12))
         End If
         If グコ矢上 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Up, グコ矢上)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.Up, グコ矢上))
         End If
         If グコ矢下 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Down, グコ矢下)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.Down, グコ矢下))
         End If
         If グコ矢左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, グコ矢左)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.Left, グコ矢左))
         End If
         If グコ矢右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, グコ矢右)
-            登録グコリスト.Add(I)
+            登録グコリスト.Add(New ボタンセットクラス(Keys.Right, グコ矢右))
         End If
 
         登録グシリスト = New List(Of ボタンセットクラス)
         ' Sixth list, from the グシ settings. After this assignment all six list fields refer to new
         ' lists, whatever happens in the loops below.
         If グシ0 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D0, グシ0)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D0, グシ0))
         End If
         If グシ1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D1, グシ1)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D1, グシ1))
         End If
         If グシ2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D2, グシ2)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D2, グシ2))
         End If
         If グシ3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D3, グシ3)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D3, グシ3))
         End If
         If グシ4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D4, グシ4)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D4, グシ4))
         End If
         If グシ5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D5, グシ5)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D5, グシ5))
         End If
         If グシ6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D6, グシ6)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D6, グシ6))
         End If
         If グシ7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D7, グシ7)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D7, グシ7))
         End If
         If グシ8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D8, グシ8)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D8, グシ8))
         End If
         If グシ9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D9, グシ9)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D9, グシ9))
         End If
         If グシA <> "" Then
-            Dim I = New ボタンセットクラス(Keys.A, グシA)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.A, グシA))
         End If
         If グシB <> "" Then
-            Dim I = New ボタンセットクラス(Keys.B, グシB)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.B, グシB))
         End If
         If グシC <> "" Then
-            Dim I = New ボタンセットクラス(Keys.C, グシC)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.C, グシC))
         End If
         If グシD <> "" Then
-            Dim I = New ボタンセットクラス(Keys.D, グシD)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.D, グシD))
         End If
         If グシE <> "" Then
-            Dim I = New ボタンセットクラス(Keys.E, グシE)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.E, グシE))
         End If
         If グシF <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F, グシF)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F, グシF))
         End If
         If グシG <> "" Then
-            Dim I = New ボタンセットクラス(Keys.G, グシG)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.G, グシG))
         End If
         If グシH <> "" Then
-            Dim I = New ボタンセットクラス(Keys.H, グシH)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.H, グシH))
         End If
         If グシI <> "" Then
-            Dim I = New ボタンセットクラス(Keys.I, グシI)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.I, グシI))
         End If
         If グシJ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.J, グシJ)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.J, グシJ))
         End If
         If グシK <> "" Then
-            Dim I = New ボタンセットクラス(Keys.K, グシK)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.K, グシK))
         End If
         If グシL <> "" Then
-            Dim I = New ボタンセットクラス(Keys.L, グシL)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.L, グシL))
         End If
         If グシM <> "" Then
-            Dim I = New ボタンセットクラス(Keys.M, グシM)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.M, グシM))
         End If
         If グシN <> "" Then
-            Dim I = New ボタンセットクラス(Keys.N, グシN)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.N, グシN))
         End If
         If グシO <> "" Then
-            Dim I = New ボタンセットクラス(Keys.O, グシO)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.O, グシO))
         End If
         If グシP <> "" Then
-            Dim I = New ボタンセットクラス(Keys.P, グシP)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.P, グシP))
         End If
         If グシQ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Q, グシQ)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.Q, グシQ))
         End If
         If グシR <> "" Then
-            Dim I = New ボタンセットクラス(Keys.R, グシR)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.R, グシR))
         End If
         If グシS <> "" Then
-            Dim I = New ボタンセットクラス(Keys.S, グシS)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.S, グシS))
         End If
         If グシT <> "" Then
-            Dim I = New ボタンセットクラス(Keys.T, グシT)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.T, グシT))
         End If
         If グシU <> "" Then
-            Dim I = New ボタンセットクラス(Keys.U, グシU)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.U, グシU))
         End If
         If グシV <> "" Then
-            Dim I = New ボタンセットクラス(Keys.V, グシV)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.V, グシV))
         End If
         If グシW <> "" Then
-            Dim I = New ボタンセットクラス(Keys.W, グシW)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.W, グシW))
         End If
         If グシX <> "" Then
-            Dim I = New ボタンセットクラス(Keys.X, グシX)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.X, グシX))
         End If
         If グシY <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Y, グシY)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.Y, グシY))
         End If
         If グシZ <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Z, グシZ)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.Z, グシZ))
         End If
         If グシF1 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F1, グシF1)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F1, グシF1))
         End If
         If グシF2 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F2, グシF2)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F2, グシF2))
         End If
         If グシF3 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F3, グシF3)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F3, グシF3))
         End If
         If グシF4 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F4, グシF4)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F4, グシF4))
         End If
         If グシF5 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F5, グシF5)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F5, グシF5))
         End If
         If グシF6 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F6, グシF6)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F6, グシF6))
         End If
         If グシF7 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F7, グシF7)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F7, グシF7))
         End If
         If グシF8 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F8, グシF8)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F8, グシF8))
         End If
         If グシF9 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F9, グシF9)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F9, グシF9))
         End If
         If グシF10 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F10, グシF10)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F10, グシF10))
         End If
         If グシF11 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F11, グシF11)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F11, グシF11))
         End If
         If グシF12 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.F12, グシF12)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.F12, グシF12))
         End If
         If グシ矢上 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Up, グシ矢上)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.Up, グシ矢上))
         End If
         If グシ矢下 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Down, グシ矢下)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.Down, グシ矢下))
         End If
         If グシ矢左 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Left, グシ矢左)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.Left, グシ矢左))
         End If
         If グシ矢右 <> "" Then
-            Dim I = New ボタンセットクラス(Keys.Right, グシ矢右)
-            登録グシリスト.Add(I)
+            登録グシリスト.Add(New ボタンセットクラス(Keys.Right, グシ矢右))
         End If
 
         ' Bindings are prepared only after every list exists. If 実行内容登録 throws for one binding,
