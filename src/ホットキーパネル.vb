@@ -443,9 +443,7 @@ Public Class ホットキーパネル
 
         ' The row is removed from the view directly rather than rebuilding the list, so the other
         ' rows and their sort order stay as they are.
-        Dim 削除しておわり As Integer
-        削除しておわり = LVキー.SelectedItems(0).Index
-        LVキー.Items.RemoveAt(削除しておわり)
+        LVキー.Items.RemoveAt(LVキー.SelectedItems(0).Index)
 
 
     End Sub
@@ -462,9 +460,7 @@ Public Class ホットキーパネル
         宣言.モジュ親父.登録ホットキー.指定文字列削除(CStr(番号))
 
         ' The index is read after the stored entry is deleted, while the row is still selected.
-        Dim 削除しておわり As Integer
-        削除しておわり = LVグロ.SelectedItems(0).Index
-        LVグロ.Items.RemoveAt(削除しておわり)
+        LVグロ.Items.RemoveAt(LVグロ.SelectedItems(0).Index)
 
     End Sub
 
