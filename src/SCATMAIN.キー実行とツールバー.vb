@@ -78,8 +78,7 @@ Partial Public Class SCATMAIN
 
         Select Case 識別文字列
             Case "100"
-                Dim buf0 As String = モジュ_パスダウンロード
-                パスを開く(buf0)
+                パスを開く(モジュ_パスダウンロード)
                 Return
             Case "200"
                 コマンド今日の保存先を開く＿なければ生成()
@@ -90,8 +89,7 @@ Partial Public Class SCATMAIN
                     Return
                 End If
 
-                Dim buf0 As String = My.Settings.パススキャン１
-                パスを開く(buf0)
+                パスを開く(My.Settings.パススキャン１)
                 Return
             Case "501"
                 コマンド日付文字列クリック()
@@ -160,8 +158,7 @@ Partial Public Class SCATMAIN
 
         Select Case 識別文字列
             Case "100"
-                Dim buf0 As String = モジュ_パスダウンロード
-                パスを開く(buf0)
+                パスを開く(モジュ_パスダウンロード)
                 Return
             Case "200"
                 コマンド今日の保存先を開く＿なければ生成()
@@ -171,8 +168,7 @@ Partial Public Class SCATMAIN
                     MsgBox("スキャナーを登録してください")
                     Return
                 End If
-                Dim buf0 As String = My.Settings.パススキャン１
-                パスを開く(buf0)
+                パスを開く(My.Settings.パススキャン１)
                 Return
             Case "501"
                 コマンド日付文字列クリック()
@@ -230,8 +226,7 @@ Partial Public Class SCATMAIN
     Public Sub パスを開くホームページ(ByVal フルパス As String)
 
         If System.Text.RegularExpressions.Regex.IsMatch(フルパス, "\As?https?://[-_.!~*'()a-zA-Z0-9;/?:@&=+$,%#]+\z") = True Then
-            Dim ext0 As String = フルパス
-            System.Diagnostics.Process.Start(ext0)
+            System.Diagnostics.Process.Start(フルパス)
         Else
 
 
@@ -248,9 +243,7 @@ Partial Public Class SCATMAIN
     ''' </summary>
     Public Sub パスを開く(ByVal フルパス As String)
 
-        Dim ext0 As Integer = 標準.判定存在(フルパス)
-
-        If ext0 < 0 Then
+        If 標準.判定存在(フルパス) < 0 Then
             コマンド呼出()
             自動的に閉じるメッセージ("パスが見つかりませんでした" & vbCrLf & フルパス, 2)
             Exit Sub
@@ -508,33 +501,27 @@ Partial Public Class SCATMAIN
             Exit Sub
         End If
 
-        Dim buf0 As String = My.Settings.パススキャン１
-        パスを開く(buf0)
+        パスを開く(My.Settings.パススキャン１)
     End Sub
 
     Private Sub TSBデスク_Click(sender As Object, e As EventArgs) Handles TSBデスク.Click
-        Dim buf0 As String = モジュ_パスデスクトップ
-        パスを開く(buf0)
+        パスを開く(モジュ_パスデスクトップ)
     End Sub
 
     Private Sub TSBドキュメント_ButtonClick(sender As Object, e As EventArgs) Handles TSBドキュメント.ButtonClick
-        Dim buf0 As String = モジュ_パスドキュメント
-        パスを開く(buf0)
+        パスを開く(モジュ_パスドキュメント)
     End Sub
 
     Private Sub TSBピクチャ_Click(sender As Object, e As EventArgs) Handles TSBピクチャ.Click
-        Dim buf0 As String = モジュ_パスピクチャ
-        パスを開く(buf0)
+        パスを開く(モジュ_パスピクチャ)
     End Sub
 
     Private Sub TSBビデオ_Click(sender As Object, e As EventArgs) Handles TSBビデオ.Click
-        Dim buf0 As String = モジュ_パスビデオ
-        パスを開く(buf0)
+        パスを開く(モジュ_パスビデオ)
     End Sub
 
     Private Sub TSBミュージック_Click(sender As Object, e As EventArgs) Handles TSBミュージック.Click
-        Dim buf0 As String = モジュ_パスミュージック
-        パスを開く(buf0)
+        パスを開く(モジュ_パスミュージック)
     End Sub
 
     Private Sub スキャナー１ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles スキャナー１ToolStripMenuItem.Click
