@@ -17,12 +17,12 @@ Partial Public Class SCATMAIN
 
                 ' Each button list is paired by index with its string list, so the string list
                 ' must be at least as long, or this index throws.
-                Dim buf0 As HotKey = チェックグロボタンリスト(i)
-                Dim buf1 As String = チェックグロ文字列リスト(i)
-                If Not IsNothing(buf0) Then
+                Dim 登録キー As HotKey = チェックグロボタンリスト(i)
+                Dim 識別文字列 As String = チェックグロ文字列リスト(i)
+                If Not IsNothing(登録キー) Then
                     If m.Msg = &H312 Then
-                        If m.LParam = buf0.LParam Then
-                            グロ実行(buf1)
+                        If m.LParam = 登録キー.LParam Then
+                            グロ実行(識別文字列)
                             Return
                         End If
                     End If
@@ -36,13 +36,13 @@ Partial Public Class SCATMAIN
         If チェックグコボタンリスト.Count > 0 Then
             For i As Integer = 0 To (チェックグコボタンリスト.Count - 1)
 
-                Dim buf0 As HotKey = チェックグコボタンリスト(i)
-                Dim buf1 As String = チェックグコ文字列リスト(i)
-                If Not IsNothing(buf0) Then
+                Dim 登録キー As HotKey = チェックグコボタンリスト(i)
+                Dim 識別文字列 As String = チェックグコ文字列リスト(i)
+                If Not IsNothing(登録キー) Then
                     If m.Msg = &H312 Then
-                        If m.LParam = buf0.LParam Then
+                        If m.LParam = 登録キー.LParam Then
 
-                            グロ実行(buf1)
+                            グロ実行(識別文字列)
                             Return
                         End If
                     End If
@@ -53,12 +53,12 @@ Partial Public Class SCATMAIN
         If チェックグシボタンリスト.Count > 0 Then
             For i As Integer = 0 To (チェックグシボタンリスト.Count - 1)
 
-                Dim buf0 As HotKey = チェックグシボタンリスト(i)
-                Dim buf1 As String = チェックグシ文字列リスト(i)
-                If Not IsNothing(buf0) Then
+                Dim 登録キー As HotKey = チェックグシボタンリスト(i)
+                Dim 識別文字列 As String = チェックグシ文字列リスト(i)
+                If Not IsNothing(登録キー) Then
                     If m.Msg = &H312 Then
-                        If m.LParam = buf0.LParam Then
-                            グロ実行(buf1)
+                        If m.LParam = 登録キー.LParam Then
+                            グロ実行(識別文字列)
                             Return
                         End If
                     End If
@@ -108,27 +108,27 @@ Partial Public Class SCATMAIN
         ' negative ids do nothing.
         If 識別文字列 <> "" Then
             Try
-                Dim ext0 As Long = CLng(識別文字列)
-                If ext0 > 0 Then
+                Dim 識別番号 As Long = CLng(識別文字列)
+                If 識別番号 > 0 Then
 
-                    Dim ext1 As String = ""
+                    Dim 取得文字列 As String = ""
 
 
                     ' The first group that returns a non-empty string wins. A シリ窓 entry is opened
                     ' as a path, and a コピペ or メルアド entry is copied to the clipboard.
-                    ext1 = モジュ親父.シリ窓グループ.取得文字列識別番号からキー(CStr(ext0))
-                    If ext1 <> "" Then
-                        パスを開く(ext1)
+                    取得文字列 = モジュ親父.シリ窓グループ.取得文字列識別番号からキー(CStr(識別番号))
+                    If 取得文字列 <> "" Then
+                        パスを開く(取得文字列)
                     Else
 
-                        ext1 = モジュ親父.コピペグループ.取得文字列識別番号からキー(CStr(ext0))
-                        If ext1 <> "" Then
-                            コマンドクリップにコピー(ext1)
+                        取得文字列 = モジュ親父.コピペグループ.取得文字列識別番号からキー(CStr(識別番号))
+                        If 取得文字列 <> "" Then
+                            コマンドクリップにコピー(取得文字列)
                         Else
 
-                            ext1 = モジュ親父.メルアドグループ.取得文字列識別番号からキー(CStr(ext0))
-                            If ext1 <> "" Then
-                                コマンドクリップにコピー(ext1)
+                            取得文字列 = モジュ親父.メルアドグループ.取得文字列識別番号からキー(CStr(識別番号))
+                            If 取得文字列 <> "" Then
+                                コマンドクリップにコピー(取得文字列)
                             End If
 
                         End If
@@ -137,7 +137,7 @@ Partial Public Class SCATMAIN
 
 
                 End If
-            Catch ext0 As Exception
+            Catch ex As Exception
                 コマンド呼出()
                 ' CLng throws on non-numeric text such as "abc". The window is restored first so
                 ' this message is not hidden behind other windows.
@@ -185,24 +185,24 @@ Partial Public Class SCATMAIN
 
         If 識別文字列 <> "" Then
 
-            Dim ext1 As String = ""
+            Dim 取得文字列 As String = ""
 
             Try
-                Dim ext0 As Long = CLng(識別文字列)
-                If ext0 > 0 Then
+                Dim 識別番号 As Long = CLng(識別文字列)
+                If 識別番号 > 0 Then
 
-                    ext1 = モジュ親父.シリ窓グループ.取得文字列識別番号からグロ(CStr(ext0))
-                    If ext1 <> "" Then
-                        パスを開く(ext1)
+                    取得文字列 = モジュ親父.シリ窓グループ.取得文字列識別番号からグロ(CStr(識別番号))
+                    If 取得文字列 <> "" Then
+                        パスを開く(取得文字列)
                     Else
 
-                        ext1 = モジュ親父.コピペグループ.取得文字列識別番号からグロ(CStr(ext0))
-                        If ext1 <> "" Then
-                            コマンドクリップにコピー(ext1)
+                        取得文字列 = モジュ親父.コピペグループ.取得文字列識別番号からグロ(CStr(識別番号))
+                        If 取得文字列 <> "" Then
+                            コマンドクリップにコピー(取得文字列)
                         Else
-                            ext1 = モジュ親父.メルアドグループ.取得文字列識別番号からグロ(CStr(ext0))
-                            If ext1 <> "" Then
-                                コマンドクリップにコピー(ext1)
+                            取得文字列 = モジュ親父.メルアドグループ.取得文字列識別番号からグロ(CStr(識別番号))
+                            If 取得文字列 <> "" Then
+                                コマンドクリップにコピー(取得文字列)
                             End If
                         End If
 
@@ -211,7 +211,7 @@ Partial Public Class SCATMAIN
 
 
                 End If
-            Catch ext0 As Exception
+            Catch ex As Exception
                 コマンド呼出()
                 MsgBox("数値変換エラー")
             End Try
@@ -256,7 +256,7 @@ Partial Public Class SCATMAIN
 
 
             System.Diagnostics.Process.Start(フルパス)
-        Catch ext1 As Exception
+        Catch ex As Exception
             コマンド呼出()
             自動的に閉じるメッセージ("パスを開けませんでした" & vbCrLf & フルパス, 3)
         End Try
@@ -281,24 +281,24 @@ Partial Public Class SCATMAIN
             Case Else
 
 
-                Dim ext0 As String = ""
+                Dim 識別文字列 As String = ""
                 ' Shift is tested before Control, so Ctrl+Shift+key resolves through the Shift
                 ' table.
                 If (Control.ModifierKeys And Keys.Shift) = Keys.Shift Then
-                    ext0 = モジュ親父.登録ホットキー.判定キシ文字列(e)
+                    識別文字列 = モジュ親父.登録ホットキー.判定キシ文字列(e)
                 ElseIf (Control.ModifierKeys And Keys.Control) = Keys.Control Then
-                    ext0 = モジュ親父.登録ホットキー.判定キコ文字列(e)
+                    識別文字列 = モジュ親父.登録ホットキー.判定キコ文字列(e)
                 Else
-                    ext0 = モジュ親父.登録ホットキー.判定キー文字列(e)
+                    識別文字列 = モジュ親父.登録ホットキー.判定キー文字列(e)
                 End If
                 Console.WriteLine("ホットキー文字列")
-                Console.WriteLine(ext0)
+                Console.WriteLine(識別文字列)
 
 
                 ' The event is marked handled only when a registered id was found, so unregistered
                 ' keys keep their default behaviour.
-                If ext0 <> "" Then
-                    キー実行(ext0)
+                If 識別文字列 <> "" Then
+                    キー実行(識別文字列)
                     e.Handled = True
                 Else
                 End If
@@ -488,7 +488,7 @@ Partial Public Class SCATMAIN
             If booHKS_下 = True Then HKS_下.Unregister()
             If booHKS_左 = True Then HKS_左.Unregister()
             If booHKS_右 = True Then HKS_右.Unregister()
-        Catch ext0 As Exception
+        Catch ex As Exception
             MsgBox("ホットキー解除エラー")
         End Try
 
@@ -527,10 +527,10 @@ Partial Public Class SCATMAIN
     Private Sub スキャナー１ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles スキャナー１ToolStripMenuItem.Click
         ' An empty result or a folder that does not exist leaves the stored scanner path
         ' unchanged, with no message.
-        Dim ext0 As String = 標準.取得フォルダ名()
-        If ext0 <> "" Then
-            If 標準.判定存在フォルダ(ext0) Then
-                My.Settings.パススキャン１ = ext0
+        Dim フォルダ名 As String = 標準.取得フォルダ名()
+        If フォルダ名 <> "" Then
+            If 標準.判定存在フォルダ(フォルダ名) Then
+                My.Settings.パススキャン１ = フォルダ名
                 My.Settings.Save()
                 画面更新_オンオフ色表示内容_画面停止有()
                 MsgBox("スキャナーのアドレスを更新しました")
@@ -568,25 +568,25 @@ Partial Public Class SCATMAIN
     ''' </summary>
     Friend Sub コマンド今日の保存先を開く＿なければ生成()
         自動最小化処理実行()
-        Dim ext0 As String = 標準.パス取得今日の保存先フォルダ()
+        Dim 保存先フォルダ As String = 標準.パス取得今日の保存先フォルダ()
         Try
             ' CreateDirectory also creates any missing parent folders, so a root that has not been
             ' created yet is handled too.
-            If System.IO.Directory.Exists(ext0) = False Then
-                System.IO.Directory.CreateDirectory(ext0)
+            If System.IO.Directory.Exists(保存先フォルダ) = False Then
+                System.IO.Directory.CreateDirectory(保存先フォルダ)
             End If
-            Dim outHakken As Integer = 標準.判定存在(ext0)
+            Dim outHakken As Integer = 標準.判定存在(保存先フォルダ)
 
             ' Checked again after creation because 判定存在 is the same existence test that パスを開く
             ' relies on.
             If outHakken < 0 Then
-                自動的に閉じるメッセージ("パスが見つかりませんでした" & vbCrLf & ext0, 2)
+                自動的に閉じるメッセージ("パスが見つかりませんでした" & vbCrLf & 保存先フォルダ, 2)
                 Exit Sub
             End If
 
-            System.Diagnostics.Process.Start(ext0)
-        Catch ext1 As Exception
-            自動的に閉じるメッセージ("パスが見つかりませんでした" & vbCrLf & ext0, 2)
+            System.Diagnostics.Process.Start(保存先フォルダ)
+        Catch ex As Exception
+            自動的に閉じるメッセージ("パスが見つかりませんでした" & vbCrLf & 保存先フォルダ, 2)
             Exit Sub
         End Try
 
@@ -601,17 +601,17 @@ Partial Public Class SCATMAIN
     ''' differs. A cancel or an unchanged 3×4 grid skips the refresh.
     ''' </summary>
     Public Sub コマンド行列増減()
-        Dim intTanHyori As Integer = モジュ親父.シリ窓グループ.行数
-        Dim intTanRetu As Integer = モジュ親父.シリ窓グループ.列数
+        Dim 元の行数 As Integer = モジュ親父.シリ窓グループ.行数
+        Dim 元の列数 As Integer = モジュ親父.シリ窓グループ.列数
 
-        Dim frmAddPanel As New 行列数選択パネル(intTanHyori, intTanRetu)
-        frmAddPanel.ShowDialog()
-        If frmAddPanel.変更する = True Then
-            If frmAddPanel.行数 > 0 And frmAddPanel.列数 > 0 Then
-                If frmAddPanel.行数 = intTanHyori And frmAddPanel.列数 = intTanRetu Then
+        Dim 行列数パネル As New 行列数選択パネル(元の行数, 元の列数)
+        行列数パネル.ShowDialog()
+        If 行列数パネル.変更する = True Then
+            If 行列数パネル.行数 > 0 And 行列数パネル.列数 > 0 Then
+                If 行列数パネル.行数 = 元の行数 And 行列数パネル.列数 = 元の列数 Then
                 Else
-                    モジュ親父.シリ窓グループ.行数 = frmAddPanel.行数
-                    モジュ親父.シリ窓グループ.列数 = frmAddPanel.列数
+                    モジュ親父.シリ窓グループ.行数 = 行列数パネル.行数
+                    モジュ親父.シリ窓グループ.列数 = 行列数パネル.列数
                     モジュ親父.シリ窓グループ.行列更新()
                     画面リフレッシュ()
 
@@ -627,7 +627,7 @@ Partial Public Class SCATMAIN
 
 
             System.Diagnostics.Process.Start("http://www.vendor.example/RENDAVIA.pdf")
-        Catch exT0 As Exception
+        Catch ex As Exception
             MsgBox("PDFを開くのを失敗しました")
         End Try
 
@@ -669,7 +669,7 @@ Partial Public Class SCATMAIN
         Try
             自動最小化処理実行()
             System.Diagnostics.Process.Start("explorer.exe", "/e,::{20D04FE0-3AEA-1069-A2D8-08002B30309D}")
-        Catch exT0 As Exception
+        Catch ex As Exception
         End Try
 
     End Sub
@@ -677,7 +677,7 @@ Partial Public Class SCATMAIN
     Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
         Try
             System.Diagnostics.Process.Start("explorer.exe", "/e,::{F02C1A0D-BE21-4350-88B0-7367FC96EF3C}")
-        Catch exT0 As Exception
+        Catch ex As Exception
         End Try
     End Sub
 
@@ -691,18 +691,18 @@ Partial Public Class SCATMAIN
     ''' </summary>
     Public Sub 呼出コマンドテーマ設定()
 
-        Dim ext0 As New テーマ選択パネル
-        ext0.ShowDialog()
-        If ext0.決定しました = True Then
-            If ext0.クリアしました = True Then
+        Dim テーマパネル As New テーマ選択パネル
+        テーマパネル.ShowDialog()
+        If テーマパネル.決定しました = True Then
+            If テーマパネル.クリアしました = True Then
                 モジュ親父.濃色 = Color.Transparent
                 モジュ親父.薄色 = Color.Transparent
             Else
-                If ext0.決定濃色 <> Color.Transparent Then
-                    モジュ親父.濃色 = ext0.決定濃色
+                If テーマパネル.決定濃色 <> Color.Transparent Then
+                    モジュ親父.濃色 = テーマパネル.決定濃色
                 End If
-                If ext0.決定薄色 <> Color.Transparent Then
-                    モジュ親父.薄色 = ext0.決定薄色
+                If テーマパネル.決定薄色 <> Color.Transparent Then
+                    モジュ親父.薄色 = テーマパネル.決定薄色
                 End If
             End If
             画面リフレッシュ()
@@ -785,25 +785,25 @@ Partial Public Class SCATMAIN
         intX = p.X
         intY = p.Y
 
-        Dim buf As New メルアド登録フォーム("", "", "", "")
+        Dim 登録フォーム As New メルアド登録フォーム("", "", "", "")
 
-        buf.Top = intY
-        buf.Left = intX
-        buf.ShowDialog()
+        登録フォーム.Top = intY
+        登録フォーム.Left = intX
+        登録フォーム.ShowDialog()
 
 
         ' Deletion is checked before confirmation, so a dialog that reports both adds nothing.
-        If buf.削除します Then Exit Sub
+        If 登録フォーム.削除します Then Exit Sub
 
 
-        If buf.決定しました Then
+        If 登録フォーム.決定しました Then
             Dim new文字要素 As New 要素コピペラベル
 
             new文字要素.ノンシリ更新(モジュ親父.メルアドグループ)
-            new文字要素.セット文字列(buf.決定本文)
-            new文字要素.タイトル = buf.決定タイトル
-            new文字要素.メモ = buf.決定メモ
-            new文字要素.名前 = buf.決定名前
+            new文字要素.セット文字列(登録フォーム.決定本文)
+            new文字要素.タイトル = 登録フォーム.決定タイトル
+            new文字要素.メモ = 登録フォーム.決定メモ
+            new文字要素.名前 = 登録フォーム.決定名前
             モジュ親父.メルアドグループ.指定グループにラベル追加(new文字要素, 引id)
 
             設定保存_デフォルト()
