@@ -58,8 +58,7 @@ Partial Public Class SCATMAIN
         'メニューのクリック時に動く
         If 引ID <= 0 Then Exit Sub
 
-        Dim k1 As コピペ要素グループクラス = モジュ親父.コピペグループ.取得グループ番号指定(引ID)
-        k1.幅倍 = 引幅
+        モジュ親父.コピペグループ.取得グループ番号指定(引ID).幅倍 = 引幅
 
         画面リフレッシュコピペのみ()
 
@@ -415,16 +414,13 @@ Partial Public Class SCATMAIN
         '対象ラベルを指定
         Dim k As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引ID)
         If IsNothing(k) = False Then
-            Dim k1 As String = k.リンク先パス
-            Dim k2 As String = パス取得_所属フォルダのパス(k1)
-            パスを開く(k2)
+            パスを開く(パス取得_所属フォルダのパス(k.リンク先パス))
         End If
 
     End Sub
 
     Private Sub TSBダウン_ButtonClick(sender As Object, e As EventArgs) Handles TSBダウン.ButtonClick
-        Dim k2 As String = モジュ_パスダウンロード
-        パスを開く(k2)
+        パスを開く(モジュ_パスダウンロード)
     End Sub
 
     Public Sub アイコンスタイル変更(ByVal 引スタイル As Integer, ByVal 引ID As Long)
@@ -553,9 +549,8 @@ Partial Public Class SCATMAIN
             Dim k1 As String = InputBox("アドレス入力", "フォルダやファイルのアドレスを入力してください。")
 
             '入力されたパスが存在するかチェック
-            Dim k2 As Integer = 判定存在(k1)
             ' -1 from 判定存在 means the path was not found, and nothing is registered.
-            If k2 = -1 Then
+            If 判定存在(k1) = -1 Then
                 自動的に閉じるメッセージ("無効なアドレスです。処理を中止します", 2)
                 Exit Sub
             End If
