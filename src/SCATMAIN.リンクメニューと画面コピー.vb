@@ -83,10 +83,10 @@ Partial Public Class SCATMAIN
 
 
     Public Sub 画面更新指定IDのラベル窓更新(ByVal 引ID As Long)
-        For Each k々 As コントラベル窓 In 小窓コンリスト
+        For Each 仮コン窓 As コントラベル窓 In 小窓コンリスト
             ' Matching uses the parent panel's id held by each label control.
-            If k々.参照親窓.id = 引ID Then
-                k々.画面リフレッシュ()
+            If 仮コン窓.参照親窓.id = 引ID Then
+                仮コン窓.画面リフレッシュ()
             End If
         Next
 
@@ -144,16 +144,16 @@ Partial Public Class SCATMAIN
 
     Public Sub 呼出コマンドCMSラベル右クリック(ByVal タイトル As String)
 
-        Dim k1, k2 As Integer
+        Dim カーソルX, カーソルY As Integer
         With System.Windows.Forms.Cursor.Position()
-            k1 = .X
-            k2 = .Y
+            カーソルX = .X
+            カーソルY = .Y
         End With
         ' The check state is re-read for the current id every time before the menu opens. The menu
         ' appears at the cursor's screen position captured on entry.
         TSMコピーを開く.Checked = 取得フラグコピーを開く(カレントID)
         CMSラベル右クリタイトル.Text = タイトル
-        CMSラベル右クリック.Show(New Point(k1, k2))
+        CMSラベル右クリック.Show(New Point(カーソルX, カーソルY))
 
     End Sub
 
@@ -164,9 +164,9 @@ Partial Public Class SCATMAIN
 
     Friend Sub コマンドコピーを開くスイッチ(ByVal 引id As Integer)
 
-        Dim k1 As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引id)
-        If IsNothing(k1) = False Then
-            k1.スイッチクリックコピーを開く()
+        Dim 対象リンク As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引id)
+        If IsNothing(対象リンク) = False Then
+            対象リンク.スイッチクリックコピーを開く()
         End If
 
     End Sub
@@ -176,9 +176,9 @@ Partial Public Class SCATMAIN
     ''' </summary>
     Friend Function 取得フラグコピーを開く(ByVal 引id As Integer) As Boolean
 
-        Dim k1 As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引id)
-        If IsNothing(k1) = False Then
-            Return k1.フラグコピーを開く
+        Dim 対象リンク As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引id)
+        If IsNothing(対象リンク) = False Then
+            Return 対象リンク.フラグコピーを開く
         End If
 
         Return False
@@ -188,13 +188,13 @@ Partial Public Class SCATMAIN
 
     Public Sub 呼出コマンドCMS窓タイトル右クリック()
 
-        Dim k1, k2 As Integer
+        Dim カーソルX, カーソルY As Integer
         With System.Windows.Forms.Cursor.Position()
-            k1 = .X
-            k2 = .Y
+            カーソルX = .X
+            カーソルY = .Y
         End With
 
-        CMS窓タイトル右クリック.Show(New Point(k1, k2))
+        CMS窓タイトル右クリック.Show(New Point(カーソルX, カーソルY))
 
     End Sub
 
@@ -204,23 +204,23 @@ Partial Public Class SCATMAIN
 
     Public Sub 呼出コマンドタイトル名変更()
 
-        Dim k1, k2 As Integer
+        Dim カーソルX, カーソルY As Integer
         With System.Windows.Forms.Cursor.Position()
-            k1 = .X
-            k2 = .Y
+            カーソルX = .X
+            カーソルY = .Y
         End With
 
         '対象窓を指定
-        Dim k As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(カレントID)
+        Dim 対象窓 As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(カレントID)
 
         ' The dialog is placed at the cursor and starts from the current title. An empty confirmed
         ' name keeps the old title, and the full refresh runs even when the dialog is cancelled.
-        Dim k3 As New 自作CMSパネル(k.タイトル)
-        k3.Left = k1
-        k3.Top = k2
-        k3.ShowDialog()
-        If k3.決定しました Then
-            If k3.決定名 <> "" Then k.タイトル = k3.決定名
+        Dim リネームパネル As New 自作CMSパネル(対象窓.タイトル)
+        リネームパネル.Left = カーソルX
+        リネームパネル.Top = カーソルY
+        リネームパネル.ShowDialog()
+        If リネームパネル.決定しました Then
+            If リネームパネル.決定名 <> "" Then 対象窓.タイトル = リネームパネル.決定名
             画面更新指定窓パネル(カレントID)
         End If
 
@@ -229,21 +229,21 @@ Partial Public Class SCATMAIN
     End Sub
     Public Sub 呼出コマンドラベル名変更()
 
-        Dim k1, k2 As Integer
+        Dim カーソルX, カーソルY As Integer
         With System.Windows.Forms.Cursor.Position()
-            k1 = .X
-            k2 = .Y
+            カーソルX = .X
+            カーソルY = .Y
         End With
 
         '対象に応じて、表示タイトル変えるのと、窓タイトル
         '対象ラベルを指定
-        Dim k As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(カレントID)
-        Dim k3 As 自作CMSパネル = New 自作CMSパネル(k.表示あだ名)
-        k3.Left = k1
-        k3.Top = k2
-        k3.ShowDialog()
-        If k3.決定しました Then
-            If k3.決定名 <> "" Then k.タイトル = k3.決定名
+        Dim 対象リンク As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(カレントID)
+        Dim リネームパネル As 自作CMSパネル = New 自作CMSパネル(対象リンク.表示あだ名)
+        リネームパネル.Left = カーソルX
+        リネームパネル.Top = カーソルY
+        リネームパネル.ShowDialog()
+        If リネームパネル.決定しました Then
+            If リネームパネル.決定名 <> "" Then 対象リンク.タイトル = リネームパネル.決定名
             画面更新指定リンク(カレントID)
         End If
 
@@ -256,11 +256,11 @@ Partial Public Class SCATMAIN
     ''' Controls whose Tag is Nothing are skipped.
     ''' </summary>
     Private Sub 画面更新指定リンク(ByVal 引ID As Integer)
-        For Each k1 As コントラベル窓 In 小窓コンリスト
-            Dim k2 As 要素窓 = CType(k1.Tag, 要素窓)
-            If IsNothing(k2) = False Then
-                If k2.判定リンクID存在します(引ID) = True Then
-                    k1.画面リフレッシュ()
+        For Each 仮コン窓 As コントラベル窓 In 小窓コンリスト
+            Dim 仮要素窓 As 要素窓 = CType(仮コン窓.Tag, 要素窓)
+            If IsNothing(仮要素窓) = False Then
+                If 仮要素窓.判定リンクID存在します(引ID) = True Then
+                    仮コン窓.画面リフレッシュ()
                 End If
             End If
         Next
@@ -269,11 +269,11 @@ Partial Public Class SCATMAIN
     ''' Matches by panel id, unlike 画面更新指定リンク, which matches by a contained link id.
     ''' </summary>
     Private Sub 画面更新指定窓パネル(ByVal 引ID As Integer)
-        For Each k1 As コントラベル窓 In 小窓コンリスト
-            Dim k2 As 要素窓 = CType(k1.Tag, 要素窓)
-            If IsNothing(k2) = False Then
-                If k2.id = 引ID Then
-                    k1.画面リフレッシュ()
+        For Each 仮コン窓 As コントラベル窓 In 小窓コンリスト
+            Dim 仮要素窓 As 要素窓 = CType(仮コン窓.Tag, 要素窓)
+            If IsNothing(仮要素窓) = False Then
+                If 仮要素窓.id = 引ID Then
+                    仮コン窓.画面リフレッシュ()
                 End If
             End If
         Next
@@ -292,30 +292,30 @@ Partial Public Class SCATMAIN
     Public Sub 呼出コマンドラベルテーマ変更()
 
 
-        Dim k1, k2 As Integer
+        Dim カーソルX, カーソルY As Integer
         With System.Windows.Forms.Cursor.Position()
-            k1 = .X
-            k2 = .Y
+            カーソルX = .X
+            カーソルY = .Y
         End With
 
         '対象に応じて、表示タイトル変えるのと、窓タイトル
         '対象ラベルを指定
-        Dim k As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(カレントID)
-        If IsNothing(k) = True Then Exit Sub
+        Dim 対象リンク As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(カレントID)
+        If IsNothing(対象リンク) = True Then Exit Sub
 
-        Dim k3 As テーマ選択パネル
-        k3 = New テーマ選択パネル
-        k3.ShowDialog()
-        If k3.決定しました Then
+        Dim テーマパネル As テーマ選択パネル
+        テーマパネル = New テーマ選択パネル
+        テーマパネル.ShowDialog()
+        If テーマパネル.決定しました Then
             ' Clear resets both colours to Transparent. Otherwise the colours change only when a
             ' light colour was chosen, so confirming without a pick leaves them as they were.
-            If k3.クリアしました Then
-                k.薄色 = Color.Transparent
-                k.濃色 = Color.Transparent
+            If テーマパネル.クリアしました Then
+                対象リンク.薄色 = Color.Transparent
+                対象リンク.濃色 = Color.Transparent
             Else
-                If k3.決定薄色 <> Color.Transparent Then
-                    k.薄色 = k3.決定薄色
-                    k.濃色 = k3.決定濃色
+                If テーマパネル.決定薄色 <> Color.Transparent Then
+                    対象リンク.薄色 = テーマパネル.決定薄色
+                    対象リンク.濃色 = テーマパネル.決定濃色
                 End If
             End If
             画面リフレッシュ()
@@ -326,29 +326,29 @@ Partial Public Class SCATMAIN
     Public Sub 呼出コマンド窓テーマ変更()
 
 
-        Dim k1, k2 As Integer
+        Dim カーソルX, カーソルY As Integer
         With System.Windows.Forms.Cursor.Position()
-            k1 = .X
-            k2 = .Y
+            カーソルX = .X
+            カーソルY = .Y
         End With
 
         '対象に応じて、表示タイトル変えるのと、窓タイトル
         '対象ラベルを指定
-        Dim k As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(カレントID)
-        If IsNothing(k) = True Then Exit Sub
+        Dim 対象窓 As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(カレントID)
+        If IsNothing(対象窓) = True Then Exit Sub
 
-        Dim k3 As テーマ選択パネル
-        k3 = New テーマ選択パネル
-        k3.ShowDialog()
-        If k3.決定しました Then
+        Dim テーマパネル As テーマ選択パネル
+        テーマパネル = New テーマ選択パネル
+        テーマパネル.ShowDialog()
+        If テーマパネル.決定しました Then
             ' Same colour rules as the link theme above, applied to the panel.
-            If k3.クリアしました Then
-                k.薄色 = Color.Transparent
-                k.濃色 = Color.Transparent
+            If テーマパネル.クリアしました Then
+                対象窓.薄色 = Color.Transparent
+                対象窓.濃色 = Color.Transparent
             Else
-                If k3.決定薄色 <> Color.Transparent Then
-                    k.薄色 = k3.決定薄色
-                    k.濃色 = k3.決定濃色
+                If テーマパネル.決定薄色 <> Color.Transparent Then
+                    対象窓.薄色 = テーマパネル.決定薄色
+                    対象窓.濃色 = テーマパネル.決定濃色
                 End If
             End If
             画面リフレッシュ()
@@ -396,9 +396,9 @@ Partial Public Class SCATMAIN
     Public Sub コマンドパスをコピー(ByVal 引ID As Integer)
 
         '対象ラベルを指定
-        Dim k As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引ID)
-        If IsNothing(k) = False Then
-            コマンドクリップにコピー(k.リンク先パス)
+        Dim 対象リンク As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引ID)
+        If IsNothing(対象リンク) = False Then
+            コマンドクリップにコピー(対象リンク.リンク先パス)
         End If
 
     End Sub
@@ -412,9 +412,9 @@ Partial Public Class SCATMAIN
     Public Sub コマンドパスの場所を開く(ByVal 引ID As Integer)
 
         '対象ラベルを指定
-        Dim k As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引ID)
-        If IsNothing(k) = False Then
-            パスを開く(パス取得_所属フォルダのパス(k.リンク先パス))
+        Dim 対象リンク As 要素リンク = モジュ親父.シリ窓グループ.取得要素リンク指定id(引ID)
+        If IsNothing(対象リンク) = False Then
+            パスを開く(パス取得_所属フォルダのパス(対象リンク.リンク先パス))
         End If
 
     End Sub
@@ -455,15 +455,15 @@ Partial Public Class SCATMAIN
     Public Sub コマンドこいフォント設定(ByVal 引ID As Long)
 
         '対象ラベルを指定
-        Dim k As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(引ID)
-        If IsNothing(k) = False Then
-            Dim k2194 As System.Drawing.Font = 標準.取得フォント()
+        Dim 対象窓 As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(引ID)
+        If IsNothing(対象窓) = False Then
+            Dim 選択フォント As System.Drawing.Font = 標準.取得フォント()
             ' The title font is replaced only when a font was returned. ノンシリ更新 and the refresh run
             ' either way.
-            If IsNothing(k2194) = False Then
-                k.フォントタイトル = k2194
+            If IsNothing(選択フォント) = False Then
+                対象窓.フォントタイトル = 選択フォント
             End If
-            k.ノンシリ更新()
+            対象窓.ノンシリ更新()
             画面リフレッシュ()
         End If
 
@@ -471,12 +471,12 @@ Partial Public Class SCATMAIN
 
 
     Private Sub ToolStripButton11_Click(sender As Object, e As EventArgs) Handles TB中級4短縮キー.Click
-        Dim k As New ホットキーパネル
-        k.ShowDialog()
+        Dim 設定パネル As New ホットキーパネル
+        設定パネル.ShowDialog()
 
         ' Close is followed by End, which ends the process at once, so the refresh below is never
         ' reached in that case.
-        If k.強制終了する Then
+        If 設定パネル.強制終了する Then
             Me.Close()
             End
         End If
@@ -544,54 +544,54 @@ Partial Public Class SCATMAIN
     End Sub
     Public Sub コマンドアドレスを指定して登録()
 
-        Dim k As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(カレントID)
-        If IsNothing(k) = False Then
-            Dim k1 As String = InputBox("アドレス入力", "フォルダやファイルのアドレスを入力してください。")
+        Dim 対象窓 As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(カレントID)
+        If IsNothing(対象窓) = False Then
+            Dim 入力アドレス As String = InputBox("アドレス入力", "フォルダやファイルのアドレスを入力してください。")
 
             '入力されたパスが存在するかチェック
             ' -1 from 判定存在 means the path was not found, and nothing is registered.
-            If 判定存在(k1) = -1 Then
+            If 判定存在(入力アドレス) = -1 Then
                 自動的に閉じるメッセージ("無効なアドレスです。処理を中止します", 2)
                 Exit Sub
             End If
 
             ' The single path goes in a one-element array so it takes the same route as a
             ' drag-and-drop.
-            Dim k3(0) As String
-            k3(0) = k1
-            コマンドファイルドロップ後の分岐処理(k3, カレントID)
+            Dim パス配列(0) As String
+            パス配列(0) = 入力アドレス
+            コマンドファイルドロップ後の分岐処理(パス配列, カレントID)
         End If
 
     End Sub
 
     Public Sub コマンドホームページリンク登録()
 
-        Dim k As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(カレントID)
-        If IsNothing(k) = False Then
-            Dim k1 As String = InputBox("アドレス入力", "ホームページのアドレスを入力してください。", "http://www.shortcut-tool.example/")
+        Dim 対象窓 As 要素窓 = モジュ親父.シリ窓グループ.取得要素窓指定id(カレントID)
+        If IsNothing(対象窓) = False Then
+            Dim 入力アドレス As String = InputBox("アドレス入力", "ホームページのアドレスを入力してください。", "http://www.shortcut-tool.example/")
 
-            If Regex.IsMatch(k1, "\As?https?://[-_.!~*'()a-zA-Z0-9;/?:@&=+$,%#]+\z") Then
+            If Regex.IsMatch(入力アドレス, "\As?https?://[-_.!~*'()a-zA-Z0-9;/?:@&=+$,%#]+\z") Then
 
             Else
                 MsgBox("そのURLは登録できません")
                 Exit Sub
             End If
 
-            If k1 = "" Then Exit Sub
-            Dim k15 As String = InputBox("タイトル入力", "画面の表示名を入力してください", "タイトル", 200, 100)
+            If 入力アドレス = "" Then Exit Sub
+            Dim 入力タイトル As String = InputBox("タイトル入力", "画面の表示名を入力してください", "タイトル", 200, 100)
             ' An empty title, including a cancelled prompt, abandons the entry without adding a
             ' link.
-            If k15 = "" Then Exit Sub
+            If 入力タイトル = "" Then Exit Sub
 
 
-            Dim k2 As 要素リンク = New 要素リンク
-            k2.リンク先パス = k1
-            k2.アイコン = My.Resources.ブラウザアイコン_IE_
-            k2.ホームページです = True
-            k2.タイトル = k15
+            Dim 新リンク As 要素リンク = New 要素リンク
+            新リンク.リンク先パス = 入力アドレス
+            新リンク.アイコン = My.Resources.ブラウザアイコン_IE_
+            新リンク.ホームページです = True
+            新リンク.タイトル = 入力タイトル
 
             ' The new link is appended to the current panel's list with no duplicate check.
-            k.要素リンクリスト.Add(k2)
+            対象窓.要素リンクリスト.Add(新リンク)
             画面リフレッシュ()
         End If
 
@@ -614,20 +614,20 @@ Partial Public Class SCATMAIN
     Public Sub コマンドグループ既定から選ぶ()
 
         If カレントID <= 0 Then Exit Sub
-        Dim k53 As コピペ要素グループクラス = モジュ親父.コピペグループ.取得グループ番号指定(カレントID)
-        If IsNothing(k53) = True Then Exit Sub
+        Dim 対象グループ As コピペ要素グループクラス = モジュ親父.コピペグループ.取得グループ番号指定(カレントID)
+        If IsNothing(対象グループ) = True Then Exit Sub
 
-        Dim k As New グループセット選択フォーム
-        k.ShowDialog()
+        Dim 選択フォーム As New グループセット選択フォーム
+        選択フォーム.ShowDialog()
 
         ' -1 means the form closed without a choice, so no group is added.
-        If k.決定番号 = -1 Then Exit Sub
-        k53.追加50音グループ(k.決定番号)
+        If 選択フォーム.決定番号 = -1 Then Exit Sub
+        対象グループ.追加50音グループ(選択フォーム.決定番号)
 
         If MsgBox("下パネルには表示するスペースがありませんので" & vbCrLf & "表示しない、に設定します", MsgBoxStyle.YesNo, "確認") = vbYes Then
             ' -1 is the same value TB０幅 passes, which the message describes as not displaying the
             ' group.
-            k53.幅倍 = -1
+            対象グループ.幅倍 = -1
         End If
 
         設定保存_デフォルト()
@@ -727,13 +727,13 @@ Partial Public Class SCATMAIN
     Private Sub 画面スキャンToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 画面スキャンToolStripMenuItem.Click
         自動的に閉じるメッセージ("画面をかんたんに印刷するソフトの、" & vbCrLf & "ホームページを開きます", 3)
 
-        Dim k1 As String = "http://www.shortcut-tool.example/GAMEPURI.pdf"
-        System.Diagnostics.Process.Start(k1)
+        Dim アドレス As String = "http://www.shortcut-tool.example/GAMEPURI.pdf"
+        System.Diagnostics.Process.Start(アドレス)
 
         ' The download page opens only on Yes. The PDF above opens regardless.
         If MsgBox("簡単に画面を印刷できるソフトをダウンロードしますか？", vbYesNo, "確認") = vbYes Then
-            k1 = "https://www.vector.co.jp/soft/winnt/art/se522892.html"
-            System.Diagnostics.Process.Start(k1)
+            アドレス = "https://www.vector.co.jp/soft/winnt/art/se522892.html"
+            System.Diagnostics.Process.Start(アドレス)
         End If
 
     End Sub
@@ -754,13 +754,13 @@ Partial Public Class SCATMAIN
 
         自動的に閉じるメッセージ("画面をかんたんに印刷するソフトの、" & vbCrLf & "ホームページを開きます", 3)
 
-        Dim k1 As String = "http://www.shortcut-tool.example/GAMEPURI.pdf"
-        System.Diagnostics.Process.Start(k1)
+        Dim アドレス As String = "http://www.shortcut-tool.example/GAMEPURI.pdf"
+        System.Diagnostics.Process.Start(アドレス)
 
         ' The download page opens only on Yes. The PDF above opens regardless.
         If MsgBox("簡単に画面を印刷できるソフトをダウンロードしますか？", vbYesNo, "確認") = vbYes Then
-            k1 = "https://www.vector.co.jp/soft/winnt/art/se522892.html"
-            System.Diagnostics.Process.Start(k1)
+            アドレス = "https://www.vector.co.jp/soft/winnt/art/se522892.html"
+            System.Diagnostics.Process.Start(アドレス)
         End If
 
     End Sub
