@@ -58,10 +58,9 @@ Partial Public Class SCATMAIN
             文字列 = CStr(e.Data.GetData(GetType(String)))
         ElseIf e.Data.GetDataPresent("UniformResourceLocator") Then
             Console.WriteLine("アドレスドロップ")
-            Dim st As String =
+            文字列 =
         New IO.StreamReader(CType(e.Data.GetData(
         "UniformResourceLocator"), IO.Stream), System.Text.Encoding.Default).ReadToEnd().TrimEnd(ChrW(0))
-            文字列 = st
         Else
             Exit Sub
         End If
@@ -110,10 +109,9 @@ Partial Public Class SCATMAIN
 
             If p.クリアしました Then
 
-                Dim 返り値 As MsgBoxResult = MsgBox("テーマをすべて初期化しますか？",
+                If MsgBox("テーマをすべて初期化しますか？",
                       MsgBoxStyle.YesNo,
-                      "確認")
-                If 返り値 = MsgBoxResult.Yes Then
+                      "確認") = MsgBoxResult.Yes Then
                     引グループ.テーマ全部初期化()
                 Else
                     引グループ.濃色 = Color.Transparent
@@ -472,10 +470,9 @@ Partial Public Class SCATMAIN
 
         If My.Settings.判定ショートカット使う = False Then
 
-            Dim 返り値 As MsgBoxResult = MsgBox("短縮ボタン(グローバルホットキー)を有効にしますか？",
+            If MsgBox("短縮ボタン(グローバルホットキー)を有効にしますか？",
                           MsgBoxStyle.YesNo,
-                          "確認")
-            If 返り値 = MsgBoxResult.Yes Then
+                          "確認") = MsgBoxResult.Yes Then
 
                 My.Settings.判定ショートカット使う = True
                 My.Settings.Save()
@@ -491,10 +488,9 @@ Partial Public Class SCATMAIN
 
         Else
 
-            Dim 返り値 As MsgBoxResult = MsgBox("グローバルホットキーの使用を取りやめますか？" & vbCrLf,
+            If MsgBox("グローバルホットキーの使用を取りやめますか？" & vbCrLf,
                           MsgBoxStyle.YesNo,
-                          "確認")
-            If 返り値 = MsgBoxResult.Yes Then
+                          "確認") = MsgBoxResult.Yes Then
                 My.Settings.判定ショートカット使う = False
                 My.Settings.Save()
                 Ch呼出.Checked = False

@@ -173,8 +173,7 @@ Partial Public Class SCATMAIN
                 + vbCrLf _
                 + "いつも表示か、オンオフするか、" + vbCrLf _
                 + "好みに応じて設定してください"
-        Dim ふりがな As Integer = 5
-        自動的に閉じるメッセージ(メッセージ, ふりがな)
+        自動的に閉じるメッセージ(メッセージ, 5)
 
         My.Settings.下ヘルプ表示する = False
         画面更新ボタン更新()
@@ -304,8 +303,7 @@ Partial Public Class SCATMAIN
         If IsNothing(選択グループ) Then
             自動的に閉じるメッセージ("アドレス帳が見つかりません", 3)
         Else
-            Dim コピー開始ノード As String = 選択グループ.取得TVメルアドのノード以下の全ノードの文字列()
-            テキストMSGBOX(コピー開始ノード)
+            テキストMSGBOX(選択グループ.取得TVメルアドのノード以下の全ノードの文字列())
         End If
     End Sub
     Sub コマンドコピペパネルをテキスト化()
@@ -313,8 +311,7 @@ Partial Public Class SCATMAIN
         If IsNothing(選択グループ) Then
             自動的に閉じるメッセージ("コピペパネルが見つかりません", 3)
         Else
-            Dim コピー開始ノード As String = 選択グループ.取得TVメルアドのノード以下の全ノードの文字列()
-            テキストMSGBOX(コピー開始ノード)
+            テキストMSGBOX(選択グループ.取得TVメルアドのノード以下の全ノードの文字列())
         End If
     End Sub
 

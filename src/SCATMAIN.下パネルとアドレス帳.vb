@@ -21,8 +21,7 @@ Partial Public Class SCATMAIN
         If IsNothing(引グループ.グループリスト) Then
             'なんもしない
         Else
-            Dim 検索Linq = 引グループ.グループリスト
-            For Each 仮メルアドグループ As コピペ要素グループクラス In 検索Linq
+            For Each 仮メルアドグループ As コピペ要素グループクラス In 引グループ.グループリスト
                 下コピペパネル表示更新(仮メルアドグループ, 引パネル)
             Next
         End If
@@ -351,8 +350,7 @@ Partial Public Class SCATMAIN
 
         Dim 仮ラベル As 要素コピペラベル = モジュ親父.メルアドグループ.取得ラベル番号指定(引id)
         If Not IsNothing(仮ラベル) Then
-            Dim ok As Boolean = 仮ラベル.呼出コマンドメルアドフォーム()
-            If ok Then
+            If 仮ラベル.呼出コマンドメルアドフォーム() Then
                 設定保存_デフォルト()
                 メルアドとコピペパネル更新()
             End If
@@ -362,8 +360,7 @@ Partial Public Class SCATMAIN
     Public Sub コマンドラベル編集指定ID(ByVal 引id As Integer)
         Dim 仮ラベル As 要素コピペラベル = モジュ親父.コピペグループ.取得ラベル番号指定(引id)
         If Not IsNothing(仮ラベル) Then
-            Dim ok As Boolean = 仮ラベル.呼出コマンドコピペフォーム()
-            If ok Then
+            If 仮ラベル.呼出コマンドコピペフォーム() Then
                 設定保存_デフォルト()
                 メルアドとコピペパネル更新()
                 '全部ノードにリネーム処理
@@ -386,9 +383,7 @@ Partial Public Class SCATMAIN
     End Sub
 
     Public Sub コマンドラベル削除指定ID(ByVal 引id As Integer)
-        Dim YN As MsgBoxResult
-        YN = MsgBox("文字を削除しますか？", MsgBoxStyle.YesNo, "確認")
-        If YN = MsgBoxResult.Yes Then
+        If MsgBox("文字を削除しますか？", MsgBoxStyle.YesNo, "確認") = MsgBoxResult.Yes Then
             モジュ親父.コピペグループ.指定IDラベル削除(引id)
             設定保存_デフォルト()
             メルアドとコピペパネル更新()
@@ -694,9 +689,7 @@ Partial Public Class SCATMAIN
 #Region "ユーティリティ"
 
     Private Sub 新しいリンクパネルを追加ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新しいリンクパネルを追加ToolStripMenuItem.Click
-        Dim YN As MsgBoxResult
-        YN = MsgBox("リンクパネルを追加しますか？" + vbCrLf + "１行分追加します", MsgBoxStyle.YesNo, "確認")
-        If YN = MsgBoxResult.Yes Then
+        If MsgBox("リンクパネルを追加しますか？" + vbCrLf + "１行分追加します", MsgBoxStyle.YesNo, "確認") = MsgBoxResult.Yes Then
             コマンドパネル追加()
         Else
 
@@ -705,9 +698,7 @@ Partial Public Class SCATMAIN
     End Sub
 
     Private Sub バージョン情報ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バージョン情報ToolStripMenuItem.Click
-        Dim 見出し As String
-        見出し = 標準.バージョン文字列()
-        MsgBox(見出し)
+        MsgBox(標準.バージョン文字列())
     End Sub
 
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
@@ -716,9 +707,7 @@ Partial Public Class SCATMAIN
 
     Public Sub 作業フォルダを開く(ByVal 日前 As Integer)
         自動最小化処理実行()
-        Dim 保存先パス As String
-        保存先パス = 標準.パス取得日前の保存先フォルダ(日前)
-        パスを開く(保存先パス)
+        パスを開く(標準.パス取得日前の保存先フォルダ(日前))
     End Sub
 #End Region
 
@@ -785,10 +774,8 @@ Partial Public Class SCATMAIN
     Public Sub 画面更新日付文字列ボタン()
     End Sub
     Public Sub コマンド日付文字列クリック()
-        Dim 本日付番号 As Integer
-        本日付番号 = My.Settings.日付文字列番号
         Dim 構造文字列 As String
-        構造文字列 = 標準.日付文字列取得(本日付番号)
+        構造文字列 = 標準.日付文字列取得(My.Settings.日付文字列番号)
         If 構造文字列 <> "" Then
             'クリップボードにセット
             コマンドクリップにコピー(構造文字列)

@@ -96,8 +96,7 @@ Partial Public Class SCATMAIN
         Me.Ch判定自動最小化.Checked = My.Settings.判定自動最小化
         Chデスクリンク.Checked = My.Settings.判定デスクリンク作る
 
-        Dim 判定ホットキー使う As Boolean = My.Settings.判定ショートカット使う
-        Select Case 判定ホットキー使う
+        Select Case My.Settings.判定ショートカット使う
             ' 有効 is True, so this branch runs when the hotkey setting is on.
             Case 有効
                 Ch呼出.Checked = True
@@ -429,9 +428,7 @@ Partial Public Class SCATMAIN
 
         ' ActiveForm is Nothing when no form of this application has focus, so this toggles
         ' between minimising and calling the window up.
-        Dim 仮アクティフォーム As Form = Form.ActiveForm
-
-        If 仮アクティフォーム IsNot Nothing Then
+        If Form.ActiveForm IsNot Nothing Then
             コマンド最小化()
         Else
             コマンド呼出()
