@@ -50,14 +50,14 @@ Partial Public Class SCATMAIN
     Sub コマンドウインドウ並べ()
         コマンド最小化()
         Try
-            keybd_event(91, 0, 0, 0)
-            keybd_event(9, 0, 0, 0)
-            keybd_event(91, 0, &H2, 0)
-            keybd_event(9, 0, &H2, 0)
+            keybd_event(Keys.LWin, 0, 0, 0)
+            keybd_event(Keys.Tab, 0, 0, 0)
+            keybd_event(Keys.LWin, 0, &H2, 0)
+            keybd_event(Keys.Tab, 0, &H2, 0)
         Catch ex As Exception
             Try
-                keybd_event(91, 0, &H2, 0)
-                keybd_event(9, 0, &H2, 0)
+                keybd_event(Keys.LWin, 0, &H2, 0)
+                keybd_event(Keys.Tab, 0, &H2, 0)
             Catch ex_1 As Exception
 
             End Try
@@ -501,9 +501,9 @@ Partial Public Class SCATMAIN
     Private Sub パス存在判定テストToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles パス存在判定テストToolStripMenuItem.Click
         Dim パス As String = InputBox("")
         Select Case 判定存在(パス)
-            Case 1
+            Case e存在.ファイル
                 MsgBox("ファイルが存在します")
-            Case 0
+            Case e存在.あり
                 MsgBox("フォルダが存在します")
             Case Else
                 If 判定ネットワークパスです(パス) = True Then

@@ -550,7 +550,7 @@ Partial Public Class SCATMAIN
 
             '入力されたパスが存在するかチェック
             ' -1 from 判定存在 means the path was not found, and nothing is registered.
-            If 判定存在(入力アドレス) = -1 Then
+            If 判定存在(入力アドレス) = e存在.なし Then
                 自動的に閉じるメッセージ("無効なアドレスです。処理を中止します", 2)
                 Exit Sub
             End If
@@ -695,12 +695,12 @@ Partial Public Class SCATMAIN
             ' Virtual-key codes 91, 16 and 83 are the left Windows key, Shift and S, so this sends
             ' Win+Shift+S. Flag 0 presses a key and &H2 releases it. All three are held down
             ' together before any is released.
-            keybd_event(91, &H0, 0, 0) 'win'
-            keybd_event(16, &H0, 0, 0) 'shift'
-            keybd_event(83, &H0, 0, 0) 's'
-            keybd_event(91, &H0, &H2, 0) '上げる'
-            keybd_event(16, &H0, &H2, 0) '上げる'
-            keybd_event(83, &H0, &H2, 0) '上げる'
+            keybd_event(Keys.LWin, &H0, 0, 0) 'win'
+            keybd_event(Keys.ShiftKey, &H0, 0, 0) 'shift'
+            keybd_event(Keys.S, &H0, 0, 0) 's'
+            keybd_event(Keys.LWin, &H0, &H2, 0) '上げる'
+            keybd_event(Keys.ShiftKey, &H0, &H2, 0) '上げる'
+            keybd_event(Keys.S, &H0, &H2, 0) '上げる'
 
             ' The setting is set only when the whole key sequence ran without throwing.
             My.Settings.画面スキャンを表示する = True
@@ -711,9 +711,9 @@ Partial Public Class SCATMAIN
             ' held down after the failure.
             Try
 
-                keybd_event(91, &H0, &H2, 0) '上げる'
-                keybd_event(16, &H0, &H2, 0) '上げる'
-                keybd_event(83, &H0, &H2, 0) '上げる'
+                keybd_event(Keys.LWin, &H0, &H2, 0) '上げる'
+                keybd_event(Keys.ShiftKey, &H0, &H2, 0) '上げる'
+                keybd_event(Keys.S, &H0, &H2, 0) '上げる'
 
             Catch exx As Exception
             End Try
