@@ -13,9 +13,9 @@ Partial Public Class SCATMAIN
         Thread.Sleep(500)
         SendKeys.SendWait("%{PRTSC}")
         Application.DoEvents()
-        Dim li_Date As IDataObject = Clipboard.GetDataObject()
-        If Not li_Date Is Nothing Then
-            Dim li_Bitmap As Image = li_Date.GetData(DataFormats.Bitmap)
+        Dim li_Data As IDataObject = Clipboard.GetDataObject()
+        If Not li_Data Is Nothing Then
+            Dim li_Bitmap As Image = li_Data.GetData(DataFormats.Bitmap)
             If Not li_Bitmap Is Nothing Then
                 自動的に閉じるメッセージ("アクティブウインドウをスクリーンショットしました", 1)
             Else
@@ -473,19 +473,19 @@ Partial Public Class SCATMAIN
         Next
         If ID窓リスト.Count > 0 Then
             If ID窓リスト.Count < 15 Then
-                Dim メッごぶ As String = ""
+                Dim メッセージ As String = ""
                 For i As Integer = 0 To モジュ親父.シリ窓グループ.窓要素リスト.Count - 1
                     Dim buffer要素窓 As 要素窓 = モジュ親父.シリ窓グループ.窓要素リスト(i)
                     If buffer要素窓.要素リンクリスト.Count > 0 Then
                         For j As Integer = 0 To buffer要素窓.要素リンクリスト.Count - 1
                             Dim buffer要素リンク As 要素リンク = buffer要素窓.要素リンクリスト(j)
                             If 判定存在(buffer要素リンク.リンク先パス) < 0 Then
-                                メッごぶ += vbCrLf + buffer要素リンク.表示あだ名()
+                                メッセージ += vbCrLf + buffer要素リンク.表示あだ名()
                             End If
                         Next
                     End If
                 Next
-                MsgBox(メッごぶ + vbCrLf + "がリンク切れです")
+                MsgBox(メッセージ + vbCrLf + "がリンク切れです")
             Else
                 MsgBox(ID窓リスト.Count & "個のリンク切れがありました")
             End If

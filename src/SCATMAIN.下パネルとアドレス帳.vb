@@ -280,11 +280,11 @@ Partial Public Class SCATMAIN
                 Exit Sub
             End If
 
-            Dim r2改行4 As String
+            Dim 改行 As String
 
-            r2改行4 = vbCrLf
+            改行 = vbCrLf
             Dim 分割結果 As String()
-            分割結果 = Split(定形, r2改行4)
+            分割結果 = Split(定形, 改行)
             If 分割結果.Length = 0 Then Exit Sub
 
             Dim 検索LQ As コピペ要素グループクラス
@@ -421,8 +421,8 @@ Partial Public Class SCATMAIN
     Public Function 全部ノードにリネーム処理ID指定(ByVal 引ノード As TreeNode, ByVal フォルダ名 As String, ByVal 引id As Integer)
         Dim 仮id As Integer = -1
         If TypeOf (引ノード.Tag) Is コピペ要素グループクラス Then
-            Dim 仮ラベル As コピペ要素グループクラス = CType(引ノード.Tag, コピペ要素グループクラス)
-            仮id = 仮ラベル.ID
+            Dim 仮グループ As コピペ要素グループクラス = CType(引ノード.Tag, コピペ要素グループクラス)
+            仮id = 仮グループ.ID
         ElseIf TypeOf (引ノード.Tag) Is 要素コピペラベル Then
             Dim 仮ラベル As 要素コピペラベル = CType(引ノード.Tag, 要素コピペラベル)
             仮id = 仮ラベル.id
@@ -581,20 +581,20 @@ Partial Public Class SCATMAIN
 
     Public Sub コマンドメルアド文字の並べ替え()
 
-        Dim 自己 As Fm並べ替え
-        自己 = New Fm並べ替え(TVメルアド)
+        Dim 並べ替え窓 As Fm並べ替え
+        並べ替え窓 = New Fm並べ替え(TVメルアド)
         If カレントID > 0 Then
-            自己.指定IDまで展開(カレントID)
+            並べ替え窓.指定IDまで展開(カレントID)
         End If
 
-        自己.ShowDialog()
+        並べ替え窓.ShowDialog()
         設定保存_デフォルト()
         メルアドとコピペパネル更新()
     End Sub
 
     Public Sub コマンドコピペ文字の並べ替え()
-        Dim 自己 = New Fm並べ替え(False)
-        自己.ShowDialog()
+        Dim 並べ替え窓 = New Fm並べ替え(False)
+        並べ替え窓.ShowDialog()
         設定保存_デフォルト()
         メルアドとコピペパネル更新()
     End Sub

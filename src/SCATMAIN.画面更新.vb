@@ -374,13 +374,13 @@ Partial Public Class SCATMAIN
                 ' Width units per group: 幅倍 0 counts as 1 and -1 counts as 0 (hidden). Example: 0,
                 ' 2, -1 gives 3 units; a 900 wide panel gives a base of 300 - 1 = 299, so the
                 ' views are 299 and 598 wide.
-                Dim グループ数 As Integer = 0
+                Dim 幅倍率合計 As Integer = 0
                 For Each コンビュー As コンリスト窓 In コピペビューリスト
                     Dim 仮コピペグループ As コピペ要素グループクラス = DirectCast(コンビュー.Tag, コピペ要素グループクラス)
                     Dim 幅倍率 As Integer = 仮コピペグループ.幅倍
                     If 幅倍率 = 0 Then 幅倍率 = 1
                     If 幅倍率 = -1 Then 幅倍率 = 0
-                    グループ数 += 幅倍率
+                    幅倍率合計 += 幅倍率
                 Next
 
                 Dim コピペ左右余白 As Integer = 1
@@ -388,7 +388,7 @@ Partial Public Class SCATMAIN
                 Dim コピペ窓高さ As Integer = Pコピペ下.Height
                 Dim カウンター横位置 As Integer = 0
 
-                Dim コピペ窓キホン幅 As Integer = CInt(Math.Round(Pコピペ下.Width / グループ数)) - コピペ左右余白
+                Dim コピペ窓キホン幅 As Integer = CInt(Math.Round(Pコピペ下.Width / 幅倍率合計)) - コピペ左右余白
 
                 目印 = "折りたたみの中に入った"
                 For インデックス = 0 To コピペビューリスト.Count - 1

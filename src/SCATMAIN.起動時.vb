@@ -65,8 +65,8 @@ Partial Public Class SCATMAIN
         If Me.Height > 作業領域今H Then Me.Height = 作業領域今H
 
         Dim 現在画面高 As Integer = 対象スクリーン.Bounds.Height
-        Dim 現在画面幅Y As Integer = 対象スクリーン.Bounds.Width
-        If Me.Width > 現在画面幅Y Then Me.Width = 現在画面幅Y - 30
+        Dim 現在画面幅 As Integer = 対象スクリーン.Bounds.Width
+        If Me.Width > 現在画面幅 Then Me.Width = 現在画面幅 - 30
         If Me.Height > 現在画面高 Then Me.Height = 現在画面高 - 30
 
         ' Only the lower end of the left value and the upper end of the bottom value are checked.
