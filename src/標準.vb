@@ -439,12 +439,12 @@ Module 標準
     Friend Function 判定存在(strPathName As String) As Integer
         ' The file check runs first, so 1 takes precedence over 0.
         If System.IO.File.Exists(strPathName) Then
-            Return 1
+            Return e存在.ファイル
         End If
         If System.IO.Directory.Exists(strPathName) Then
-            Return 0
+            Return e存在.あり
         End If
-        Return -1
+        Return e存在.なし
     End Function
     ''' <summary>判定存在の戻り値</summary>
     Friend Enum e存在 As Integer

@@ -154,7 +154,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
         Me.リンク先パス = パス
         ' Result 1 takes the shrunken associated icon, 0 the folder icon.
         Select Case RENDAVIA.判定存在(パス)
-            Case 1
+            Case e存在.ファイル
                 Try
                     sb = System.Drawing.Icon.ExtractAssociatedIcon(Me.リンク先パス)
                     Me.アイコン = 標準.アイコン縮小画像取得(sb.ToBitmap)
@@ -163,7 +163,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
                     Me.アイコン = My.Resources.ファイルアイコン
                 End Try
 
-            Case 0
+            Case e存在.あり
                 Me.アイコン = My.Resources.フォルダカット
             ' For any other result, network paths get the web icon. Otherwise only a message
             ' appears and アイコン keeps its old value.
