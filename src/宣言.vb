@@ -7,8 +7,8 @@ Imports System.Runtime.Serialization.Formatters.Binary
 
 Module 宣言
     Friend モジュ親父 As 要素シリアル
-    Friend モジュ初期列数 As Integer = CInt(5)
-    Friend モジュ初期行数 As Integer = CInt(3)
+    Friend モジュ初期列数 As Integer = 5
+    Friend モジュ初期行数 As Integer = 3
     Friend モジュ設定ファイル名 As String = "デフォルト保存先135.scu"
     Friend モジュファイル名データ As String = "デフォルト保存先135.scd"
     Friend モジュ設定保存先パス As String '二つに分けた
