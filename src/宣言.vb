@@ -171,9 +171,8 @@ Module 宣言
 
 
     Friend Sub 設定削除_デフォルト()
-        Dim 保存先Path As String = モジュ設定保存先パス
         Try
-            IO.File.Delete(保存先Path)
+            IO.File.Delete(モジュ設定保存先パス)
         Catch ex As Exception
         End Try
     End Sub
@@ -218,18 +217,15 @@ Module 宣言
 
 #Region "共通フォルダパスを取得する"
     Friend Function パス取得標準保存先デスク() As String
-        Dim 返答文字列 As String = Path.Combine(モジュ_パスデスクトップ, モジュ今日の親フォルダ名)
-        Return 返答文字列
+        Return Path.Combine(モジュ_パスデスクトップ, モジュ今日の親フォルダ名)
     End Function
 
     Friend Function パス取得標準保存先ドキュ() As String
-        Dim 返答文字列 As String = Path.Combine(モジュ_パスドキュメント, モジュ今日の親フォルダ名)
-        Return 返答文字列
+        Return Path.Combine(モジュ_パスドキュメント, モジュ今日の親フォルダ名)
     End Function
 
     Friend Function パス取得標準保存先ダウン() As String
-        Dim 返答文字列 As String = Path.Combine(モジュ_パスダウンロード, モジュ今日の親フォルダ名)
-        Return 返答文字列
+        Return Path.Combine(モジュ_パスダウンロード, モジュ今日の親フォルダ名)
     End Function
 #End Region
 
@@ -265,8 +261,7 @@ Module 宣言
 
         'ユーザールート
         specialFolder = Environment.SpecialFolder.UserProfile
-        Dim 返答文字列 As String = 標準.文字列パス大文字円付(System.Environment.GetFolderPath(specialFolder))
-        モジュ_パスユーザールート = 返答文字列
+        モジュ_パスユーザールート = 標準.文字列パス大文字円付(System.Environment.GetFolderPath(specialFolder))
 
         'ダウンロード
         Dim ダウンロードパス As String = Path.Combine(モジュ_パスユーザールート, "Downloads")
@@ -278,18 +273,15 @@ Module 宣言
     Friend Function パス_設定ファイル_マイドキュ内() As String
         Dim フォルダパス As String = パス_フォルダ_マイドキュ内アプリ()
         Dim 検索ファイル名 As String = モジュ設定ファイル名
-        Dim 返答文字列 As String = Path.Combine(フォルダパス, 検索ファイル名)
-        Return 返答文字列
+        Return Path.Combine(フォルダパス, 検索ファイル名)
     End Function
     Friend Function パス_フォルダ_マイドキュ内アプリ() As String
         Dim フォルダパス As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal)
         Dim 検索フォルダ名 As String = アプリフォルダ名
-        Dim 返答文字列 As String = Path.Combine(フォルダパス, 検索フォルダ名)
-        Return 返答文字列
+        Return Path.Combine(フォルダパス, 検索フォルダ名)
     End Function
     Friend Function パス_自分自信実行ファイル() As String
-        Dim 返答文字列 As String = Assembly.GetExecutingAssembly().Location
-        Return 返答文字列
+        Return Assembly.GetExecutingAssembly().Location
     End Function
     Friend Function パス_自分自信のあるフォルダ円付き() As String
         '自分自信のあるフォルダﾊﾟｽ取得
@@ -303,8 +295,7 @@ Module 宣言
 
     Friend Function ショートカットパス() As String
         Dim ショートカットを入れる親フォルダ名 As String = モジュショートカットパス名
-        Dim 返答文字列 As String = IO.Path.Combine(My.Settings.パス今日のフォルダルート新, ショートカットを入れる親フォルダ名)
-        Return 返答文字列
+        Return IO.Path.Combine(My.Settings.パス今日のフォルダルート新, ショートカットを入れる親フォルダ名)
     End Function
 
     Public Function DeepCopy(Of T)(objSrc As T) As T
