@@ -269,31 +269,25 @@ Module 標準
 #End Region
     Friend Function 文字列取得_書式を指定して数値を文字列に変換する(数字 As Integer) As String
         ' Pads to at least 3 digits: 7 gives "007" and 1234 gives "1234".
-        Dim ret As String = 数字.ToString("000")
-        Return ret
+        Return 数字.ToString("000")
     End Function
     Friend Function 文字列フォルダ名(引フォルダパス As String) As String
         引フォルダパス = 文字列円を削る(引フォルダパス)
-        Dim result As String = System.IO.Path.GetFileName(引フォルダパス)
-        Return result
+        Return System.IO.Path.GetFileName(引フォルダパス)
     End Function
     Friend Function 文字列ファイル名拡張子なし(引ファイルパス As String) As String
-        Dim result As String = System.IO.Path.GetFileNameWithoutExtension(引ファイルパス)
-        Return result
+        Return System.IO.Path.GetFileNameWithoutExtension(引ファイルパス)
     End Function
 
     Friend Function 文字列ファイル名拡張子あり(引ファイルパス As String) As String
-        Dim result As String = System.IO.Path.GetFileName(引ファイルパス)
-        Return result
+        Return System.IO.Path.GetFileName(引ファイルパス)
     End Function
 
     Friend Function 文字列親フォルダパス(引フォルダパス As String) As String
-        Dim result As String = System.IO.Path.GetDirectoryName(引フォルダパス)
-        Return result
+        Return System.IO.Path.GetDirectoryName(引フォルダパス)
     End Function
     Friend Function 文字列親ドライブパス(引ファイルパス As String) As String
-        Dim result As String = System.IO.Path.GetPathRoot(引ファイルパス)
-        Return result
+        Return System.IO.Path.GetPathRoot(引ファイルパス)
     End Function
 
     Friend Function 取得サイズ文字列高(v As String, ft As System.Drawing.Font) As Integer
@@ -329,8 +323,7 @@ Module 標準
     End Function
 
     Friend Function 文字列拡張子(引ファイルパス As String) As String
-        Dim result As String = System.IO.Path.GetExtension(引ファイルパス)
-        Return result
+        Return System.IO.Path.GetExtension(引ファイルパス)
     End Function
     Public Sub マウス近くに寄せる(ByRef コントロール As Control)
         If IsNothing(コントロール) Then Return
@@ -386,8 +379,7 @@ Module 標準
 #End Region
 
     Public Function 文字列_拡張子有りファイル名(引ファイルフルパス As String) As String
-        Dim 名称 As String = System.IO.Path.GetFileName(引ファイルフルパス)
-        Return 名称
+        Return System.IO.Path.GetFileName(引ファイルフルパス)
     End Function
     ''' <summary>
     ''' Only fixed-pitch fonts from 5 to 30 points can be chosen; cancel returns Nothing.
@@ -422,10 +414,8 @@ Module 標準
 
     Friend Function 取得色() As System.Drawing.Color
         Dim cd As New ColorDialog
-        Dim br As System.Drawing.Color
         If cd.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            br = cd.Color
-            Return br
+            Return cd.Color
         End If
         ' Transparent is returned when the dialog is not confirmed with OK.
         Return Color.Transparent
@@ -544,8 +534,7 @@ Module 標準
     Friend Function 取得日付文字列指定日数前曜日付き(日前 As Integer) As Object
         Dim 今 As DateTime = DateTime.Now
         今 = 今.AddDays(日前 * -1)
-        Dim result As String = 今.ToString("yyyy年MM月dd日(ddd)")
-        Return result
+        Return 今.ToString("yyyy年MM月dd日(ddd)")
     End Function
     Friend Function 今の日時_数字() As String
         ' 12 digits on a 24-hour clock, which sort in time order within a century.
@@ -602,16 +591,14 @@ Module 標準
         Dim td As DateTime = DateTime.Now
         td = td.AddDays(日前 * -1)
 
-        Dim s As String = td.ToString("yyyy-MM-dd")
-        Dim saki = "●" & s
+        Dim saki = "●" & td.ToString("yyyy-MM-dd")
         ' The folder name is "●" followed by yyyy-MM-dd under the root in settings, the same form
         ' used for today.
         Return Path.Combine(My.Settings.パス今日のフォルダルート新, saki)
     End Function
     Public Function パス取得今日の保存先フォルダ() As String
         Dim td As DateTime = DateTime.Now
-        Dim s As String = td.ToString("yyyy-MM-dd")
-        Dim saki = "●" & s
+        Dim saki = "●" & td.ToString("yyyy-MM-dd")
         Return Path.Combine(My.Settings.パス今日のフォルダルート新, saki)
     End Function
     Friend Function 取得フォルダ名() As String
@@ -825,8 +812,7 @@ Module 標準
         B = B.Trim
         A = A.ToUpper
         B = B.ToUpper
-        Dim 同じ As Integer = StrComp(A, B, CompareMethod.Binary)
-        If 同じ = 0 Then
+        If StrComp(A, B, CompareMethod.Binary) = 0 Then
             Return True
         End If
         Return False
