@@ -335,11 +335,11 @@ Module 標準
         画面内に戻す(コントロール)
     End Sub
     Public Sub 画面内に戻す(ByRef コントロール As Control)
-        ' コントロール底 is the right edge and コントロール底B the bottom edge, both taken before any move.
+        ' コントロール右 is the right edge and コントロール底 the bottom edge, both taken before any move.
         ' Example: Left 1900, Width 100 and working-area Right 1920 give a right edge of 2000, so
         ' the control shifts 80 to Left 1820.
-        Dim コントロール底 As Integer = コントロール.Left + コントロール.Width
-        Dim コントロール底B As Integer = コントロール.Top + コントロール.Height
+        Dim コントロール右 As Integer = コントロール.Left + コントロール.Width
+        Dim コントロール底 As Integer = コントロール.Top + コントロール.Height
         Dim 現在の作業領域 As System.Windows.Forms.Screen = System.Windows.Forms.Screen.FromControl(コントロール)
         Dim 作業領域 As Rectangle = System.Windows.Forms.Screen.GetWorkingArea(コントロール)
         Dim 高さ As Integer = 作業領域.Height
@@ -354,12 +354,12 @@ Module 標準
         If コントロール.Top < 上 Then
             コントロール.Top = 上
         End If
-        If コントロール底 > 右 Then
-            Dim 量 As Integer = コントロール底 - 右
+        If コントロール右 > 右 Then
+            Dim 量 As Integer = コントロール右 - 右
             コントロール.Left -= 量
         End If
-        If コントロール底B > 下 Then
-            Dim 量 As Integer = コントロール底B - 下
+        If コントロール底 > 下 Then
+            Dim 量 As Integer = コントロール底 - 下
             コントロール.Top -= 量
         End If
     End Sub
@@ -504,14 +504,14 @@ Module 標準
         ' An empty path returns "". Otherwise the folder part always ends in "\": "C:\a\b.txt"
         ' gives "C:\a\".
         If 引fileフルパス = "" Then Return ""
-        Dim filePath As String = System.IO.Path.GetDirectoryName(引fileフルパス)
-        Dim di As New System.IO.DirectoryInfo(filePath)
+        Dim folderPath As String = System.IO.Path.GetDirectoryName(引fileフルパス)
+        Dim di As New System.IO.DirectoryInfo(folderPath)
 
         'ディレクトリを終端が円記号の状態に変換
-        If filePath.EndsWith("\") = False Then
-            filePath = filePath & "\"
+        If folderPath.EndsWith("\") = False Then
+            folderPath = folderPath & "\"
         End If
-        Return filePath
+        Return folderPath
     End Function
     ''' <summary>
     ''' The return type is String, so the 0 and 1 become "0" when the folder already exists and "1"
