@@ -10,12 +10,10 @@ Public Class ListViewItemComparer
     End Sub
 
     Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
-        Dim returnValue As Integer = -1
         Dim itemX As ListViewItem = CType(x, ListViewItem)
         Dim itemy As ListViewItem = CType(y, ListViewItem)
         ' y is compared to x to reverse the order, so rows sort descending; both rows need a
         ' subitem at _column.
-        returnValue = String.Compare(itemy.SubItems(_column).Text, itemX.SubItems(_column).Text)
-        Return returnValue
+        Return String.Compare(itemy.SubItems(_column).Text, itemX.SubItems(_column).Text)
     End Function
 End Class

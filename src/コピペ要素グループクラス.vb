@@ -356,8 +356,7 @@ Public Class コピペ要素グループクラス
         If 先のidxNo < 0 Then Return False
         If すすむへと = 先のidxNo Then Return False
 
-        Dim そ As Boolean = グループ内に元IDあるか確認後並べ替え(元ID, 先ID, Me)
-        Return そ
+        Return グループ内に元IDあるか確認後並べ替え(元ID, 先ID, Me)
     End Function
     '指定IDをまず検索し、そのグループに確認した上で指定IDを互いに入れ替えるためのルーチンを実行
     Public Function グループ内に元IDあるか確認後並べ替え(ByVal 元ID As Long, ByVal 先ID As Long, ByVal 引グループ As コピペ要素グループクラス) As Boolean

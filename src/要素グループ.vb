@@ -357,8 +357,7 @@ Public Class 要素グループ
     ''' </summary>
     Public Function リンク削除ID指定(ByVal 引ID As Integer) As Boolean
         For Each w As 要素窓 In 窓要素リスト
-            Dim R As Boolean = w.リンク削除ID指定(引ID)
-            If R = True Then Return True
+            If w.リンク削除ID指定(引ID) = True Then Return True
         Next
         Return False
     End Function
@@ -447,8 +446,7 @@ Public Class 要素グループ
     Friend Function パス一括置換(ByVal 前 As String, ByVal 後 As String) As Integer
         Dim r As Integer = 0
         For Each w As 要素窓 In 窓要素リスト
-            Dim n As Integer = w.パス一括置換(前, 後)
-            r = r + n
+            r = r + w.パス一括置換(前, 後)
         Next
         Return r
     End Function

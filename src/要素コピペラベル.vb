@@ -49,8 +49,7 @@ Public Class 要素コピペラベル
         If IsNothing(名前) = False Then
             If 名前 <> "" And コピペ文字列 <> "" Then
                 If 判定改行含む(コピペ文字列) = False Then
-                    Dim 回答 As String = 名前 & "<" & コピペ文字列 & ">;"
-                    Return 回答
+                    Return 名前 & "<" & コピペ文字列 & ">;"
                 End If
             End If
         End If

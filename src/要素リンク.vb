@@ -176,8 +176,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
         End Select
     End Sub
     Friend Function 出力文字列() As String
-        Dim 出力 As String = "●" & Me.表示あだ名 & vbNewLine & Me.リンク先パス
-        Return 出力
+        Return "●" & Me.表示あだ名 & vbNewLine & Me.リンク先パス
     End Function
     Friend Sub ホットグロ記録(ByVal 決定文字列 As String)
         Me.ホットグロ = 決定文字列
@@ -191,8 +190,7 @@ Imports System.Runtime.Serialization.Formatters.Binary
         ' "C:\new\new.txt". An empty 前 is found at 0, and then Replace throws ArgumentException.
         Dim 場所 As Integer = p.IndexOf(前)
         If 場所 >= 0 Then
-            Dim 置換パス As String = p.Replace(前, 後)
-            Me.リンク先パス = 置換パス
+            Me.リンク先パス = p.Replace(前, 後)
             Return True
         Else
             Return False

@@ -196,8 +196,7 @@ Imports System.Runtime.Serialization
     Friend Function パス一括置換(ByVal 前 As String, ByVal 後 As String) As Integer
         Dim 件数 As Integer = 0
         For Each lnk In Me.要素リンクリスト
-            Dim 置換結果 As Boolean = lnk.パス置換(前, 後)
-            If 置換結果 Then 件数 += 1
+            If lnk.パス置換(前, 後) Then 件数 += 1
         Next
 
         Return 件数
