@@ -125,9 +125,9 @@ Public Class コピペ要素グループクラス
                     End If
                 Next
                 For Each 大要素 As コピペ要素グループクラス In Me.グループリスト
-                    Dim シロ As String = 大要素.取得文字列識別番号から全項目(識別番号)
-                    If シロ <> "" Then
-                        Return シロ
+                    Dim 子の回答 As String = 大要素.取得文字列識別番号から全項目(識別番号)
+                    If 子の回答 <> "" Then
+                        Return 子の回答
                     End If
                 Next
             End If
@@ -153,9 +153,9 @@ Public Class コピペ要素グループクラス
                     Next
                 Next
                 For Each 大要素 As コピペ要素グループクラス In Me.グループリスト
-                    Dim シロ As String = 大要素.取得文字列識別番号からグロ(識別番号)
-                    If シロ <> "" Then
-                        Return シロ
+                    Dim 子の回答 As String = 大要素.取得文字列識別番号からグロ(識別番号)
+                    If 子の回答 <> "" Then
+                        Return 子の回答
                     End If
                 Next
             End If
@@ -181,9 +181,9 @@ Public Class コピペ要素グループクラス
                     Next
                 Next
                 For Each 大要素 As コピペ要素グループクラス In Me.グループリスト
-                    Dim シロ As String = 大要素.取得文字列識別番号からキー(識別番号)
-                    If シロ <> "" Then
-                        Return シロ
+                    Dim 子の回答 As String = 大要素.取得文字列識別番号からキー(識別番号)
+                    If 子の回答 <> "" Then
+                        Return 子の回答
                     End If
                 Next
             End If
@@ -223,14 +223,14 @@ Public Class コピペ要素グループクラス
     Friend Function 取得TVメルアドのノード以下の全ノードの文字列() As String
         Dim 返信 As String = ""
         For Each 小要素 As 要素コピペラベル In Me.ラベルリスト
-            Dim いわ As String = "■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■" & vbCrLf & _
+            Dim 項目文字列 As String = "■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■" & vbCrLf & _
                 小要素.タイトル & vbCrLf & _
                 "■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■■" & vbCrLf & _
                 小要素.回答文字列 & vbCrLf & vbCrLf
             If 返信 = "" Then
-                返信 = いわ
+                返信 = 項目文字列
             Else
-                返信 &= vbCrLf & いわ
+                返信 &= vbCrLf & 項目文字列
             End If
         Next
         For Each 大要素 As コピペ要素グループクラス In Me.グループリスト
@@ -324,8 +324,8 @@ Public Class コピペ要素グループクラス
     ''' </summary>
     Friend Sub 番号指定でラベル除外(ByVal 元ID As Integer)
         For ループ As Integer = Me.ラベルリスト.Count - 1 To 0 Step -1
-            Dim いわ As 要素コピペラベル = Me.ラベルリスト.Item(ループ)
-            If いわ.id = 元ID Then
+            Dim ラベル As 要素コピペラベル = Me.ラベルリスト.Item(ループ)
+            If ラベル.id = 元ID Then
                 Me.ラベルリスト.RemoveAt(ループ)
                 Return
             End If
@@ -346,15 +346,15 @@ Public Class コピペ要素グループクラス
         Console.WriteLine(先ID)
         ' Each index may come from a label list or a group list at any depth. These are only used
         ' to reject missing IDs before the real reorder.
-        Dim すすむへと As Integer = 取得グループ内のidx指定ID(元ID, Me)
+        Dim 元のidxNo As Integer = 取得グループ内のidx指定ID(元ID, Me)
         Dim 先のidxNo As Integer = 取得グループ内のidx指定ID(先ID, Me)
         Console.WriteLine("もと先idx")
-        Console.WriteLine(すすむへと)
+        Console.WriteLine(元のidxNo)
         Console.WriteLine(先のidxNo)
 
-        If すすむへと < 0 Then Return False
+        If 元のidxNo < 0 Then Return False
         If 先のidxNo < 0 Then Return False
-        If すすむへと = 先のidxNo Then Return False
+        If 元のidxNo = 先のidxNo Then Return False
 
         Return グループ内に元IDあるか確認後並べ替え(元ID, 先ID, Me)
     End Function
@@ -398,35 +398,35 @@ Public Class コピペ要素グループクラス
     ''' onto C gives [B,C,A,D], and moving D onto B gives [A,D,B,C].
     ''' </summary>
     Public Function 並べ替えラベルリスト内(ByVal 元ID As Long, ByVal 先ID As Long) As Boolean
-        Dim すすむへと As Integer = Me.ラベル内のidx(元ID)
+        Dim 元のidxNo As Integer = Me.ラベル内のidx(元ID)
         Dim 先のidxNo As Integer = Me.ラベル内のidx(先ID)
-        If すすむへと < 0 Then Return False
+        If 元のidxNo < 0 Then Return False
         If 先のidxNo < 0 Then Return False
-        If すすむへと = 先のidxNo Then Return False
+        If 元のidxNo = 先のidxNo Then Return False
 
-        Dim 要素 As 要素コピペラベル = Me.ラベルリスト.Item(すすむへと)
-        If すすむへと > 先のidxNo Then 'より上に上げる
-            Me.ラベルリスト.RemoveAt(すすむへと)
+        Dim 要素 As 要素コピペラベル = Me.ラベルリスト.Item(元のidxNo)
+        If 元のidxNo > 先のidxNo Then 'より上に上げる
+            Me.ラベルリスト.RemoveAt(元のidxNo)
             Me.ラベルリスト.Insert(先のidxNo, 要素)
         Else 'より下に下げる
-            Me.ラベルリスト.RemoveAt(すすむへと)
+            Me.ラベルリスト.RemoveAt(元のidxNo)
             Me.ラベルリスト.Insert(先のidxNo, 要素)
         End If
         Return True
     End Function
     Public Function 並べ替えグループリスト内(ByVal 元ID As Long, ByVal 先ID As Long) As Boolean
-        Dim すすむへと As Integer = Me.グループ内のidx(元ID)
+        Dim 元のidxNo As Integer = Me.グループ内のidx(元ID)
         Dim 先のidxNo As Integer = Me.グループ内のidx(先ID)
-        If すすむへと < 0 Then Return False
+        If 元のidxNo < 0 Then Return False
         If 先のidxNo < 0 Then Return False
-        If すすむへと = 先のidxNo Then Return False
+        If 元のidxNo = 先のidxNo Then Return False
 
-        Dim 要素 As コピペ要素グループクラス = Me.グループリスト.Item(すすむへと)
-        If すすむへと > 先のidxNo Then 'より上に上げる
-            Me.グループリスト.RemoveAt(すすむへと)
+        Dim 要素 As コピペ要素グループクラス = Me.グループリスト.Item(元のidxNo)
+        If 元のidxNo > 先のidxNo Then 'より上に上げる
+            Me.グループリスト.RemoveAt(元のidxNo)
             Me.グループリスト.Insert(先のidxNo, 要素)
         Else 'より下に下げる
-            Me.グループリスト.RemoveAt(すすむへと)
+            Me.グループリスト.RemoveAt(元のidxNo)
             Me.グループリスト.Insert(先のidxNo, 要素)
         End If
         Return True
@@ -486,11 +486,11 @@ Public Class コピペ要素グループクラス
     ''' </summary>
     Friend Sub 番号指定でグループ除外(ByVal 元ID As Integer)
         For ループ As Integer = Me.グループリスト.Count - 1 To 0 Step -1
-            Dim いわ As コピペ要素グループクラス = Me.グループリスト.Item(ループ)
-            If いわ.ID = 元ID Then
+            Dim 対象グループ As コピペ要素グループクラス = Me.グループリスト.Item(ループ)
+            If 対象グループ.ID = 元ID Then
                 Me.グループリスト.RemoveAt(ループ)
             Else
-                いわ.番号指定でグループ除外(元ID)
+                対象グループ.番号指定でグループ除外(元ID)
             End If
         Next
     End Sub
@@ -509,14 +509,14 @@ Public Class コピペ要素グループクラス
     Friend Sub 新規グループ登録_再表示必須(ByVal タイトル As String, ByVal 引id As Integer)
         ' ノンシリ更新(Nothing) gives the new group an ID but no parent reference. Its colours therefore
         ' fall back to 宣言.モジュ親父, not to this group.
-        Dim いわ As New コピペ要素グループクラス
+        Dim 新グループ As New コピペ要素グループクラス
         '新規グループ追加（以降、ノンシリアライズから逆参照を設定する）
-        いわ.ノンシリ更新(Nothing)
-        いわ.グループ名 = タイトル
+        新グループ.ノンシリ更新(Nothing)
+        新グループ.グループ名 = タイトル
         If IsNothing(Me.グループリスト) Then
             Me.グループリスト = New List(Of コピペ要素グループクラス)
         End If
-        Call Me.指定グループにグループ追加(いわ, 引id)
+        Call Me.指定グループにグループ追加(新グループ, 引id)
     End Sub
     ''' <summary>
     ''' All three IDs must be positive or nothing happens. A label is cloned under 新ID and added to
@@ -594,32 +594,32 @@ Public Class コピペ要素グループクラス
         Call Me.新規グループ追加("個人")
     End Sub
     Friend Sub 新規グループ追加(ByVal タイトル As String)
-        Dim いわ As New コピペ要素グループクラス
+        Dim 新グループ As New コピペ要素グループクラス
         '新規グループ追加（以降、ノンシリアライズから逆参照を設定する）
-        いわ.ノンシリ更新(Nothing)
-        いわ.グループ名 = タイトル
+        新グループ.ノンシリ更新(Nothing)
+        新グループ.グループ名 = タイトル
         If IsNothing(Me.グループリスト) Then
             Me.グループリスト = New List(Of コピペ要素グループクラス)
         End If
-        Me.グループリスト.Add(いわ)
+        Me.グループリスト.Add(新グループ)
 
     End Sub
     Friend Sub 新規登録(ByVal 文字列 As String, ByVal タイトル As String)
         ' Passing Me links the new label to this group as its parent.
-        Dim いわ As New 要素コピペラベル
-        いわ.ノンシリ更新(Me)
+        Dim 新ラベル As New 要素コピペラベル
+        新ラベル.ノンシリ更新(Me)
         'テキストボックスに書かれた文字列。
         'これをグループごとに登録する手続きだ。
-        いわ.セットダブル文字列(文字列, タイトル)
-        Me.ラベルリスト.Add(いわ)
+        新ラベル.セットダブル文字列(文字列, タイトル)
+        Me.ラベルリスト.Add(新ラベル)
     End Sub
     Friend Sub 新規登録(ByVal 文字列 As String)
-        Dim いわ As New 要素コピペラベル
-        いわ.ノンシリ更新(Me)
+        Dim 新ラベル As New 要素コピペラベル
+        新ラベル.ノンシリ更新(Me)
         'テキストボックスに書かれた文字列。
         'これをグループごとに登録する手続きだ。
-        いわ.セット文字列(文字列)
-        Me.ラベルリスト.Add(いわ)
+        新ラベル.セット文字列(文字列)
+        Me.ラベルリスト.Add(新ラベル)
     End Sub
     Friend Sub コピペ追加(ByVal 仮ラベル As 要素コピペラベル)
         Me.ラベルリスト.Add(仮ラベル)
@@ -726,8 +726,8 @@ Public Class コピペ要素グループクラス
         Me.参照コピペグループ = 引グループ
         '２）子の参照に自分の参照を送る
         For ループ As Integer = 0 To Me.ラベルリスト.Count - 1
-            Dim いわ As 要素コピペラベル = Me.ラベルリスト.Item(ループ)
-            いわ.ノンシリ更新(Me)
+            Dim ラベル As 要素コピペラベル = Me.ラベルリスト.Item(ループ)
+            ラベル.ノンシリ更新(Me)
         Next
         If Not IsNothing(Me.グループリスト) Then
             For Each 対象グループ As コピペ要素グループクラス In Me.グループリスト
@@ -739,11 +739,11 @@ Public Class コピペ要素グループクラス
     End Sub
 
     Friend Function 取得コピペ文字列番号指定(ByVal 指定id As Integer) As String
-        Dim いわ As 要素コピペラベル = Me.取得ラベル番号指定(指定id)
-        If IsNothing(いわ) Then
+        Dim ラベル As 要素コピペラベル = Me.取得ラベル番号指定(指定id)
+        If IsNothing(ラベル) Then
             Return ""
         Else
-            Return いわ.回答文字列()
+            Return ラベル.回答文字列()
         End If
     End Function
 
@@ -751,25 +751,25 @@ Public Class コピペ要素グループクラス
     ''' A label with the ID takes precedence. Groups are searched only if no label matches.
     ''' </summary>
     Friend Sub セット濃色(ByVal 引id As Integer, ByVal 決定濃色 As Color)
-        Dim いわ As 要素コピペラベル = Me.取得ラベル番号指定(引id)
-        If IsNothing(いわ) Then
-            Dim 碌でなしグループ As コピペ要素グループクラス = Me.取得グループ番号指定(引id)
-            If Not IsNothing(碌でなしグループ) Then
-                碌でなしグループ.濃色 = 決定濃色
+        Dim ラベル As 要素コピペラベル = Me.取得ラベル番号指定(引id)
+        If IsNothing(ラベル) Then
+            Dim 対象グループ As コピペ要素グループクラス = Me.取得グループ番号指定(引id)
+            If Not IsNothing(対象グループ) Then
+                対象グループ.濃色 = 決定濃色
             End If
         Else
-            いわ.濃色 = 決定濃色
+            ラベル.濃色 = 決定濃色
         End If
     End Sub
     Friend Sub セット薄色(ByVal 引id As Integer, ByVal 決定薄色 As Color)
-        Dim いわ As 要素コピペラベル = Me.取得ラベル番号指定(引id)
-        If IsNothing(いわ) Then
-            Dim 碌でなしグループ As コピペ要素グループクラス = Me.取得グループ番号指定(引id)
-            If Not IsNothing(碌でなしグループ) Then
-                碌でなしグループ.薄色 = 決定薄色
+        Dim ラベル As 要素コピペラベル = Me.取得ラベル番号指定(引id)
+        If IsNothing(ラベル) Then
+            Dim 対象グループ As コピペ要素グループクラス = Me.取得グループ番号指定(引id)
+            If Not IsNothing(対象グループ) Then
+                対象グループ.薄色 = 決定薄色
             End If
         Else
-            いわ.薄色 = 決定薄色
+            ラベル.薄色 = 決定薄色
         End If
     End Sub
     ''' <summary>
@@ -780,8 +780,8 @@ Public Class コピペ要素グループクラス
         Me.薄色 = Color.Transparent
 
         For ループ As Integer = 0 To Me.ラベルリスト.Count - 1
-            Dim いわ As 要素コピペラベル = Me.ラベルリスト.Item(ループ)
-            いわ.テーマ初期化()
+            Dim ラベル As 要素コピペラベル = Me.ラベルリスト.Item(ループ)
+            ラベル.テーマ初期化()
         Next
         If Not IsNothing(Me.グループリスト) Then
             For Each 対象グループ As コピペ要素グループクラス In Me.グループリスト
@@ -825,41 +825,41 @@ Public Class コピペ要素グループクラス
 
 
     Public Sub グループ追加(ByVal タイトル As String)
-        Dim いわ As New コピペ要素グループクラス
+        Dim 新グループ As New コピペ要素グループクラス
         '新規グループ追加（以降、ノンシリアライズから逆参照を設定する）
-        いわ.ノンシリ更新(Nothing)
-        いわ.グループ名 = タイトル
+        新グループ.ノンシリ更新(Nothing)
+        新グループ.グループ名 = タイトル
         If IsNothing(Me.グループリスト) Then
             Me.グループリスト = New List(Of コピペ要素グループクラス)
         End If
-        Me.グループリスト.Add(いわ)
+        Me.グループリスト.Add(新グループ)
     End Sub
     ''' <summary>
     ''' Empty strings skip a sub-group, so rows shorter than five pass "".
     ''' </summary>
     Public Sub グループ子持ち追加(ByVal タイトル As String, ByVal 文字1 As String, ByVal 文字2 As String, ByVal 文字3 As String, ByVal 文字4 As String, ByVal 文字5 As String)
-        Dim いわ As New コピペ要素グループクラス
+        Dim 新グループ As New コピペ要素グループクラス
         '新規グループ追加（以降、ノンシリアライズから逆参照を設定する）
-        いわ.ノンシリ更新(Nothing)
-        いわ.グループ名 = タイトル
+        新グループ.ノンシリ更新(Nothing)
+        新グループ.グループ名 = タイトル
         If IsNothing(Me.グループリスト) Then
             Me.グループリスト = New List(Of コピペ要素グループクラス)
         End If
-        Me.グループリスト.Add(いわ)
+        Me.グループリスト.Add(新グループ)
         If 文字1 <> "" Then
-            いわ.グループ追加(文字1)
+            新グループ.グループ追加(文字1)
         End If
         If 文字2 <> "" Then
-            いわ.グループ追加(文字2)
+            新グループ.グループ追加(文字2)
         End If
         If 文字3 <> "" Then
-            いわ.グループ追加(文字3)
+            新グループ.グループ追加(文字3)
         End If
         If 文字4 <> "" Then
-            いわ.グループ追加(文字4)
+            新グループ.グループ追加(文字4)
         End If
         If 文字5 <> "" Then
-            いわ.グループ追加(文字5)
+            新グループ.グループ追加(文字5)
         End If
     End Sub
     '◆汎用ルーチン
