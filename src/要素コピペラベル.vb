@@ -192,9 +192,9 @@ Public Class 要素コピペラベル
     ''' </summary>
     Friend Function 呼出コマンドコピペフォーム() As Boolean
         Dim 座標横, 座標縦 As Integer
-        Dim 上 = Cursor.Position
-        座標横 = 上.X
-        座標縦 = 上.Y
+        Dim カーソル座標 = Cursor.Position
+        座標横 = カーソル座標.X
+        座標縦 = カーソル座標.Y
         Using コピペフォーム As New コピペ文字列登録パネル(タイトル, コピペ文字列, メモ)
             コピペフォーム.Top = 座標縦
             コピペフォーム.Left = 座標横
@@ -212,9 +212,9 @@ Public Class 要素コピペラベル
 
     Friend Function 呼出コマンドメルアドフォーム() As Boolean
         Dim 座標横, 座標縦 As Integer
-        Dim 上 = Cursor.Position
-        座標横 = 上.X
-        座標縦 = 上.Y
+        Dim カーソル座標 = Cursor.Position
+        座標横 = カーソル座標.X
+        座標縦 = カーソル座標.Y
         Using メルアドフォーム As New メルアド登録フォーム(タイトル, コピペ文字列, メモ, 名前)
             メルアドフォーム.Top = 座標縦
             メルアドフォーム.Left = 座標横

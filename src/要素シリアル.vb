@@ -189,24 +189,24 @@ Public Class 要素シリアル
 
     Friend Sub 読込コピペ差し替え(ByVal 引文字列グループ As コピペ要素グループクラス, ByVal 引挿入先グループ As コピペ要素グループクラス)
         コピペグループ = New コピペ要素グループクラス
-        For Each 要素窓 In 引文字列グループ.ラベルリスト
-            コピペグループ.コピペ追加(要素窓)
+        For Each ラベル In 引文字列グループ.ラベルリスト
+            コピペグループ.コピペ追加(ラベル)
         Next
     End Sub
     Friend Sub 読込コピペ文字追加(ByVal 引文字列グループ As コピペ要素グループクラス, ByVal 引挿入先グループ As コピペ要素グループクラス)
-        For Each 要素窓 In 引文字列グループ.ラベルリスト
-            引挿入先グループ.コピペ追加(要素窓)
+        For Each ラベル In 引文字列グループ.ラベルリスト
+            引挿入先グループ.コピペ追加(ラベル)
         Next
     End Sub
     Friend Sub 読込アドレス差し替え(ByVal 引文字列グループ As コピペ要素グループクラス, ByVal 引挿入先グループ As コピペ要素グループクラス)
         メルアドグループ = New コピペ要素グループクラス
-        For Each 要素窓 In 引文字列グループ.ラベルリスト
-            メルアドグループ.コピペ追加(要素窓)
+        For Each ラベル In 引文字列グループ.ラベルリスト
+            メルアドグループ.コピペ追加(ラベル)
         Next
     End Sub
     Friend Sub 読込アドレス追加(ByVal 引文字列グループ As コピペ要素グループクラス, ByVal 引挿入先グループ As コピペ要素グループクラス)
-        For Each 要素窓 In 引文字列グループ.ラベルリスト
-            引挿入先グループ.コピペ追加(要素窓)
+        For Each ラベル In 引文字列グループ.ラベルリスト
+            引挿入先グループ.コピペ追加(ラベル)
         Next
     End Sub
 
@@ -218,9 +218,9 @@ Public Class 要素シリアル
     Friend Sub テキスト書き出し()
         Dim テキスト As String = シリ窓グループ.出力文字列()
         Dim ファイル名 As String = 今の日時_数字() & "_SCUTショートカット出力.txt"
-        Dim アップル父フォルダパス As String = パス_フォルダ_マイドキュ内アプリ()
+        Dim アプリフォルダパス As String = パス_フォルダ_マイドキュ内アプリ()
 
-        Dim 出力パス As String = System.IO.Path.Combine(アップル父フォルダパス, ファイル名)
+        Dim 出力パス As String = System.IO.Path.Combine(アプリフォルダパス, ファイル名)
 
         ' Written as Shift_JIS; characters it cannot encode are replaced.
         Dim sw As New StreamWriter(出力パス, False, System.Text.Encoding.GetEncoding("shift_jis"))

@@ -150,15 +150,15 @@ Imports System.Runtime.Serialization.Formatters.Binary
     ''' The path is stored even when it is not recognised.
     ''' </summary>
     Friend Sub セットパス(ByVal パス As String)
-        Dim sb As Icon
+        Dim 関連アイコン As Icon
         Me.リンク先パス = パス
         ' Result 1 takes the shrunken associated icon, 0 the folder icon.
         Select Case RENDAVIA.判定存在(パス)
             Case e存在.ファイル
                 Try
-                    sb = System.Drawing.Icon.ExtractAssociatedIcon(Me.リンク先パス)
-                    Me.アイコン = 標準.アイコン縮小画像取得(sb.ToBitmap)
-                    sb.Dispose()
+                    関連アイコン = System.Drawing.Icon.ExtractAssociatedIcon(Me.リンク先パス)
+                    Me.アイコン = 標準.アイコン縮小画像取得(関連アイコン.ToBitmap)
+                    関連アイコン.Dispose()
                 Catch ex As Exception
                     Me.アイコン = My.Resources.ファイルアイコン
                 End Try

@@ -104,9 +104,9 @@ Imports System.Runtime.Serialization
         Return せりふ
     End Function
     Friend Sub 追加パス(ByVal パス As String)
-        Dim arayaL As New 要素リンク
-        arayaL.セットパス(パス)
-        Me.要素リンクリスト.Add(arayaL)
+        Dim 新リンク As New 要素リンク
+        新リンク.セットパス(パス)
+        Me.要素リンクリスト.Add(新リンク)
         Me.ノンシリ更新()
     End Sub
     Friend Sub クリア()
