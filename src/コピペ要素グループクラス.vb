@@ -724,7 +724,7 @@ Public Class コピペ要素グループクラス
         共有.モジュ積上ID = 共有.モジュ積上ID + 1
         Me.ID = 共有.モジュ積上ID
         Me.参照コピペグループ = 引グループ
-        '２）子の参照に自分の参照を送る
+        '子の参照に自分の参照を送る
         For ループ As Integer = 0 To Me.ラベルリスト.Count - 1
             Dim ラベル As 要素コピペラベル = Me.ラベルリスト.Item(ループ)
             ラベル.ノンシリ更新(Me)
@@ -864,15 +864,15 @@ Public Class コピペ要素グループクラス
     End Sub
     '◆汎用ルーチン
     Friend Sub 色初期化()
-        '■２）本体ラベルの色初期化
+        '■本体ラベルの色初期化
         Me.濃色 = Color.Transparent
         Me.薄色 = Color.Transparent
-        '■３）子供のラベル個々の色初期化
+        '■子供のラベル個々の色初期化
         For Each 対象ラベル As 要素コピペラベル In Me.ラベルリスト
             対象ラベル.濃色 = Color.Transparent
             対象ラベル.薄色 = Color.Transparent
         Next
-        '■４）子供のグループ循環
+        '■子供のグループ循環
         For Each 対象グループ As コピペ要素グループクラス In Me.グループリスト
             対象グループ.色初期化()
         Next
