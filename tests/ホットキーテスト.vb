@@ -83,11 +83,11 @@ Public Class ホットキー登録テスト
         メイン窓()
         モジュ親父.登録ホットキー.判定セットキコ文字列(Keys.F3, "100")
         Using f As New キーボードフォーム()
-            f.セット種別(12)
+            f.セット種別(イベント種別.ホットキーコピー)
             Assert.Equal(Color.Turquoise, f.地f3.BackColor)
             Assert.Equal("ダウンロードフォルダ", f.地f3.Tag)
             Assert.False(f.地C.Enabled)
-            f.セット種別(13)
+            f.セット種別(イベント種別.ホットキーシフト)
             Assert.Equal(Color.White, f.地f3.BackColor)
             Assert.True(f.地C.Enabled)
         End Using
